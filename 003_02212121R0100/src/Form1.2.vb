@@ -1,0 +1,39 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Swaps the deviation unit label: type B shows "V  %", type E shows "I  %". Any other label
+    ''' text is left unchanged.
+    ''' </summary>
+    Private Sub RadioButton14_CheckedChanged(sender As Object, e As EventArgs)
+        If RB_Thermo_Type_B.Checked Then
+            ' RTrim ignores trailing spaces only, so the two inner spaces must still match
+            ' exactly.
+            If RTrim(TextDef.Text) = "I  %" Then
+                TextDef.Text = "V  %"
+            End If
+        End If
+
+        If RB_Thermo_Type_E.Checked Then
+            If RTrim(TextDef.Text) = "V  %" Then
+                TextDef.Text = "I  %"
+            End If
+        End If
+    End Sub
+
+    Private Sub Label16_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Private Sub TextBox6_TextChanged(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Private Sub Label18_Click(sender As Object, e As EventArgs)
+
+    End Sub
+
+    Private Sub CheckBox11_CheckedChanged(sender As Object, e As EventArgs)
+
+    End Sub
+End Class

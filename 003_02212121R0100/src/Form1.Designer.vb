@@ -1,0 +1,3560 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.CheckBox10 = New System.Windows.Forms.CheckBox()
+        Me.CheckBox9 = New System.Windows.Forms.CheckBox()
+        Me.Label76 = New System.Windows.Forms.Label()
+        Me.CheckBox8 = New System.Windows.Forms.CheckBox()
+        Me.Label72 = New System.Windows.Forms.Label()
+        Me.MinMax5 = New System.Windows.Forms.Label()
+        Me.MinMax4 = New System.Windows.Forms.Label()
+        Me.MinMax3 = New System.Windows.Forms.Label()
+        Me.MinMax2 = New System.Windows.Forms.Label()
+        Me.MinMax1 = New System.Windows.Forms.Label()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.Label70 = New System.Windows.Forms.Label()
+        Me.Label69 = New System.Windows.Forms.Label()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.Label64 = New System.Windows.Forms.Label()
+        Me.CheckBox7 = New System.Windows.Forms.CheckBox()
+        Me.TextBox2 = New System.Windows.Forms.TextBox()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.GroupBox17 = New System.Windows.Forms.GroupBox()
+        Me.RB_NRF_50 = New System.Windows.Forms.RadioButton()
+        Me.RB_NRF_60 = New System.Windows.Forms.RadioButton()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.GroupBox20 = New System.Windows.Forms.GroupBox()
+        Me.RB_DP0 = New System.Windows.Forms.RadioButton()
+        Me.RB_DP1 = New System.Windows.Forms.RadioButton()
+        Me.RB_DP2 = New System.Windows.Forms.RadioButton()
+        Me.RB_DP3 = New System.Windows.Forms.RadioButton()
+        Me.Label73 = New System.Windows.Forms.Label()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.RB_Thermo_Type_T = New System.Windows.Forms.RadioButton()
+        Me.RB_Thermo_Type_S = New System.Windows.Forms.RadioButton()
+        Me.RB_Thermo_Type_R = New System.Windows.Forms.RadioButton()
+        Me.RB_Thermo_Type_N = New System.Windows.Forms.RadioButton()
+        Me.RB_Thermo_Type_K = New System.Windows.Forms.RadioButton()
+        Me.RB_Thermo_Type_J = New System.Windows.Forms.RadioButton()
+        Me.RB_Thermo_Type_E = New System.Windows.Forms.RadioButton()
+        Me.RB_Thermo_Type_B = New System.Windows.Forms.RadioButton()
+        Me.GroupBox6 = New System.Windows.Forms.GroupBox()
+        Me.TextDefBut = New System.Windows.Forms.Button()
+        Me.TextDef = New System.Windows.Forms.Label()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label85 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.GroupBox19 = New System.Windows.Forms.GroupBox()
+        Me.RB_U_F = New System.Windows.Forms.RadioButton()
+        Me.RB_U_C = New System.Windows.Forms.RadioButton()
+        Me.Preset1 = New System.Windows.Forms.Button()
+        Me.Label83 = New System.Windows.Forms.Label()
+        Me.Label82 = New System.Windows.Forms.Label()
+        Me.Label81 = New System.Windows.Forms.Label()
+        Me.Label80 = New System.Windows.Forms.Label()
+        Me.TextBox18 = New System.Windows.Forms.TextBox()
+        Me.TextBox17 = New System.Windows.Forms.TextBox()
+        Me.TextBox16 = New System.Windows.Forms.TextBox()
+        Me.TextBox15 = New System.Windows.Forms.TextBox()
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox()
+        Me.TrackBar9Label = New System.Windows.Forms.Label()
+        Me.TrackBar8Label = New System.Windows.Forms.Label()
+        Me.TrackBar1Label = New System.Windows.Forms.Label()
+        Me.Label57 = New System.Windows.Forms.Label()
+        Me.Label58 = New System.Windows.Forms.Label()
+        Me.Label63 = New System.Windows.Forms.Label()
+        Me.TrackBar9 = New System.Windows.Forms.TrackBar()
+        Me.Label54 = New System.Windows.Forms.Label()
+        Me.Label55 = New System.Windows.Forms.Label()
+        Me.Label56 = New System.Windows.Forms.Label()
+        Me.TrackBar8 = New System.Windows.Forms.TrackBar()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.TrackBar1 = New System.Windows.Forms.TrackBar()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox()
+        Me.RadioButton8 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton7 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton5 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton6 = New System.Windows.Forms.RadioButton()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.TabControl1 = New System.Windows.Forms.TabControl()
+        Me.TabPage1 = New System.Windows.Forms.TabPage()
+        Me.CheckBox11 = New System.Windows.Forms.CheckBox()
+        Me.Label31 = New System.Windows.Forms.Label()
+        Me.GroupBox9 = New System.Windows.Forms.GroupBox()
+        Me.TextOp1But = New System.Windows.Forms.Button()
+        Me.TextOp1 = New System.Windows.Forms.Label()
+        Me.GroupBox16 = New System.Windows.Forms.GroupBox()
+        Me.Panel11 = New System.Windows.Forms.Panel()
+        Me.Panel8 = New System.Windows.Forms.Panel()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.TrackBar2Label = New System.Windows.Forms.Label()
+        Me.TrackBar2 = New System.Windows.Forms.TrackBar()
+        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.TextBox5 = New System.Windows.Forms.TextBox()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.TextBox6 = New System.Windows.Forms.TextBox()
+        Me.Panel9 = New System.Windows.Forms.Panel()
+        Me.RadioButton27 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton31 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton32 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton33 = New System.Windows.Forms.RadioButton()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.RadioButton11 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton12 = New System.Windows.Forms.RadioButton()
+        Me.Label43 = New System.Windows.Forms.Label()
+        Me.Label44 = New System.Windows.Forms.Label()
+        Me.CheckBox3 = New System.Windows.Forms.CheckBox()
+        Me.Panel7 = New System.Windows.Forms.Panel()
+        Me.RadioButton23 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton24 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton25 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton26 = New System.Windows.Forms.RadioButton()
+        Me.CheckBox2 = New System.Windows.Forms.CheckBox()
+        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.RadioButton21 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton22 = New System.Windows.Forms.RadioButton()
+        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
+        Me.GroupBox8 = New System.Windows.Forms.GroupBox()
+        Me.Label38 = New System.Windows.Forms.Label()
+        Me.Label37 = New System.Windows.Forms.Label()
+        Me.TextBox10 = New System.Windows.Forms.TextBox()
+        Me.TextBox9 = New System.Windows.Forms.TextBox()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.GroupBox7 = New System.Windows.Forms.GroupBox()
+        Me.RadioButton19 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton20 = New System.Windows.Forms.RadioButton()
+        Me.TabPage2 = New System.Windows.Forms.TabPage()
+        Me.GroupBox10 = New System.Windows.Forms.GroupBox()
+        Me.TextOp2But = New System.Windows.Forms.Button()
+        Me.TextOp2 = New System.Windows.Forms.Label()
+        Me.GroupBox18 = New System.Windows.Forms.GroupBox()
+        Me.Panel10 = New System.Windows.Forms.Panel()
+        Me.RadioButton34 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton35 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton36 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton37 = New System.Windows.Forms.RadioButton()
+        Me.Label36 = New System.Windows.Forms.Label()
+        Me.TrackBar3Label = New System.Windows.Forms.Label()
+        Me.Label35 = New System.Windows.Forms.Label()
+        Me.TextBox8 = New System.Windows.Forms.TextBox()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.TextBox7 = New System.Windows.Forms.TextBox()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.TrackBar3 = New System.Windows.Forms.TrackBar()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.RadioButton9 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton10 = New System.Windows.Forms.RadioButton()
+        Me.Label33 = New System.Windows.Forms.Label()
+        Me.Label34 = New System.Windows.Forms.Label()
+        Me.CheckBox4 = New System.Windows.Forms.CheckBox()
+        Me.Panel12 = New System.Windows.Forms.Panel()
+        Me.RadioButton41 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton42 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton43 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton44 = New System.Windows.Forms.RadioButton()
+        Me.CheckBox5 = New System.Windows.Forms.CheckBox()
+        Me.Panel13 = New System.Windows.Forms.Panel()
+        Me.RadioButton45 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton46 = New System.Windows.Forms.RadioButton()
+        Me.CheckBox6 = New System.Windows.Forms.CheckBox()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.GroupBox11 = New System.Windows.Forms.GroupBox()
+        Me.Label39 = New System.Windows.Forms.Label()
+        Me.Label40 = New System.Windows.Forms.Label()
+        Me.TextBox11 = New System.Windows.Forms.TextBox()
+        Me.TextBox12 = New System.Windows.Forms.TextBox()
+        Me.Label41 = New System.Windows.Forms.Label()
+        Me.Label42 = New System.Windows.Forms.Label()
+        Me.GroupBox12 = New System.Windows.Forms.GroupBox()
+        Me.RadioButton49 = New System.Windows.Forms.RadioButton()
+        Me.RadioButton50 = New System.Windows.Forms.RadioButton()
+        Me.TabPage4 = New System.Windows.Forms.TabPage()
+        Me.TabPage3 = New System.Windows.Forms.TabPage()
+        Me.Label71 = New System.Windows.Forms.Label()
+        Me.Label53 = New System.Windows.Forms.Label()
+        Me.GroupBox15 = New System.Windows.Forms.GroupBox()
+        Me.TrackBar7Label = New System.Windows.Forms.Label()
+        Me.Label50 = New System.Windows.Forms.Label()
+        Me.Label51 = New System.Windows.Forms.Label()
+        Me.TrackBar7 = New System.Windows.Forms.TrackBar()
+        Me.Label52 = New System.Windows.Forms.Label()
+        Me.GroupBox14 = New System.Windows.Forms.GroupBox()
+        Me.TrackBar6Label = New System.Windows.Forms.Label()
+        Me.Label47 = New System.Windows.Forms.Label()
+        Me.Label48 = New System.Windows.Forms.Label()
+        Me.TrackBar6 = New System.Windows.Forms.TrackBar()
+        Me.Label49 = New System.Windows.Forms.Label()
+        Me.lstResults = New System.Windows.Forms.ListBox()
+        Me.GroupBox13 = New System.Windows.Forms.GroupBox()
+        Me.TrackBar5Label = New System.Windows.Forms.Label()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.Label45 = New System.Windows.Forms.Label()
+        Me.TrackBar5 = New System.Windows.Forms.TrackBar()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.Label46 = New System.Windows.Forms.Label()
+        Me.GroupBox5 = New System.Windows.Forms.GroupBox()
+        Me.TrackBar4Label = New System.Windows.Forms.Label()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.TrackBar4 = New System.Windows.Forms.TrackBar()
+        Me.TabPage5 = New System.Windows.Forms.TabPage()
+        Me.Lin_Lab_18 = New System.Windows.Forms.Label()
+        Me.Lin_Out_18 = New System.Windows.Forms.TextBox()
+        Me.Lin_In_18 = New System.Windows.Forms.TextBox()
+        Me.Label92 = New System.Windows.Forms.Label()
+        Me.Lin_Lab_17 = New System.Windows.Forms.Label()
+        Me.Label94 = New System.Windows.Forms.Label()
+        Me.Lin_Out_17 = New System.Windows.Forms.TextBox()
+        Me.Label75 = New System.Windows.Forms.Label()
+        Me.Lin_In_17 = New System.Windows.Forms.TextBox()
+        Me.Label74 = New System.Windows.Forms.Label()
+        Me.Label93 = New System.Windows.Forms.Label()
+        Me.Lin_Lab_16 = New System.Windows.Forms.Label()
+        Me.Lin_Out_19 = New System.Windows.Forms.TextBox()
+        Me.Label95 = New System.Windows.Forms.Label()
+        Me.Lin_Out_16 = New System.Windows.Forms.TextBox()
+        Me.Lin_In_19 = New System.Windows.Forms.TextBox()
+        Me.Lin_Lab_0 = New System.Windows.Forms.Label()
+        Me.Lin_Lab_19 = New System.Windows.Forms.Label()
+        Me.Label68 = New System.Windows.Forms.Label()
+        Me.Lin_In_16 = New System.Windows.Forms.TextBox()
+        Me.Label96 = New System.Windows.Forms.Label()
+        Me.Lin_Lab_15 = New System.Windows.Forms.Label()
+        Me.Label67 = New System.Windows.Forms.Label()
+        Me.Lin_Out_0 = New System.Windows.Forms.TextBox()
+        Me.Label97 = New System.Windows.Forms.Label()
+        Me.Lin_Lab_14 = New System.Windows.Forms.Label()
+        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.Lin_Lab_13 = New System.Windows.Forms.Label()
+        Me.TrackBar10 = New System.Windows.Forms.TrackBar()
+        Me.Lin_Out_15 = New System.Windows.Forms.TextBox()
+        Me.Lin_In_15 = New System.Windows.Forms.TextBox()
+        Me.Lin_In_0 = New System.Windows.Forms.TextBox()
+        Me.Lin_Out_14 = New System.Windows.Forms.TextBox()
+        Me.Label66 = New System.Windows.Forms.Label()
+        Me.Lin_In_14 = New System.Windows.Forms.TextBox()
+        Me.Label65 = New System.Windows.Forms.Label()
+        Me.Lin_Out_13 = New System.Windows.Forms.TextBox()
+        Me.Lin_In_1 = New System.Windows.Forms.TextBox()
+        Me.Lin_In_13 = New System.Windows.Forms.TextBox()
+        Me.Lin_Out_1 = New System.Windows.Forms.TextBox()
+        Me.Lin_Lab_12 = New System.Windows.Forms.Label()
+        Me.Lin_In_2 = New System.Windows.Forms.TextBox()
+        Me.Lin_Out_12 = New System.Windows.Forms.TextBox()
+        Me.Lin_Out_2 = New System.Windows.Forms.TextBox()
+        Me.Lin_In_12 = New System.Windows.Forms.TextBox()
+        Me.Lin_In_3 = New System.Windows.Forms.TextBox()
+        Me.Lin_Lab_11 = New System.Windows.Forms.Label()
+        Me.Lin_Out_3 = New System.Windows.Forms.TextBox()
+        Me.Lin_Out_11 = New System.Windows.Forms.TextBox()
+        Me.Lin_Lab_1 = New System.Windows.Forms.Label()
+        Me.Lin_In_11 = New System.Windows.Forms.TextBox()
+        Me.Lin_Lab_2 = New System.Windows.Forms.Label()
+        Me.Lin_Lab_10 = New System.Windows.Forms.Label()
+        Me.Lin_Lab_3 = New System.Windows.Forms.Label()
+        Me.Lin_Out_10 = New System.Windows.Forms.TextBox()
+        Me.Lin_In_4 = New System.Windows.Forms.TextBox()
+        Me.Lin_In_10 = New System.Windows.Forms.TextBox()
+        Me.Lin_Out_4 = New System.Windows.Forms.TextBox()
+        Me.Lin_Lab_9 = New System.Windows.Forms.Label()
+        Me.Lin_Lab_4 = New System.Windows.Forms.Label()
+        Me.Lin_Lab_8 = New System.Windows.Forms.Label()
+        Me.Lin_In_5 = New System.Windows.Forms.TextBox()
+        Me.Lin_Out_9 = New System.Windows.Forms.TextBox()
+        Me.Lin_Out_5 = New System.Windows.Forms.TextBox()
+        Me.Lin_In_9 = New System.Windows.Forms.TextBox()
+        Me.Lin_Lab_5 = New System.Windows.Forms.Label()
+        Me.Lin_Out_8 = New System.Windows.Forms.TextBox()
+        Me.Lin_In_6 = New System.Windows.Forms.TextBox()
+        Me.Lin_In_8 = New System.Windows.Forms.TextBox()
+        Me.Lin_Out_6 = New System.Windows.Forms.TextBox()
+        Me.Lin_Lab_6 = New System.Windows.Forms.Label()
+        Me.Lin_Lab_7 = New System.Windows.Forms.Label()
+        Me.Lin_In_7 = New System.Windows.Forms.TextBox()
+        Me.Lin_Out_7 = New System.Windows.Forms.TextBox()
+        Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
+        Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.ToolStripStatusLabel2 = New System.Windows.Forms.ToolStripStatusLabel()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.SaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
+        Me.LoadFactoryDefaultsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.APMToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LoadToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.SaveToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutDorderiaConfiguratorToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
+        Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
+        Me.Panel2.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        Me.GroupBox17.SuspendLayout()
+        Me.GroupBox20.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
+        Me.GroupBox6.SuspendLayout()
+        Me.GroupBox19.SuspendLayout()
+        Me.GroupBox4.SuspendLayout()
+        CType(Me.TrackBar9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TrackBar8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TrackBar1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox3.SuspendLayout()
+        Me.TabControl1.SuspendLayout()
+        Me.TabPage1.SuspendLayout()
+        Me.GroupBox9.SuspendLayout()
+        Me.GroupBox16.SuspendLayout()
+        Me.Panel11.SuspendLayout()
+        Me.Panel8.SuspendLayout()
+        CType(Me.TrackBar2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel4.SuspendLayout()
+        Me.Panel9.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.Panel7.SuspendLayout()
+        Me.Panel6.SuspendLayout()
+        Me.GroupBox8.SuspendLayout()
+        Me.GroupBox7.SuspendLayout()
+        Me.TabPage2.SuspendLayout()
+        Me.GroupBox10.SuspendLayout()
+        Me.GroupBox18.SuspendLayout()
+        Me.Panel10.SuspendLayout()
+        CType(Me.TrackBar3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel1.SuspendLayout()
+        Me.Panel12.SuspendLayout()
+        Me.Panel13.SuspendLayout()
+        Me.GroupBox11.SuspendLayout()
+        Me.GroupBox12.SuspendLayout()
+        Me.TabPage4.SuspendLayout()
+        Me.TabPage3.SuspendLayout()
+        Me.GroupBox15.SuspendLayout()
+        CType(Me.TrackBar7, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox14.SuspendLayout()
+        CType(Me.TrackBar6, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox13.SuspendLayout()
+        CType(Me.TrackBar5, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox5.SuspendLayout()
+        CType(Me.TrackBar4, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage5.SuspendLayout()
+        CType(Me.TrackBar10, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.StatusStrip1.SuspendLayout()
+        Me.MenuStrip1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Panel2
+        '
+        Me.Panel2.AutoScroll = True
+        Me.Panel2.BackColor = System.Drawing.SystemColors.Control
+        Me.Panel2.Controls.Add(Me.GroupBox1)
+        Me.Panel2.Controls.Add(Me.GroupBox17)
+        Me.Panel2.Controls.Add(Me.Label3)
+        Me.Panel2.Controls.Add(Me.GroupBox20)
+        Me.Panel2.Controls.Add(Me.Label73)
+        Me.Panel2.Controls.Add(Me.GroupBox2)
+        Me.Panel2.Controls.Add(Me.GroupBox6)
+        Me.Panel2.Controls.Add(Me.Label15)
+        Me.Panel2.Controls.Add(Me.Label2)
+        Me.Panel2.Controls.Add(Me.Label1)
+        Me.Panel2.Controls.Add(Me.Label85)
+        Me.Panel2.Controls.Add(Me.Label6)
+        Me.Panel2.Controls.Add(Me.GroupBox19)
+        Me.Panel2.Controls.Add(Me.Preset1)
+        Me.Panel2.Location = New System.Drawing.Point(0, 27)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(421, 461)
+        Me.Panel2.TabIndex = 1
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.CheckBox10)
+        Me.GroupBox1.Controls.Add(Me.CheckBox9)
+        Me.GroupBox1.Controls.Add(Me.Label76)
+        Me.GroupBox1.Controls.Add(Me.CheckBox8)
+        Me.GroupBox1.Controls.Add(Me.Label72)
+        Me.GroupBox1.Controls.Add(Me.MinMax5)
+        Me.GroupBox1.Controls.Add(Me.MinMax4)
+        Me.GroupBox1.Controls.Add(Me.MinMax3)
+        Me.GroupBox1.Controls.Add(Me.MinMax2)
+        Me.GroupBox1.Controls.Add(Me.MinMax1)
+        Me.GroupBox1.Controls.Add(Me.Label24)
+        Me.GroupBox1.Controls.Add(Me.Label70)
+        Me.GroupBox1.Controls.Add(Me.Label69)
+        Me.GroupBox1.Controls.Add(Me.Label26)
+        Me.GroupBox1.Controls.Add(Me.Label64)
+        Me.GroupBox1.Controls.Add(Me.CheckBox7)
+        Me.GroupBox1.Controls.Add(Me.TextBox2)
+        Me.GroupBox1.Controls.Add(Me.TextBox1)
+        Me.GroupBox1.Controls.Add(Me.Label5)
+        Me.GroupBox1.Controls.Add(Me.Label4)
+        Me.GroupBox1.Location = New System.Drawing.Point(24, 53)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(202, 97)
+        Me.GroupBox1.TabIndex = 3
+        Me.GroupBox1.TabStop = False
+        '
+        'CheckBox10
+        '
+        Me.CheckBox10.AutoSize = True
+        Me.CheckBox10.Location = New System.Drawing.Point(117, 58)
+        Me.CheckBox10.Name = "CheckBox10"
+        Me.CheckBox10.Size = New System.Drawing.Size(82, 17)
+        Me.CheckBox10.TabIndex = 46
+        Me.CheckBox10.Text = "Centre Zero"
+        Me.CheckBox10.UseVisualStyleBackColor = True
+        '
+        'CheckBox9
+        '
+        Me.CheckBox9.AutoSize = True
+        Me.CheckBox9.Location = New System.Drawing.Point(117, 38)
+        Me.CheckBox9.Name = "CheckBox9"
+        Me.CheckBox9.Size = New System.Drawing.Size(81, 17)
+        Me.CheckBox9.TabIndex = 45
+        Me.CheckBox9.Text = "Percentage"
+        Me.CheckBox9.UseVisualStyleBackColor = True
+        '
+        'Label76
+        '
+        Me.Label76.AutoSize = True
+        Me.Label76.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label76.Location = New System.Drawing.Point(64, 270)
+        Me.Label76.Name = "Label76"
+        Me.Label76.Size = New System.Drawing.Size(37, 18)
+        Me.Label76.TabIndex = 25
+        Me.Label76.Text = "X10"
+        '
+        'CheckBox8
+        '
+        Me.CheckBox8.AutoSize = True
+        Me.CheckBox8.Enabled = False
+        Me.CheckBox8.Location = New System.Drawing.Point(24, 78)
+        Me.CheckBox8.Name = "CheckBox8"
+        Me.CheckBox8.Size = New System.Drawing.Size(76, 17)
+        Me.CheckBox8.TabIndex = 5
+        Me.CheckBox8.Text = "Peak Hold"
+        Me.CheckBox8.UseVisualStyleBackColor = True
+        '
+        'Label72
+        '
+        Me.Label72.AutoSize = True
+        Me.Label72.Location = New System.Drawing.Point(16, 148)
+        Me.Label72.Name = "Label72"
+        Me.Label72.Size = New System.Drawing.Size(109, 13)
+        Me.Label72.TabIndex = 24
+        Me.Label72.Text = "Bar Graph Scale Text"
+        '
+        'MinMax5
+        '
+        Me.MinMax5.AutoSize = True
+        Me.MinMax5.Location = New System.Drawing.Point(64, 250)
+        Me.MinMax5.Name = "MinMax5"
+        Me.MinMax5.Size = New System.Drawing.Size(27, 13)
+        Me.MinMax5.TabIndex = 23
+        Me.MinMax5.Text = "Max"
+        '
+        'MinMax4
+        '
+        Me.MinMax4.AutoSize = True
+        Me.MinMax4.Location = New System.Drawing.Point(64, 230)
+        Me.MinMax4.Name = "MinMax4"
+        Me.MinMax4.Size = New System.Drawing.Size(27, 13)
+        Me.MinMax4.TabIndex = 22
+        Me.MinMax4.Text = "Max"
+        '
+        'MinMax3
+        '
+        Me.MinMax3.AutoSize = True
+        Me.MinMax3.Location = New System.Drawing.Point(64, 210)
+        Me.MinMax3.Name = "MinMax3"
+        Me.MinMax3.Size = New System.Drawing.Size(27, 13)
+        Me.MinMax3.TabIndex = 21
+        Me.MinMax3.Text = "Max"
+        '
+        'MinMax2
+        '
+        Me.MinMax2.AutoSize = True
+        Me.MinMax2.Location = New System.Drawing.Point(64, 190)
+        Me.MinMax2.Name = "MinMax2"
+        Me.MinMax2.Size = New System.Drawing.Size(27, 13)
+        Me.MinMax2.TabIndex = 20
+        Me.MinMax2.Text = "Max"
+        '
+        'MinMax1
+        '
+        Me.MinMax1.AutoSize = True
+        Me.MinMax1.Location = New System.Drawing.Point(64, 170)
+        Me.MinMax1.Name = "MinMax1"
+        Me.MinMax1.Size = New System.Drawing.Size(27, 13)
+        Me.MinMax1.TabIndex = 19
+        Me.MinMax1.Text = "Max"
+        '
+        'Label24
+        '
+        Me.Label24.AutoSize = True
+        Me.Label24.Location = New System.Drawing.Point(16, 250)
+        Me.Label24.Name = "Label24"
+        Me.Label24.Size = New System.Drawing.Size(40, 13)
+        Me.Label24.TabIndex = 18
+        Me.Label24.Text = "Bottom"
+        '
+        'Label70
+        '
+        Me.Label70.AutoSize = True
+        Me.Label70.Location = New System.Drawing.Point(16, 230)
+        Me.Label70.Name = "Label70"
+        Me.Label70.Size = New System.Drawing.Size(24, 13)
+        Me.Label70.TabIndex = 17
+        Me.Label70.Text = "1/4"
+        '
+        'Label69
+        '
+        Me.Label69.AutoSize = True
+        Me.Label69.Location = New System.Drawing.Point(16, 210)
+        Me.Label69.Name = "Label69"
+        Me.Label69.Size = New System.Drawing.Size(24, 13)
+        Me.Label69.TabIndex = 16
+        Me.Label69.Text = "1/2"
+        '
+        'Label26
+        '
+        Me.Label26.AutoSize = True
+        Me.Label26.Location = New System.Drawing.Point(16, 170)
+        Me.Label26.Name = "Label26"
+        Me.Label26.Size = New System.Drawing.Size(26, 13)
+        Me.Label26.TabIndex = 14
+        Me.Label26.Text = "Top"
+        '
+        'Label64
+        '
+        Me.Label64.AutoSize = True
+        Me.Label64.Location = New System.Drawing.Point(16, 190)
+        Me.Label64.Name = "Label64"
+        Me.Label64.Size = New System.Drawing.Size(24, 13)
+        Me.Label64.TabIndex = 15
+        Me.Label64.Text = "3/4"
+        '
+        'CheckBox7
+        '
+        Me.CheckBox7.AutoSize = True
+        Me.CheckBox7.Location = New System.Drawing.Point(12, 58)
+        Me.CheckBox7.Name = "CheckBox7"
+        Me.CheckBox7.Size = New System.Drawing.Size(88, 17)
+        Me.CheckBox7.TabIndex = 4
+        Me.CheckBox7.Text = "Display Peak"
+        Me.CheckBox7.UseVisualStyleBackColor = True
+        '
+        'TextBox2
+        '
+        Me.TextBox2.Location = New System.Drawing.Point(117, 12)
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.Size = New System.Drawing.Size(44, 20)
+        Me.TextBox2.TabIndex = 3
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Location = New System.Drawing.Point(37, 12)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(44, 20)
+        Me.TextBox1.TabIndex = 2
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Location = New System.Drawing.Point(87, 16)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(27, 13)
+        Me.Label5.TabIndex = 3
+        Me.Label5.Text = "Max"
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(7, 16)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(24, 13)
+        Me.Label4.TabIndex = 2
+        Me.Label4.Text = "Min"
+        '
+        'GroupBox17
+        '
+        Me.GroupBox17.BackColor = System.Drawing.SystemColors.Control
+        Me.GroupBox17.Controls.Add(Me.RB_NRF_50)
+        Me.GroupBox17.Controls.Add(Me.RB_NRF_60)
+        Me.GroupBox17.Location = New System.Drawing.Point(24, 175)
+        Me.GroupBox17.Name = "GroupBox17"
+        Me.GroupBox17.Size = New System.Drawing.Size(172, 57)
+        Me.GroupBox17.TabIndex = 27
+        Me.GroupBox17.TabStop = False
+        '
+        'RB_NRF_50
+        '
+        Me.RB_NRF_50.AutoSize = True
+        Me.RB_NRF_50.Location = New System.Drawing.Point(19, 35)
+        Me.RB_NRF_50.Name = "RB_NRF_50"
+        Me.RB_NRF_50.Size = New System.Drawing.Size(53, 17)
+        Me.RB_NRF_50.TabIndex = 12
+        Me.RB_NRF_50.TabStop = True
+        Me.RB_NRF_50.Text = "50 Hz"
+        Me.RB_NRF_50.UseVisualStyleBackColor = True
+        '
+        'RB_NRF_60
+        '
+        Me.RB_NRF_60.AutoSize = True
+        Me.RB_NRF_60.Checked = True
+        Me.RB_NRF_60.Location = New System.Drawing.Point(19, 15)
+        Me.RB_NRF_60.Name = "RB_NRF_60"
+        Me.RB_NRF_60.Size = New System.Drawing.Size(53, 17)
+        Me.RB_NRF_60.TabIndex = 11
+        Me.RB_NRF_60.TabStop = True
+        Me.RB_NRF_60.Text = "60 Hz"
+        Me.RB_NRF_60.UseVisualStyleBackColor = True
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label3.Location = New System.Drawing.Point(20, 153)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(181, 20)
+        Me.Label3.TabIndex = 26
+        Me.Label3.Text = "Noise Rejection Filter"
+        '
+        'GroupBox20
+        '
+        Me.GroupBox20.BackColor = System.Drawing.SystemColors.Control
+        Me.GroupBox20.Controls.Add(Me.RB_DP0)
+        Me.GroupBox20.Controls.Add(Me.RB_DP1)
+        Me.GroupBox20.Controls.Add(Me.RB_DP2)
+        Me.GroupBox20.Controls.Add(Me.RB_DP3)
+        Me.GroupBox20.Location = New System.Drawing.Point(239, 270)
+        Me.GroupBox20.Name = "GroupBox20"
+        Me.GroupBox20.Size = New System.Drawing.Size(172, 97)
+        Me.GroupBox20.TabIndex = 24
+        Me.GroupBox20.TabStop = False
+        '
+        'RB_DP0
+        '
+        Me.RB_DP0.AutoSize = True
+        Me.RB_DP0.Location = New System.Drawing.Point(19, 75)
+        Me.RB_DP0.Name = "RB_DP0"
+        Me.RB_DP0.Size = New System.Drawing.Size(46, 17)
+        Me.RB_DP0.TabIndex = 14
+        Me.RB_DP0.TabStop = True
+        Me.RB_DP0.Text = "0 (0)"
+        Me.RB_DP0.UseVisualStyleBackColor = True
+        '
+        'RB_DP1
+        '
+        Me.RB_DP1.AutoSize = True
+        Me.RB_DP1.Location = New System.Drawing.Point(19, 55)
+        Me.RB_DP1.Name = "RB_DP1"
+        Me.RB_DP1.Size = New System.Drawing.Size(55, 17)
+        Me.RB_DP1.TabIndex = 13
+        Me.RB_DP1.TabStop = True
+        Me.RB_DP1.Text = "1 (0.0)"
+        Me.RB_DP1.UseVisualStyleBackColor = True
+        '
+        'RB_DP2
+        '
+        Me.RB_DP2.AutoSize = True
+        Me.RB_DP2.Location = New System.Drawing.Point(19, 35)
+        Me.RB_DP2.Name = "RB_DP2"
+        Me.RB_DP2.Size = New System.Drawing.Size(61, 17)
+        Me.RB_DP2.TabIndex = 12
+        Me.RB_DP2.TabStop = True
+        Me.RB_DP2.Text = "2 (0.00)"
+        Me.RB_DP2.UseVisualStyleBackColor = True
+        '
+        'RB_DP3
+        '
+        Me.RB_DP3.AutoSize = True
+        Me.RB_DP3.Checked = True
+        Me.RB_DP3.Location = New System.Drawing.Point(19, 15)
+        Me.RB_DP3.Name = "RB_DP3"
+        Me.RB_DP3.Size = New System.Drawing.Size(67, 17)
+        Me.RB_DP3.TabIndex = 11
+        Me.RB_DP3.TabStop = True
+        Me.RB_DP3.Text = "3 (0.000)"
+        Me.RB_DP3.UseVisualStyleBackColor = True
+        '
+        'Label73
+        '
+        Me.Label73.AutoSize = True
+        Me.Label73.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label73.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label73.Location = New System.Drawing.Point(235, 245)
+        Me.Label73.Name = "Label73"
+        Me.Label73.Size = New System.Drawing.Size(174, 20)
+        Me.Label73.TabIndex = 23
+        Me.Label73.Text = "Limit Decimal Places"
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.BackColor = System.Drawing.SystemColors.Control
+        Me.GroupBox2.Controls.Add(Me.RB_Thermo_Type_T)
+        Me.GroupBox2.Controls.Add(Me.RB_Thermo_Type_S)
+        Me.GroupBox2.Controls.Add(Me.RB_Thermo_Type_R)
+        Me.GroupBox2.Controls.Add(Me.RB_Thermo_Type_N)
+        Me.GroupBox2.Controls.Add(Me.RB_Thermo_Type_K)
+        Me.GroupBox2.Controls.Add(Me.RB_Thermo_Type_J)
+        Me.GroupBox2.Controls.Add(Me.RB_Thermo_Type_E)
+        Me.GroupBox2.Controls.Add(Me.RB_Thermo_Type_B)
+        Me.GroupBox2.Location = New System.Drawing.Point(239, 53)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(138, 183)
+        Me.GroupBox2.TabIndex = 4
+        Me.GroupBox2.TabStop = False
+        '
+        'RB_Thermo_Type_T
+        '
+        Me.RB_Thermo_Type_T.AutoSize = True
+        Me.RB_Thermo_Type_T.Location = New System.Drawing.Point(13, 155)
+        Me.RB_Thermo_Type_T.Name = "RB_Thermo_Type_T"
+        Me.RB_Thermo_Type_T.Size = New System.Drawing.Size(32, 17)
+        Me.RB_Thermo_Type_T.TabIndex = 7
+        Me.RB_Thermo_Type_T.TabStop = True
+        Me.RB_Thermo_Type_T.Text = "T"
+        Me.RB_Thermo_Type_T.UseVisualStyleBackColor = True
+        '
+        'RB_Thermo_Type_S
+        '
+        Me.RB_Thermo_Type_S.AutoSize = True
+        Me.RB_Thermo_Type_S.Location = New System.Drawing.Point(13, 135)
+        Me.RB_Thermo_Type_S.Name = "RB_Thermo_Type_S"
+        Me.RB_Thermo_Type_S.Size = New System.Drawing.Size(32, 17)
+        Me.RB_Thermo_Type_S.TabIndex = 6
+        Me.RB_Thermo_Type_S.TabStop = True
+        Me.RB_Thermo_Type_S.Text = "S"
+        Me.RB_Thermo_Type_S.UseVisualStyleBackColor = True
+        '
+        'RB_Thermo_Type_R
+        '
+        Me.RB_Thermo_Type_R.AutoSize = True
+        Me.RB_Thermo_Type_R.Location = New System.Drawing.Point(13, 115)
+        Me.RB_Thermo_Type_R.Name = "RB_Thermo_Type_R"
+        Me.RB_Thermo_Type_R.Size = New System.Drawing.Size(33, 17)
+        Me.RB_Thermo_Type_R.TabIndex = 5
+        Me.RB_Thermo_Type_R.TabStop = True
+        Me.RB_Thermo_Type_R.Text = "R"
+        Me.RB_Thermo_Type_R.UseVisualStyleBackColor = True
+        '
+        'RB_Thermo_Type_N
+        '
+        Me.RB_Thermo_Type_N.AutoSize = True
+        Me.RB_Thermo_Type_N.Location = New System.Drawing.Point(13, 95)
+        Me.RB_Thermo_Type_N.Name = "RB_Thermo_Type_N"
+        Me.RB_Thermo_Type_N.Size = New System.Drawing.Size(33, 17)
+        Me.RB_Thermo_Type_N.TabIndex = 4
+        Me.RB_Thermo_Type_N.TabStop = True
+        Me.RB_Thermo_Type_N.Text = "N"
+        Me.RB_Thermo_Type_N.UseVisualStyleBackColor = True
+        '
+        'RB_Thermo_Type_K
+        '
+        Me.RB_Thermo_Type_K.AutoSize = True
+        Me.RB_Thermo_Type_K.Location = New System.Drawing.Point(13, 75)
+        Me.RB_Thermo_Type_K.Name = "RB_Thermo_Type_K"
+        Me.RB_Thermo_Type_K.Size = New System.Drawing.Size(32, 17)
+        Me.RB_Thermo_Type_K.TabIndex = 3
+        Me.RB_Thermo_Type_K.TabStop = True
+        Me.RB_Thermo_Type_K.Text = "K"
+        Me.RB_Thermo_Type_K.UseVisualStyleBackColor = True
+        '
+        'RB_Thermo_Type_J
+        '
+        Me.RB_Thermo_Type_J.AutoSize = True
+        Me.RB_Thermo_Type_J.Location = New System.Drawing.Point(13, 55)
+        Me.RB_Thermo_Type_J.Name = "RB_Thermo_Type_J"
+        Me.RB_Thermo_Type_J.Size = New System.Drawing.Size(30, 17)
+        Me.RB_Thermo_Type_J.TabIndex = 2
+        Me.RB_Thermo_Type_J.TabStop = True
+        Me.RB_Thermo_Type_J.Text = "J"
+        Me.RB_Thermo_Type_J.UseVisualStyleBackColor = True
+        '
+        'RB_Thermo_Type_E
+        '
+        Me.RB_Thermo_Type_E.AutoSize = True
+        Me.RB_Thermo_Type_E.Location = New System.Drawing.Point(13, 35)
+        Me.RB_Thermo_Type_E.Name = "RB_Thermo_Type_E"
+        Me.RB_Thermo_Type_E.Size = New System.Drawing.Size(32, 17)
+        Me.RB_Thermo_Type_E.TabIndex = 1
+        Me.RB_Thermo_Type_E.TabStop = True
+        Me.RB_Thermo_Type_E.Text = "E"
+        Me.RB_Thermo_Type_E.UseVisualStyleBackColor = True
+        '
+        'RB_Thermo_Type_B
+        '
+        Me.RB_Thermo_Type_B.AutoSize = True
+        Me.RB_Thermo_Type_B.Checked = True
+        Me.RB_Thermo_Type_B.Location = New System.Drawing.Point(13, 15)
+        Me.RB_Thermo_Type_B.Name = "RB_Thermo_Type_B"
+        Me.RB_Thermo_Type_B.Size = New System.Drawing.Size(32, 17)
+        Me.RB_Thermo_Type_B.TabIndex = 0
+        Me.RB_Thermo_Type_B.TabStop = True
+        Me.RB_Thermo_Type_B.Text = "B"
+        Me.RB_Thermo_Type_B.UseVisualStyleBackColor = True
+        '
+        'GroupBox6
+        '
+        Me.GroupBox6.Controls.Add(Me.TextDefBut)
+        Me.GroupBox6.Controls.Add(Me.TextDef)
+        Me.GroupBox6.Location = New System.Drawing.Point(239, 394)
+        Me.GroupBox6.Name = "GroupBox6"
+        Me.GroupBox6.Size = New System.Drawing.Size(172, 47)
+        Me.GroupBox6.TabIndex = 14
+        Me.GroupBox6.TabStop = False
+        '
+        'TextDefBut
+        '
+        Me.TextDefBut.AutoSize = True
+        Me.TextDefBut.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.TextDefBut.Location = New System.Drawing.Point(102, 16)
+        Me.TextDefBut.Name = "TextDefBut"
+        Me.TextDefBut.Size = New System.Drawing.Size(35, 23)
+        Me.TextDefBut.TabIndex = 37
+        Me.TextDefBut.Text = "Edit"
+        Me.TextDefBut.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.TextDefBut.UseVisualStyleBackColor = True
+        '
+        'TextDef
+        '
+        Me.TextDef.BackColor = System.Drawing.SystemColors.HighlightText
+        Me.TextDef.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.TextDef.Font = New System.Drawing.Font("Courier New", 22.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextDef.Location = New System.Drawing.Point(6, 12)
+        Me.TextDef.Name = "TextDef"
+        Me.TextDef.Size = New System.Drawing.Size(90, 29)
+        Me.TextDef.TabIndex = 15
+        Me.TextDef.Text = "V  %"
+        '
+        'Label15
+        '
+        Me.Label15.AutoSize = True
+        Me.Label15.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label15.ForeColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Label15.Location = New System.Drawing.Point(235, 375)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(164, 20)
+        Me.Label15.TabIndex = 10
+        Me.Label15.Text = "Displayed Message"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label2.Location = New System.Drawing.Point(20, 30)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(142, 20)
+        Me.Label2.TabIndex = 1
+        Me.Label2.Text = "Bar Graph Scale"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.ForeColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Label1.Location = New System.Drawing.Point(9, 10)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(106, 20)
+        Me.Label1.TabIndex = 0
+        Me.Label1.Text = "Input Signal"
+        '
+        'Label85
+        '
+        Me.Label85.AutoSize = True
+        Me.Label85.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label85.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label85.Location = New System.Drawing.Point(235, 30)
+        Me.Label85.Name = "Label85"
+        Me.Label85.Size = New System.Drawing.Size(165, 20)
+        Me.Label85.TabIndex = 25
+        Me.Label85.Text = "Thermocouple Type"
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label6.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label6.Location = New System.Drawing.Point(20, 235)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(51, 20)
+        Me.Label6.TabIndex = 28
+        Me.Label6.Text = "Units"
+        '
+        'GroupBox19
+        '
+        Me.GroupBox19.BackColor = System.Drawing.SystemColors.Control
+        Me.GroupBox19.Controls.Add(Me.RB_U_F)
+        Me.GroupBox19.Controls.Add(Me.RB_U_C)
+        Me.GroupBox19.Location = New System.Drawing.Point(24, 255)
+        Me.GroupBox19.Name = "GroupBox19"
+        Me.GroupBox19.Size = New System.Drawing.Size(172, 57)
+        Me.GroupBox19.TabIndex = 29
+        Me.GroupBox19.TabStop = False
+        '
+        'RB_U_F
+        '
+        Me.RB_U_F.AutoSize = True
+        Me.RB_U_F.Location = New System.Drawing.Point(19, 35)
+        Me.RB_U_F.Name = "RB_U_F"
+        Me.RB_U_F.Size = New System.Drawing.Size(75, 17)
+        Me.RB_U_F.TabIndex = 12
+        Me.RB_U_F.TabStop = True
+        Me.RB_U_F.Text = "Fahrenheit"
+        Me.RB_U_F.UseVisualStyleBackColor = True
+        '
+        'RB_U_C
+        '
+        Me.RB_U_C.AutoSize = True
+        Me.RB_U_C.Checked = True
+        Me.RB_U_C.Location = New System.Drawing.Point(19, 15)
+        Me.RB_U_C.Name = "RB_U_C"
+        Me.RB_U_C.Size = New System.Drawing.Size(76, 17)
+        Me.RB_U_C.TabIndex = 11
+        Me.RB_U_C.TabStop = True
+        Me.RB_U_C.Text = "Centigrade"
+        Me.RB_U_C.UseVisualStyleBackColor = True
+        '
+        'Preset1
+        '
+        Me.Preset1.Location = New System.Drawing.Point(45, 318)
+        Me.Preset1.Name = "Preset1"
+        Me.Preset1.Size = New System.Drawing.Size(130, 40)
+        Me.Preset1.TabIndex = 0
+        Me.Preset1.Text = "Set scale to max range of thermocouple"
+        Me.Preset1.UseVisualStyleBackColor = True
+        '
+        'Label83
+        '
+        Me.Label83.Location = New System.Drawing.Point(2, 78)
+        Me.Label83.Name = "Label83"
+        Me.Label83.Size = New System.Drawing.Size(93, 13)
+        Me.Label83.TabIndex = 43
+        Me.Label83.Text = "Hysterisis"
+        Me.Label83.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'Label82
+        '
+        Me.Label82.Location = New System.Drawing.Point(2, 54)
+        Me.Label82.Name = "Label82"
+        Me.Label82.Size = New System.Drawing.Size(93, 13)
+        Me.Label82.TabIndex = 42
+        Me.Label82.Text = "Hysterisis"
+        Me.Label82.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'Label81
+        '
+        Me.Label81.Location = New System.Drawing.Point(2, 30)
+        Me.Label81.Name = "Label81"
+        Me.Label81.Size = New System.Drawing.Size(93, 13)
+        Me.Label81.TabIndex = 41
+        Me.Label81.Text = "Hysterisis"
+        Me.Label81.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'Label80
+        '
+        Me.Label80.Location = New System.Drawing.Point(2, 6)
+        Me.Label80.Name = "Label80"
+        Me.Label80.Size = New System.Drawing.Size(93, 13)
+        Me.Label80.TabIndex = 40
+        Me.Label80.Text = "Hysterisis"
+        Me.Label80.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'TextBox18
+        '
+        Me.TextBox18.Location = New System.Drawing.Point(97, 75)
+        Me.TextBox18.Name = "TextBox18"
+        Me.TextBox18.Size = New System.Drawing.Size(40, 20)
+        Me.TextBox18.TabIndex = 39
+        '
+        'TextBox17
+        '
+        Me.TextBox17.Location = New System.Drawing.Point(97, 51)
+        Me.TextBox17.Name = "TextBox17"
+        Me.TextBox17.Size = New System.Drawing.Size(40, 20)
+        Me.TextBox17.TabIndex = 38
+        '
+        'TextBox16
+        '
+        Me.TextBox16.Location = New System.Drawing.Point(97, 27)
+        Me.TextBox16.Name = "TextBox16"
+        Me.TextBox16.Size = New System.Drawing.Size(40, 20)
+        Me.TextBox16.TabIndex = 37
+        '
+        'TextBox15
+        '
+        Me.TextBox15.Location = New System.Drawing.Point(97, 3)
+        Me.TextBox15.Name = "TextBox15"
+        Me.TextBox15.Size = New System.Drawing.Size(40, 20)
+        Me.TextBox15.TabIndex = 36
+        '
+        'GroupBox4
+        '
+        Me.GroupBox4.Controls.Add(Me.TrackBar9Label)
+        Me.GroupBox4.Controls.Add(Me.TrackBar8Label)
+        Me.GroupBox4.Controls.Add(Me.TrackBar1Label)
+        Me.GroupBox4.Controls.Add(Me.Label57)
+        Me.GroupBox4.Controls.Add(Me.Label58)
+        Me.GroupBox4.Controls.Add(Me.Label63)
+        Me.GroupBox4.Controls.Add(Me.TrackBar9)
+        Me.GroupBox4.Controls.Add(Me.Label54)
+        Me.GroupBox4.Controls.Add(Me.Label55)
+        Me.GroupBox4.Controls.Add(Me.Label56)
+        Me.GroupBox4.Controls.Add(Me.TrackBar8)
+        Me.GroupBox4.Controls.Add(Me.Label17)
+        Me.GroupBox4.Controls.Add(Me.Label12)
+        Me.GroupBox4.Controls.Add(Me.Label10)
+        Me.GroupBox4.Controls.Add(Me.TrackBar1)
+        Me.GroupBox4.Location = New System.Drawing.Point(7, 172)
+        Me.GroupBox4.Name = "GroupBox4"
+        Me.GroupBox4.Size = New System.Drawing.Size(172, 247)
+        Me.GroupBox4.TabIndex = 9
+        Me.GroupBox4.TabStop = False
+        '
+        'TrackBar9Label
+        '
+        Me.TrackBar9Label.AutoSize = True
+        Me.TrackBar9Label.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TrackBar9Label.Location = New System.Drawing.Point(68, 224)
+        Me.TrackBar9Label.Name = "TrackBar9Label"
+        Me.TrackBar9Label.Size = New System.Drawing.Size(23, 15)
+        Me.TrackBar9Label.TabIndex = 41
+        Me.TrackBar9Label.Text = "5%"
+        '
+        'TrackBar8Label
+        '
+        Me.TrackBar8Label.AutoSize = True
+        Me.TrackBar8Label.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TrackBar8Label.Location = New System.Drawing.Point(68, 141)
+        Me.TrackBar8Label.Name = "TrackBar8Label"
+        Me.TrackBar8Label.Size = New System.Drawing.Size(23, 15)
+        Me.TrackBar8Label.TabIndex = 40
+        Me.TrackBar8Label.Text = "5%"
+        '
+        'TrackBar1Label
+        '
+        Me.TrackBar1Label.AutoSize = True
+        Me.TrackBar1Label.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TrackBar1Label.Location = New System.Drawing.Point(68, 65)
+        Me.TrackBar1Label.Name = "TrackBar1Label"
+        Me.TrackBar1Label.Size = New System.Drawing.Size(23, 15)
+        Me.TrackBar1Label.TabIndex = 39
+        Me.TrackBar1Label.Text = "5%"
+        '
+        'Label57
+        '
+        Me.Label57.AutoSize = True
+        Me.Label57.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label57.Location = New System.Drawing.Point(6, 175)
+        Me.Label57.Name = "Label57"
+        Me.Label57.Size = New System.Drawing.Size(49, 13)
+        Me.Label57.TabIndex = 13
+        Me.Label57.Text = "Alarm 2"
+        '
+        'Label58
+        '
+        Me.Label58.AutoSize = True
+        Me.Label58.Location = New System.Drawing.Point(137, 224)
+        Me.Label58.Name = "Label58"
+        Me.Label58.Size = New System.Drawing.Size(29, 13)
+        Me.Label58.TabIndex = 12
+        Me.Label58.Text = "High"
+        '
+        'Label63
+        '
+        Me.Label63.AutoSize = True
+        Me.Label63.Location = New System.Drawing.Point(6, 224)
+        Me.Label63.Name = "Label63"
+        Me.Label63.Size = New System.Drawing.Size(27, 13)
+        Me.Label63.TabIndex = 11
+        Me.Label63.Text = "Low"
+        '
+        'TrackBar9
+        '
+        Me.TrackBar9.LargeChange = 16
+        Me.TrackBar9.Location = New System.Drawing.Point(6, 191)
+        Me.TrackBar9.Maximum = 255
+        Me.TrackBar9.Name = "TrackBar9"
+        Me.TrackBar9.Size = New System.Drawing.Size(160, 45)
+        Me.TrackBar9.SmallChange = 16
+        Me.TrackBar9.TabIndex = 68
+        Me.TrackBar9.TickFrequency = 16
+        Me.TrackBar9.Value = 191
+        '
+        'Label54
+        '
+        Me.Label54.AutoSize = True
+        Me.Label54.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label54.Location = New System.Drawing.Point(6, 94)
+        Me.Label54.Name = "Label54"
+        Me.Label54.Size = New System.Drawing.Size(49, 13)
+        Me.Label54.TabIndex = 9
+        Me.Label54.Text = "Alarm 1"
+        '
+        'Label55
+        '
+        Me.Label55.AutoSize = True
+        Me.Label55.Location = New System.Drawing.Point(137, 143)
+        Me.Label55.Name = "Label55"
+        Me.Label55.Size = New System.Drawing.Size(29, 13)
+        Me.Label55.TabIndex = 8
+        Me.Label55.Text = "High"
+        '
+        'Label56
+        '
+        Me.Label56.AutoSize = True
+        Me.Label56.Location = New System.Drawing.Point(6, 143)
+        Me.Label56.Name = "Label56"
+        Me.Label56.Size = New System.Drawing.Size(27, 13)
+        Me.Label56.TabIndex = 7
+        Me.Label56.Text = "Low"
+        '
+        'TrackBar8
+        '
+        Me.TrackBar8.LargeChange = 16
+        Me.TrackBar8.Location = New System.Drawing.Point(6, 110)
+        Me.TrackBar8.Maximum = 255
+        Me.TrackBar8.Name = "TrackBar8"
+        Me.TrackBar8.Size = New System.Drawing.Size(160, 45)
+        Me.TrackBar8.SmallChange = 16
+        Me.TrackBar8.TabIndex = 67
+        Me.TrackBar8.TickFrequency = 16
+        Me.TrackBar8.Value = 191
+        '
+        'Label17
+        '
+        Me.Label17.AutoSize = True
+        Me.Label17.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label17.Location = New System.Drawing.Point(6, 16)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(48, 13)
+        Me.Label17.TabIndex = 5
+        Me.Label17.Text = "Default"
+        '
+        'Label12
+        '
+        Me.Label12.AutoSize = True
+        Me.Label12.Location = New System.Drawing.Point(137, 65)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(29, 13)
+        Me.Label12.TabIndex = 4
+        Me.Label12.Text = "High"
+        '
+        'Label10
+        '
+        Me.Label10.AutoSize = True
+        Me.Label10.Location = New System.Drawing.Point(6, 65)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(27, 13)
+        Me.Label10.TabIndex = 3
+        Me.Label10.Text = "Low"
+        '
+        'TrackBar1
+        '
+        Me.TrackBar1.LargeChange = 16
+        Me.TrackBar1.Location = New System.Drawing.Point(6, 32)
+        Me.TrackBar1.Maximum = 255
+        Me.TrackBar1.Name = "TrackBar1"
+        Me.TrackBar1.Size = New System.Drawing.Size(160, 45)
+        Me.TrackBar1.SmallChange = 16
+        Me.TrackBar1.TabIndex = 66
+        Me.TrackBar1.TickFrequency = 16
+        Me.TrackBar1.Value = 191
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label9.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label9.Location = New System.Drawing.Point(3, 149)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(95, 20)
+        Me.Label9.TabIndex = 8
+        Me.Label9.Text = "Brightness"
+        '
+        'GroupBox3
+        '
+        Me.GroupBox3.Controls.Add(Me.RadioButton8)
+        Me.GroupBox3.Controls.Add(Me.RadioButton7)
+        Me.GroupBox3.Controls.Add(Me.RadioButton5)
+        Me.GroupBox3.Controls.Add(Me.RadioButton6)
+        Me.GroupBox3.Location = New System.Drawing.Point(7, 31)
+        Me.GroupBox3.Name = "GroupBox3"
+        Me.GroupBox3.Size = New System.Drawing.Size(172, 115)
+        Me.GroupBox3.TabIndex = 7
+        Me.GroupBox3.TabStop = False
+        '
+        'RadioButton8
+        '
+        Me.RadioButton8.AutoSize = True
+        Me.RadioButton8.Checked = True
+        Me.RadioButton8.Location = New System.Drawing.Point(19, 89)
+        Me.RadioButton8.Name = "RadioButton8"
+        Me.RadioButton8.Size = New System.Drawing.Size(53, 17)
+        Me.RadioButton8.TabIndex = 65
+        Me.RadioButton8.TabStop = True
+        Me.RadioButton8.Text = "White"
+        Me.RadioButton8.UseVisualStyleBackColor = True
+        '
+        'RadioButton7
+        '
+        Me.RadioButton7.AutoSize = True
+        Me.RadioButton7.Location = New System.Drawing.Point(19, 66)
+        Me.RadioButton7.Name = "RadioButton7"
+        Me.RadioButton7.Size = New System.Drawing.Size(54, 17)
+        Me.RadioButton7.TabIndex = 64
+        Me.RadioButton7.Text = "Green"
+        Me.RadioButton7.UseVisualStyleBackColor = True
+        '
+        'RadioButton5
+        '
+        Me.RadioButton5.AutoSize = True
+        Me.RadioButton5.Location = New System.Drawing.Point(19, 43)
+        Me.RadioButton5.Name = "RadioButton5"
+        Me.RadioButton5.Size = New System.Drawing.Size(45, 17)
+        Me.RadioButton5.TabIndex = 63
+        Me.RadioButton5.Text = "Red"
+        Me.RadioButton5.UseVisualStyleBackColor = True
+        '
+        'RadioButton6
+        '
+        Me.RadioButton6.AutoSize = True
+        Me.RadioButton6.Location = New System.Drawing.Point(19, 20)
+        Me.RadioButton6.Name = "RadioButton6"
+        Me.RadioButton6.Size = New System.Drawing.Size(39, 17)
+        Me.RadioButton6.TabIndex = 62
+        Me.RadioButton6.Text = "Off"
+        Me.RadioButton6.UseVisualStyleBackColor = True
+        '
+        'Label11
+        '
+        Me.Label11.AutoSize = True
+        Me.Label11.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label11.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label11.Location = New System.Drawing.Point(3, 8)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(125, 20)
+        Me.Label11.TabIndex = 6
+        Me.Label11.Text = "Default Colour"
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label8.ForeColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Label8.Location = New System.Drawing.Point(216, 26)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(83, 20)
+        Me.Label8.TabIndex = 5
+        Me.Label8.Text = "Backlight"
+        '
+        'TabControl1
+        '
+        Me.TabControl1.Controls.Add(Me.TabPage1)
+        Me.TabControl1.Controls.Add(Me.TabPage2)
+        Me.TabControl1.Controls.Add(Me.TabPage4)
+        Me.TabControl1.Controls.Add(Me.TabPage3)
+        Me.TabControl1.Controls.Add(Me.TabPage5)
+        Me.TabControl1.Location = New System.Drawing.Point(427, 27)
+        Me.TabControl1.Name = "TabControl1"
+        Me.TabControl1.SelectedIndex = 0
+        Me.TabControl1.Size = New System.Drawing.Size(379, 461)
+        Me.TabControl1.TabIndex = 3
+        '
+        'TabPage1
+        '
+        Me.TabPage1.BackColor = System.Drawing.SystemColors.Control
+        Me.TabPage1.Controls.Add(Me.CheckBox11)
+        Me.TabPage1.Controls.Add(Me.Label31)
+        Me.TabPage1.Controls.Add(Me.GroupBox9)
+        Me.TabPage1.Controls.Add(Me.GroupBox8)
+        Me.TabPage1.Controls.Add(Me.GroupBox7)
+        Me.TabPage1.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage1.Name = "TabPage1"
+        Me.TabPage1.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage1.Size = New System.Drawing.Size(371, 435)
+        Me.TabPage1.TabIndex = 0
+        Me.TabPage1.Text = "Alarm 1"
+        '
+        'CheckBox11
+        '
+        Me.CheckBox11.AutoSize = True
+        Me.CheckBox11.Location = New System.Drawing.Point(288, 69)
+        Me.CheckBox11.Name = "CheckBox11"
+        Me.CheckBox11.Size = New System.Drawing.Size(75, 17)
+        Me.CheckBox11.TabIndex = 22
+        Me.CheckBox11.Text = "Advanced"
+        Me.CheckBox11.UseVisualStyleBackColor = True
+        '
+        'Label31
+        '
+        Me.Label31.AutoSize = True
+        Me.Label31.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label31.ForeColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Label31.Location = New System.Drawing.Point(216, 26)
+        Me.Label31.Name = "Label31"
+        Me.Label31.Size = New System.Drawing.Size(70, 20)
+        Me.Label31.TabIndex = 21
+        Me.Label31.Text = "Alarm 1"
+        '
+        'GroupBox9
+        '
+        Me.GroupBox9.Controls.Add(Me.TextOp1But)
+        Me.GroupBox9.Controls.Add(Me.TextOp1)
+        Me.GroupBox9.Controls.Add(Me.GroupBox16)
+        Me.GroupBox9.Controls.Add(Me.Panel3)
+        Me.GroupBox9.Controls.Add(Me.Label43)
+        Me.GroupBox9.Controls.Add(Me.Label44)
+        Me.GroupBox9.Controls.Add(Me.CheckBox3)
+        Me.GroupBox9.Controls.Add(Me.Panel7)
+        Me.GroupBox9.Controls.Add(Me.CheckBox2)
+        Me.GroupBox9.Controls.Add(Me.Panel6)
+        Me.GroupBox9.Controls.Add(Me.CheckBox1)
+        Me.GroupBox9.Location = New System.Drawing.Point(6, 164)
+        Me.GroupBox9.Name = "GroupBox9"
+        Me.GroupBox9.Size = New System.Drawing.Size(357, 264)
+        Me.GroupBox9.TabIndex = 20
+        Me.GroupBox9.TabStop = False
+        '
+        'TextOp1But
+        '
+        Me.TextOp1But.AutoSize = True
+        Me.TextOp1But.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.TextOp1But.Location = New System.Drawing.Point(127, 214)
+        Me.TextOp1But.Name = "TextOp1But"
+        Me.TextOp1But.Size = New System.Drawing.Size(35, 23)
+        Me.TextOp1But.TabIndex = 48
+        Me.TextOp1But.Text = "Edit"
+        Me.TextOp1But.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.TextOp1But.UseVisualStyleBackColor = True
+        '
+        'TextOp1
+        '
+        Me.TextOp1.BackColor = System.Drawing.SystemColors.HighlightText
+        Me.TextOp1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.TextOp1.Font = New System.Drawing.Font("Courier New", 22.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextOp1.Location = New System.Drawing.Point(31, 210)
+        Me.TextOp1.Name = "TextOp1"
+        Me.TextOp1.Size = New System.Drawing.Size(90, 29)
+        Me.TextOp1.TabIndex = 31
+        Me.TextOp1.Text = "SP 1"
+        '
+        'GroupBox16
+        '
+        Me.GroupBox16.Controls.Add(Me.Panel11)
+        Me.GroupBox16.Controls.Add(Me.Panel8)
+        Me.GroupBox16.Controls.Add(Me.Panel4)
+        Me.GroupBox16.Controls.Add(Me.Panel9)
+        Me.GroupBox16.Controls.Add(Me.Label16)
+        Me.GroupBox16.Location = New System.Drawing.Point(199, 8)
+        Me.GroupBox16.Name = "GroupBox16"
+        Me.GroupBox16.Size = New System.Drawing.Size(148, 239)
+        Me.GroupBox16.TabIndex = 21
+        Me.GroupBox16.TabStop = False
+        '
+        'Panel11
+        '
+        Me.Panel11.Controls.Add(Me.Label83)
+        Me.Panel11.Controls.Add(Me.Label82)
+        Me.Panel11.Controls.Add(Me.TextBox15)
+        Me.Panel11.Controls.Add(Me.Label81)
+        Me.Panel11.Controls.Add(Me.TextBox16)
+        Me.Panel11.Controls.Add(Me.Label80)
+        Me.Panel11.Controls.Add(Me.TextBox17)
+        Me.Panel11.Controls.Add(Me.TextBox18)
+        Me.Panel11.Location = New System.Drawing.Point(7, 131)
+        Me.Panel11.Name = "Panel11"
+        Me.Panel11.Size = New System.Drawing.Size(139, 99)
+        Me.Panel11.TabIndex = 40
+        '
+        'Panel8
+        '
+        Me.Panel8.Controls.Add(Me.Label21)
+        Me.Panel8.Controls.Add(Me.Label23)
+        Me.Panel8.Controls.Add(Me.Label22)
+        Me.Panel8.Controls.Add(Me.TrackBar2Label)
+        Me.Panel8.Controls.Add(Me.TrackBar2)
+        Me.Panel8.Location = New System.Drawing.Point(7, 131)
+        Me.Panel8.Name = "Panel8"
+        Me.Panel8.Size = New System.Drawing.Size(139, 99)
+        Me.Panel8.TabIndex = 39
+        '
+        'Label21
+        '
+        Me.Label21.AutoSize = True
+        Me.Label21.Location = New System.Drawing.Point(7, 58)
+        Me.Label21.Name = "Label21"
+        Me.Label21.Size = New System.Drawing.Size(21, 13)
+        Me.Label21.TabIndex = 36
+        Me.Label21.Text = "0%"
+        '
+        'Label23
+        '
+        Me.Label23.AutoSize = True
+        Me.Label23.Location = New System.Drawing.Point(7, 12)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(51, 13)
+        Me.Label23.TabIndex = 34
+        Me.Label23.Text = "Hysterisis"
+        '
+        'Label22
+        '
+        Me.Label22.AutoSize = True
+        Me.Label22.Location = New System.Drawing.Point(108, 58)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(27, 13)
+        Me.Label22.TabIndex = 37
+        Me.Label22.Text = "20%"
+        '
+        'TrackBar2Label
+        '
+        Me.TrackBar2Label.AutoSize = True
+        Me.TrackBar2Label.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TrackBar2Label.Location = New System.Drawing.Point(58, 60)
+        Me.TrackBar2Label.Name = "TrackBar2Label"
+        Me.TrackBar2Label.Size = New System.Drawing.Size(23, 15)
+        Me.TrackBar2Label.TabIndex = 38
+        Me.TrackBar2Label.Text = "5%"
+        '
+        'TrackBar2
+        '
+        Me.TrackBar2.LargeChange = 20
+        Me.TrackBar2.Location = New System.Drawing.Point(5, 28)
+        Me.TrackBar2.Maximum = 20
+        Me.TrackBar2.Name = "TrackBar2"
+        Me.TrackBar2.Size = New System.Drawing.Size(130, 45)
+        Me.TrackBar2.SmallChange = 5
+        Me.TrackBar2.TabIndex = 38
+        Me.TrackBar2.TickFrequency = 2
+        Me.TrackBar2.Value = 5
+        '
+        'Panel4
+        '
+        Me.Panel4.Controls.Add(Me.TextBox5)
+        Me.Panel4.Controls.Add(Me.Label18)
+        Me.Panel4.Controls.Add(Me.TextBox6)
+        Me.Panel4.Location = New System.Drawing.Point(80, 28)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(65, 93)
+        Me.Panel4.TabIndex = 38
+        '
+        'TextBox5
+        '
+        Me.TextBox5.Location = New System.Drawing.Point(10, 61)
+        Me.TextBox5.Name = "TextBox5"
+        Me.TextBox5.Size = New System.Drawing.Size(53, 20)
+        Me.TextBox5.TabIndex = 37
+        '
+        'Label18
+        '
+        Me.Label18.AutoSize = True
+        Me.Label18.Location = New System.Drawing.Point(21, 45)
+        Me.Label18.Name = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(26, 13)
+        Me.Label18.TabIndex = 27
+        Me.Label18.Text = "And"
+        '
+        'TextBox6
+        '
+        Me.TextBox6.Location = New System.Drawing.Point(10, 22)
+        Me.TextBox6.Name = "TextBox6"
+        Me.TextBox6.Size = New System.Drawing.Size(53, 20)
+        Me.TextBox6.TabIndex = 36
+        '
+        'Panel9
+        '
+        Me.Panel9.Controls.Add(Me.RadioButton27)
+        Me.Panel9.Controls.Add(Me.RadioButton31)
+        Me.Panel9.Controls.Add(Me.RadioButton32)
+        Me.Panel9.Controls.Add(Me.RadioButton33)
+        Me.Panel9.Location = New System.Drawing.Point(6, 28)
+        Me.Panel9.Name = "Panel9"
+        Me.Panel9.Size = New System.Drawing.Size(71, 94)
+        Me.Panel9.TabIndex = 26
+        '
+        'RadioButton27
+        '
+        Me.RadioButton27.AutoSize = True
+        Me.RadioButton27.Location = New System.Drawing.Point(3, 72)
+        Me.RadioButton27.Name = "RadioButton27"
+        Me.RadioButton27.Size = New System.Drawing.Size(61, 17)
+        Me.RadioButton27.TabIndex = 35
+        Me.RadioButton27.TabStop = True
+        Me.RadioButton27.Text = "Outside"
+        Me.RadioButton27.UseVisualStyleBackColor = True
+        '
+        'RadioButton31
+        '
+        Me.RadioButton31.AutoSize = True
+        Me.RadioButton31.Location = New System.Drawing.Point(3, 49)
+        Me.RadioButton31.Name = "RadioButton31"
+        Me.RadioButton31.Size = New System.Drawing.Size(67, 17)
+        Me.RadioButton31.TabIndex = 34
+        Me.RadioButton31.TabStop = True
+        Me.RadioButton31.Text = "Between"
+        Me.RadioButton31.UseVisualStyleBackColor = True
+        '
+        'RadioButton32
+        '
+        Me.RadioButton32.AutoSize = True
+        Me.RadioButton32.Location = New System.Drawing.Point(3, 26)
+        Me.RadioButton32.Name = "RadioButton32"
+        Me.RadioButton32.Size = New System.Drawing.Size(54, 17)
+        Me.RadioButton32.TabIndex = 33
+        Me.RadioButton32.TabStop = True
+        Me.RadioButton32.Text = "Below"
+        Me.RadioButton32.UseVisualStyleBackColor = True
+        '
+        'RadioButton33
+        '
+        Me.RadioButton33.AutoSize = True
+        Me.RadioButton33.Checked = True
+        Me.RadioButton33.Location = New System.Drawing.Point(3, 3)
+        Me.RadioButton33.Name = "RadioButton33"
+        Me.RadioButton33.Size = New System.Drawing.Size(56, 17)
+        Me.RadioButton33.TabIndex = 32
+        Me.RadioButton33.TabStop = True
+        Me.RadioButton33.Text = "Above"
+        Me.RadioButton33.UseVisualStyleBackColor = True
+        '
+        'Label16
+        '
+        Me.Label16.AutoSize = True
+        Me.Label16.Location = New System.Drawing.Point(3, 12)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(140, 13)
+        Me.Label16.TabIndex = 25
+        Me.Label16.Text = "When the displayed value is"
+        '
+        'Panel3
+        '
+        Me.Panel3.Controls.Add(Me.RadioButton11)
+        Me.Panel3.Controls.Add(Me.RadioButton12)
+        Me.Panel3.Enabled = False
+        Me.Panel3.Location = New System.Drawing.Point(55, 102)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(67, 46)
+        Me.Panel3.TabIndex = 43
+        '
+        'RadioButton11
+        '
+        Me.RadioButton11.AutoSize = True
+        Me.RadioButton11.Location = New System.Drawing.Point(3, 26)
+        Me.RadioButton11.Name = "RadioButton11"
+        Me.RadioButton11.Size = New System.Drawing.Size(58, 17)
+        Me.RadioButton11.TabIndex = 25
+        Me.RadioButton11.TabStop = True
+        Me.RadioButton11.Tag = ""
+        Me.RadioButton11.Text = "Steady"
+        Me.RadioButton11.UseVisualStyleBackColor = True
+        '
+        'RadioButton12
+        '
+        Me.RadioButton12.AutoSize = True
+        Me.RadioButton12.Checked = True
+        Me.RadioButton12.Location = New System.Drawing.Point(3, 3)
+        Me.RadioButton12.Name = "RadioButton12"
+        Me.RadioButton12.Size = New System.Drawing.Size(50, 17)
+        Me.RadioButton12.TabIndex = 24
+        Me.RadioButton12.TabStop = True
+        Me.RadioButton12.Tag = ""
+        Me.RadioButton12.Text = "Flash"
+        Me.RadioButton12.UseVisualStyleBackColor = True
+        '
+        'Label43
+        '
+        Me.Label43.AutoSize = True
+        Me.Label43.Location = New System.Drawing.Point(42, 249)
+        Me.Label43.Name = "Label43"
+        Me.Label43.Size = New System.Drawing.Size(309, 13)
+        Me.Label43.TabIndex = 40
+        Me.Label43.Text = "For Backlight and Messages, Output 2 has priority over Output 1"
+        '
+        'Label44
+        '
+        Me.Label44.AutoSize = True
+        Me.Label44.Location = New System.Drawing.Point(6, 249)
+        Me.Label44.Name = "Label44"
+        Me.Label44.Size = New System.Drawing.Size(37, 13)
+        Me.Label44.TabIndex = 39
+        Me.Label44.Text = "NOTE"
+        '
+        'CheckBox3
+        '
+        Me.CheckBox3.AutoSize = True
+        Me.CheckBox3.Location = New System.Drawing.Point(12, 187)
+        Me.CheckBox3.Name = "CheckBox3"
+        Me.CheckBox3.Size = New System.Drawing.Size(99, 17)
+        Me.CheckBox3.TabIndex = 30
+        Me.CheckBox3.Text = "Show Message"
+        Me.CheckBox3.UseVisualStyleBackColor = True
+        '
+        'Panel7
+        '
+        Me.Panel7.Controls.Add(Me.RadioButton23)
+        Me.Panel7.Controls.Add(Me.RadioButton24)
+        Me.Panel7.Controls.Add(Me.RadioButton25)
+        Me.Panel7.Controls.Add(Me.RadioButton26)
+        Me.Panel7.Enabled = False
+        Me.Panel7.Location = New System.Drawing.Point(130, 77)
+        Me.Panel7.Name = "Panel7"
+        Me.Panel7.Size = New System.Drawing.Size(63, 94)
+        Me.Panel7.TabIndex = 22
+        '
+        'RadioButton23
+        '
+        Me.RadioButton23.AutoSize = True
+        Me.RadioButton23.Location = New System.Drawing.Point(3, 72)
+        Me.RadioButton23.Name = "RadioButton23"
+        Me.RadioButton23.Size = New System.Drawing.Size(53, 17)
+        Me.RadioButton23.TabIndex = 29
+        Me.RadioButton23.TabStop = True
+        Me.RadioButton23.Text = "White"
+        Me.RadioButton23.UseVisualStyleBackColor = True
+        '
+        'RadioButton24
+        '
+        Me.RadioButton24.AutoSize = True
+        Me.RadioButton24.Location = New System.Drawing.Point(3, 49)
+        Me.RadioButton24.Name = "RadioButton24"
+        Me.RadioButton24.Size = New System.Drawing.Size(54, 17)
+        Me.RadioButton24.TabIndex = 28
+        Me.RadioButton24.TabStop = True
+        Me.RadioButton24.Text = "Green"
+        Me.RadioButton24.UseVisualStyleBackColor = True
+        '
+        'RadioButton25
+        '
+        Me.RadioButton25.AutoSize = True
+        Me.RadioButton25.Location = New System.Drawing.Point(3, 26)
+        Me.RadioButton25.Name = "RadioButton25"
+        Me.RadioButton25.Size = New System.Drawing.Size(45, 17)
+        Me.RadioButton25.TabIndex = 27
+        Me.RadioButton25.TabStop = True
+        Me.RadioButton25.Text = "Red"
+        Me.RadioButton25.UseVisualStyleBackColor = True
+        '
+        'RadioButton26
+        '
+        Me.RadioButton26.AutoSize = True
+        Me.RadioButton26.Checked = True
+        Me.RadioButton26.Location = New System.Drawing.Point(3, 3)
+        Me.RadioButton26.Name = "RadioButton26"
+        Me.RadioButton26.Size = New System.Drawing.Size(39, 17)
+        Me.RadioButton26.TabIndex = 26
+        Me.RadioButton26.TabStop = True
+        Me.RadioButton26.Text = "Off"
+        Me.RadioButton26.UseVisualStyleBackColor = True
+        '
+        'CheckBox2
+        '
+        Me.CheckBox2.AutoSize = True
+        Me.CheckBox2.Location = New System.Drawing.Point(12, 77)
+        Me.CheckBox2.Name = "CheckBox2"
+        Me.CheckBox2.Size = New System.Drawing.Size(110, 17)
+        Me.CheckBox2.TabIndex = 23
+        Me.CheckBox2.Text = "Change Backlight"
+        Me.CheckBox2.UseVisualStyleBackColor = True
+        '
+        'Panel6
+        '
+        Me.Panel6.Controls.Add(Me.RadioButton21)
+        Me.Panel6.Controls.Add(Me.RadioButton22)
+        Me.Panel6.Enabled = False
+        Me.Panel6.Location = New System.Drawing.Point(130, 19)
+        Me.Panel6.Name = "Panel6"
+        Me.Panel6.Size = New System.Drawing.Size(44, 46)
+        Me.Panel6.TabIndex = 19
+        '
+        'RadioButton21
+        '
+        Me.RadioButton21.AutoSize = True
+        Me.RadioButton21.Location = New System.Drawing.Point(3, 26)
+        Me.RadioButton21.Name = "RadioButton21"
+        Me.RadioButton21.Size = New System.Drawing.Size(39, 17)
+        Me.RadioButton21.TabIndex = 22
+        Me.RadioButton21.TabStop = True
+        Me.RadioButton21.Text = "Off"
+        Me.RadioButton21.UseVisualStyleBackColor = True
+        '
+        'RadioButton22
+        '
+        Me.RadioButton22.AutoSize = True
+        Me.RadioButton22.Checked = True
+        Me.RadioButton22.Location = New System.Drawing.Point(3, 3)
+        Me.RadioButton22.Name = "RadioButton22"
+        Me.RadioButton22.Size = New System.Drawing.Size(39, 17)
+        Me.RadioButton22.TabIndex = 21
+        Me.RadioButton22.TabStop = True
+        Me.RadioButton22.Text = "On"
+        Me.RadioButton22.UseVisualStyleBackColor = True
+        '
+        'CheckBox1
+        '
+        Me.CheckBox1.AutoSize = True
+        Me.CheckBox1.Location = New System.Drawing.Point(12, 22)
+        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.Size = New System.Drawing.Size(116, 17)
+        Me.CheckBox1.TabIndex = 20
+        Me.CheckBox1.Text = "Switch SP1 Output"
+        Me.CheckBox1.UseVisualStyleBackColor = True
+        '
+        'GroupBox8
+        '
+        Me.GroupBox8.Controls.Add(Me.Label38)
+        Me.GroupBox8.Controls.Add(Me.Label37)
+        Me.GroupBox8.Controls.Add(Me.TextBox10)
+        Me.GroupBox8.Controls.Add(Me.TextBox9)
+        Me.GroupBox8.Controls.Add(Me.Label14)
+        Me.GroupBox8.Controls.Add(Me.Label13)
+        Me.GroupBox8.Location = New System.Drawing.Point(6, 85)
+        Me.GroupBox8.Name = "GroupBox8"
+        Me.GroupBox8.Size = New System.Drawing.Size(357, 73)
+        Me.GroupBox8.TabIndex = 19
+        Me.GroupBox8.TabStop = False
+        '
+        'Label38
+        '
+        Me.Label38.AutoSize = True
+        Me.Label38.Location = New System.Drawing.Point(301, 45)
+        Me.Label38.Name = "Label38"
+        Me.Label38.Size = New System.Drawing.Size(30, 13)
+        Me.Label38.TabIndex = 32
+        Me.Label38.Text = "Volts"
+        '
+        'Label37
+        '
+        Me.Label37.AutoSize = True
+        Me.Label37.Location = New System.Drawing.Point(301, 23)
+        Me.Label37.Name = "Label37"
+        Me.Label37.Size = New System.Drawing.Size(30, 13)
+        Me.Label37.TabIndex = 31
+        Me.Label37.Text = "Volts"
+        '
+        'TextBox10
+        '
+        Me.TextBox10.Location = New System.Drawing.Point(242, 44)
+        Me.TextBox10.Name = "TextBox10"
+        Me.TextBox10.Size = New System.Drawing.Size(53, 20)
+        Me.TextBox10.TabIndex = 19
+        Me.TextBox10.Text = "600"
+        '
+        'TextBox9
+        '
+        Me.TextBox9.Location = New System.Drawing.Point(242, 20)
+        Me.TextBox9.Name = "TextBox9"
+        Me.TextBox9.Size = New System.Drawing.Size(53, 20)
+        Me.TextBox9.TabIndex = 18
+        Me.TextBox9.Text = "0"
+        '
+        'Label14
+        '
+        Me.Label14.AutoSize = True
+        Me.Label14.Location = New System.Drawing.Point(24, 45)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(212, 13)
+        Me.Label14.TabIndex = 27
+        Me.Label14.Text = "20 mA current is equal to displayed value of"
+        '
+        'Label13
+        '
+        Me.Label13.AutoSize = True
+        Me.Label13.Location = New System.Drawing.Point(30, 23)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(206, 13)
+        Me.Label13.TabIndex = 26
+        Me.Label13.Text = "4 mA current is equal to displayed value of"
+        '
+        'GroupBox7
+        '
+        Me.GroupBox7.Controls.Add(Me.RadioButton19)
+        Me.GroupBox7.Controls.Add(Me.RadioButton20)
+        Me.GroupBox7.Location = New System.Drawing.Point(6, 6)
+        Me.GroupBox7.Name = "GroupBox7"
+        Me.GroupBox7.Size = New System.Drawing.Size(172, 73)
+        Me.GroupBox7.TabIndex = 18
+        Me.GroupBox7.TabStop = False
+        '
+        'RadioButton19
+        '
+        Me.RadioButton19.AutoSize = True
+        Me.RadioButton19.Checked = True
+        Me.RadioButton19.Location = New System.Drawing.Point(19, 43)
+        Me.RadioButton19.Name = "RadioButton19"
+        Me.RadioButton19.Size = New System.Drawing.Size(89, 17)
+        Me.RadioButton19.TabIndex = 17
+        Me.RadioButton19.TabStop = True
+        Me.RadioButton19.Text = "Digital Output"
+        Me.RadioButton19.UseVisualStyleBackColor = True
+        '
+        'RadioButton20
+        '
+        Me.RadioButton20.AutoSize = True
+        Me.RadioButton20.Location = New System.Drawing.Point(19, 20)
+        Me.RadioButton20.Name = "RadioButton20"
+        Me.RadioButton20.Size = New System.Drawing.Size(105, 17)
+        Me.RadioButton20.TabIndex = 16
+        Me.RadioButton20.TabStop = True
+        Me.RadioButton20.Text = "Analogue Output"
+        Me.RadioButton20.UseVisualStyleBackColor = True
+        '
+        'TabPage2
+        '
+        Me.TabPage2.BackColor = System.Drawing.SystemColors.Control
+        Me.TabPage2.Controls.Add(Me.GroupBox10)
+        Me.TabPage2.Controls.Add(Me.Label32)
+        Me.TabPage2.Controls.Add(Me.GroupBox11)
+        Me.TabPage2.Controls.Add(Me.GroupBox12)
+        Me.TabPage2.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage2.Name = "TabPage2"
+        Me.TabPage2.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage2.Size = New System.Drawing.Size(371, 435)
+        Me.TabPage2.TabIndex = 1
+        Me.TabPage2.Text = "Alarm 2"
+        '
+        'GroupBox10
+        '
+        Me.GroupBox10.Controls.Add(Me.TextOp2But)
+        Me.GroupBox10.Controls.Add(Me.TextOp2)
+        Me.GroupBox10.Controls.Add(Me.GroupBox18)
+        Me.GroupBox10.Controls.Add(Me.Panel1)
+        Me.GroupBox10.Controls.Add(Me.Label33)
+        Me.GroupBox10.Controls.Add(Me.Label34)
+        Me.GroupBox10.Controls.Add(Me.CheckBox4)
+        Me.GroupBox10.Controls.Add(Me.Panel12)
+        Me.GroupBox10.Controls.Add(Me.CheckBox5)
+        Me.GroupBox10.Controls.Add(Me.Panel13)
+        Me.GroupBox10.Controls.Add(Me.CheckBox6)
+        Me.GroupBox10.Location = New System.Drawing.Point(6, 164)
+        Me.GroupBox10.Name = "GroupBox10"
+        Me.GroupBox10.Size = New System.Drawing.Size(357, 264)
+        Me.GroupBox10.TabIndex = 24
+        Me.GroupBox10.TabStop = False
+        '
+        'TextOp2But
+        '
+        Me.TextOp2But.AutoSize = True
+        Me.TextOp2But.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.TextOp2But.Location = New System.Drawing.Point(127, 214)
+        Me.TextOp2But.Name = "TextOp2But"
+        Me.TextOp2But.Size = New System.Drawing.Size(35, 23)
+        Me.TextOp2But.TabIndex = 55
+        Me.TextOp2But.Text = "Edit"
+        Me.TextOp2But.TextAlign = System.Drawing.ContentAlignment.TopLeft
+        Me.TextOp2But.UseVisualStyleBackColor = True
+        '
+        'TextOp2
+        '
+        Me.TextOp2.BackColor = System.Drawing.SystemColors.HighlightText
+        Me.TextOp2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.TextOp2.Font = New System.Drawing.Font("Courier New", 22.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextOp2.Location = New System.Drawing.Point(31, 210)
+        Me.TextOp2.Name = "TextOp2"
+        Me.TextOp2.Size = New System.Drawing.Size(90, 29)
+        Me.TextOp2.TabIndex = 54
+        Me.TextOp2.Text = "SP 2"
+        '
+        'GroupBox18
+        '
+        Me.GroupBox18.Controls.Add(Me.Panel10)
+        Me.GroupBox18.Controls.Add(Me.Label36)
+        Me.GroupBox18.Controls.Add(Me.TrackBar3Label)
+        Me.GroupBox18.Controls.Add(Me.Label35)
+        Me.GroupBox18.Controls.Add(Me.TextBox8)
+        Me.GroupBox18.Controls.Add(Me.Label27)
+        Me.GroupBox18.Controls.Add(Me.TextBox7)
+        Me.GroupBox18.Controls.Add(Me.Label29)
+        Me.GroupBox18.Controls.Add(Me.Label28)
+        Me.GroupBox18.Controls.Add(Me.TrackBar3)
+        Me.GroupBox18.Location = New System.Drawing.Point(199, 8)
+        Me.GroupBox18.Name = "GroupBox18"
+        Me.GroupBox18.Size = New System.Drawing.Size(148, 239)
+        Me.GroupBox18.TabIndex = 22
+        Me.GroupBox18.TabStop = False
+        '
+        'Panel10
+        '
+        Me.Panel10.Controls.Add(Me.RadioButton34)
+        Me.Panel10.Controls.Add(Me.RadioButton35)
+        Me.Panel10.Controls.Add(Me.RadioButton36)
+        Me.Panel10.Controls.Add(Me.RadioButton37)
+        Me.Panel10.Location = New System.Drawing.Point(6, 28)
+        Me.Panel10.Name = "Panel10"
+        Me.Panel10.Size = New System.Drawing.Size(75, 94)
+        Me.Panel10.TabIndex = 26
+        '
+        'RadioButton34
+        '
+        Me.RadioButton34.AutoSize = True
+        Me.RadioButton34.Location = New System.Drawing.Point(3, 72)
+        Me.RadioButton34.Name = "RadioButton34"
+        Me.RadioButton34.Size = New System.Drawing.Size(61, 17)
+        Me.RadioButton34.TabIndex = 58
+        Me.RadioButton34.Text = "Outside"
+        Me.RadioButton34.UseVisualStyleBackColor = True
+        '
+        'RadioButton35
+        '
+        Me.RadioButton35.AutoSize = True
+        Me.RadioButton35.Location = New System.Drawing.Point(3, 49)
+        Me.RadioButton35.Name = "RadioButton35"
+        Me.RadioButton35.Size = New System.Drawing.Size(67, 17)
+        Me.RadioButton35.TabIndex = 57
+        Me.RadioButton35.Text = "Between"
+        Me.RadioButton35.UseVisualStyleBackColor = True
+        '
+        'RadioButton36
+        '
+        Me.RadioButton36.AutoSize = True
+        Me.RadioButton36.Location = New System.Drawing.Point(3, 26)
+        Me.RadioButton36.Name = "RadioButton36"
+        Me.RadioButton36.Size = New System.Drawing.Size(54, 17)
+        Me.RadioButton36.TabIndex = 56
+        Me.RadioButton36.Text = "Below"
+        Me.RadioButton36.UseVisualStyleBackColor = True
+        '
+        'RadioButton37
+        '
+        Me.RadioButton37.AutoSize = True
+        Me.RadioButton37.Checked = True
+        Me.RadioButton37.Location = New System.Drawing.Point(3, 3)
+        Me.RadioButton37.Name = "RadioButton37"
+        Me.RadioButton37.Size = New System.Drawing.Size(56, 17)
+        Me.RadioButton37.TabIndex = 55
+        Me.RadioButton37.TabStop = True
+        Me.RadioButton37.Text = "Above"
+        Me.RadioButton37.UseVisualStyleBackColor = True
+        '
+        'Label36
+        '
+        Me.Label36.AutoSize = True
+        Me.Label36.Location = New System.Drawing.Point(3, 12)
+        Me.Label36.Name = "Label36"
+        Me.Label36.Size = New System.Drawing.Size(140, 13)
+        Me.Label36.TabIndex = 25
+        Me.Label36.Text = "When the displayed value is"
+        '
+        'TrackBar3Label
+        '
+        Me.TrackBar3Label.AutoSize = True
+        Me.TrackBar3Label.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TrackBar3Label.Location = New System.Drawing.Point(65, 191)
+        Me.TrackBar3Label.Name = "TrackBar3Label"
+        Me.TrackBar3Label.Size = New System.Drawing.Size(23, 15)
+        Me.TrackBar3Label.TabIndex = 38
+        Me.TrackBar3Label.Text = "5%"
+        '
+        'Label35
+        '
+        Me.Label35.AutoSize = True
+        Me.Label35.Location = New System.Drawing.Point(101, 73)
+        Me.Label35.Name = "Label35"
+        Me.Label35.Size = New System.Drawing.Size(26, 13)
+        Me.Label35.TabIndex = 27
+        Me.Label35.Text = "And"
+        '
+        'TextBox8
+        '
+        Me.TextBox8.Location = New System.Drawing.Point(90, 50)
+        Me.TextBox8.Name = "TextBox8"
+        Me.TextBox8.Size = New System.Drawing.Size(53, 20)
+        Me.TextBox8.TabIndex = 59
+        '
+        'Label27
+        '
+        Me.Label27.AutoSize = True
+        Me.Label27.Location = New System.Drawing.Point(115, 189)
+        Me.Label27.Name = "Label27"
+        Me.Label27.Size = New System.Drawing.Size(27, 13)
+        Me.Label27.TabIndex = 37
+        Me.Label27.Text = "20%"
+        '
+        'TextBox7
+        '
+        Me.TextBox7.Location = New System.Drawing.Point(90, 89)
+        Me.TextBox7.Name = "TextBox7"
+        Me.TextBox7.Size = New System.Drawing.Size(53, 20)
+        Me.TextBox7.TabIndex = 60
+        '
+        'Label29
+        '
+        Me.Label29.AutoSize = True
+        Me.Label29.Location = New System.Drawing.Point(14, 143)
+        Me.Label29.Name = "Label29"
+        Me.Label29.Size = New System.Drawing.Size(51, 13)
+        Me.Label29.TabIndex = 34
+        Me.Label29.Text = "Hysterisis"
+        '
+        'Label28
+        '
+        Me.Label28.AutoSize = True
+        Me.Label28.Location = New System.Drawing.Point(14, 189)
+        Me.Label28.Name = "Label28"
+        Me.Label28.Size = New System.Drawing.Size(21, 13)
+        Me.Label28.TabIndex = 36
+        Me.Label28.Text = "0%"
+        '
+        'TrackBar3
+        '
+        Me.TrackBar3.LargeChange = 20
+        Me.TrackBar3.Location = New System.Drawing.Point(12, 159)
+        Me.TrackBar3.Maximum = 20
+        Me.TrackBar3.Name = "TrackBar3"
+        Me.TrackBar3.Size = New System.Drawing.Size(130, 45)
+        Me.TrackBar3.SmallChange = 5
+        Me.TrackBar3.TabIndex = 61
+        Me.TrackBar3.TickFrequency = 2
+        Me.TrackBar3.Value = 5
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.RadioButton9)
+        Me.Panel1.Controls.Add(Me.RadioButton10)
+        Me.Panel1.Enabled = False
+        Me.Panel1.Location = New System.Drawing.Point(55, 102)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(67, 46)
+        Me.Panel1.TabIndex = 42
+        '
+        'RadioButton9
+        '
+        Me.RadioButton9.AutoSize = True
+        Me.RadioButton9.Location = New System.Drawing.Point(3, 26)
+        Me.RadioButton9.Name = "RadioButton9"
+        Me.RadioButton9.Size = New System.Drawing.Size(58, 17)
+        Me.RadioButton9.TabIndex = 48
+        Me.RadioButton9.Tag = ""
+        Me.RadioButton9.Text = "Steady"
+        Me.RadioButton9.UseVisualStyleBackColor = True
+        '
+        'RadioButton10
+        '
+        Me.RadioButton10.AutoSize = True
+        Me.RadioButton10.Checked = True
+        Me.RadioButton10.Location = New System.Drawing.Point(3, 3)
+        Me.RadioButton10.Name = "RadioButton10"
+        Me.RadioButton10.Size = New System.Drawing.Size(50, 17)
+        Me.RadioButton10.TabIndex = 47
+        Me.RadioButton10.TabStop = True
+        Me.RadioButton10.Tag = ""
+        Me.RadioButton10.Text = "Flash"
+        Me.RadioButton10.UseVisualStyleBackColor = True
+        '
+        'Label33
+        '
+        Me.Label33.AutoSize = True
+        Me.Label33.Location = New System.Drawing.Point(42, 249)
+        Me.Label33.Name = "Label33"
+        Me.Label33.Size = New System.Drawing.Size(309, 13)
+        Me.Label33.TabIndex = 31
+        Me.Label33.Text = "For Backlight and Messages, Output 2 has priority over Output 1"
+        '
+        'Label34
+        '
+        Me.Label34.AutoSize = True
+        Me.Label34.Location = New System.Drawing.Point(6, 249)
+        Me.Label34.Name = "Label34"
+        Me.Label34.Size = New System.Drawing.Size(37, 13)
+        Me.Label34.TabIndex = 30
+        Me.Label34.Text = "NOTE"
+        '
+        'CheckBox4
+        '
+        Me.CheckBox4.AutoSize = True
+        Me.CheckBox4.Location = New System.Drawing.Point(12, 187)
+        Me.CheckBox4.Name = "CheckBox4"
+        Me.CheckBox4.Size = New System.Drawing.Size(99, 17)
+        Me.CheckBox4.TabIndex = 53
+        Me.CheckBox4.Text = "Show Message"
+        Me.CheckBox4.UseVisualStyleBackColor = True
+        '
+        'Panel12
+        '
+        Me.Panel12.Controls.Add(Me.RadioButton41)
+        Me.Panel12.Controls.Add(Me.RadioButton42)
+        Me.Panel12.Controls.Add(Me.RadioButton43)
+        Me.Panel12.Controls.Add(Me.RadioButton44)
+        Me.Panel12.Enabled = False
+        Me.Panel12.Location = New System.Drawing.Point(130, 77)
+        Me.Panel12.Name = "Panel12"
+        Me.Panel12.Size = New System.Drawing.Size(63, 94)
+        Me.Panel12.TabIndex = 22
+        '
+        'RadioButton41
+        '
+        Me.RadioButton41.AutoSize = True
+        Me.RadioButton41.Location = New System.Drawing.Point(3, 72)
+        Me.RadioButton41.Name = "RadioButton41"
+        Me.RadioButton41.Size = New System.Drawing.Size(53, 17)
+        Me.RadioButton41.TabIndex = 52
+        Me.RadioButton41.Text = "White"
+        Me.RadioButton41.UseVisualStyleBackColor = True
+        '
+        'RadioButton42
+        '
+        Me.RadioButton42.AutoSize = True
+        Me.RadioButton42.Location = New System.Drawing.Point(3, 49)
+        Me.RadioButton42.Name = "RadioButton42"
+        Me.RadioButton42.Size = New System.Drawing.Size(54, 17)
+        Me.RadioButton42.TabIndex = 51
+        Me.RadioButton42.Text = "Green"
+        Me.RadioButton42.UseVisualStyleBackColor = True
+        '
+        'RadioButton43
+        '
+        Me.RadioButton43.AutoSize = True
+        Me.RadioButton43.Location = New System.Drawing.Point(3, 26)
+        Me.RadioButton43.Name = "RadioButton43"
+        Me.RadioButton43.Size = New System.Drawing.Size(45, 17)
+        Me.RadioButton43.TabIndex = 50
+        Me.RadioButton43.Text = "Red"
+        Me.RadioButton43.UseVisualStyleBackColor = True
+        '
+        'RadioButton44
+        '
+        Me.RadioButton44.AutoSize = True
+        Me.RadioButton44.Checked = True
+        Me.RadioButton44.Location = New System.Drawing.Point(3, 3)
+        Me.RadioButton44.Name = "RadioButton44"
+        Me.RadioButton44.Size = New System.Drawing.Size(39, 17)
+        Me.RadioButton44.TabIndex = 49
+        Me.RadioButton44.TabStop = True
+        Me.RadioButton44.Text = "Off"
+        Me.RadioButton44.UseVisualStyleBackColor = True
+        '
+        'CheckBox5
+        '
+        Me.CheckBox5.AutoSize = True
+        Me.CheckBox5.Location = New System.Drawing.Point(12, 77)
+        Me.CheckBox5.Name = "CheckBox5"
+        Me.CheckBox5.Size = New System.Drawing.Size(110, 17)
+        Me.CheckBox5.TabIndex = 46
+        Me.CheckBox5.Text = "Change Backlight"
+        Me.CheckBox5.UseVisualStyleBackColor = True
+        '
+        'Panel13
+        '
+        Me.Panel13.Controls.Add(Me.RadioButton45)
+        Me.Panel13.Controls.Add(Me.RadioButton46)
+        Me.Panel13.Enabled = False
+        Me.Panel13.Location = New System.Drawing.Point(130, 19)
+        Me.Panel13.Name = "Panel13"
+        Me.Panel13.Size = New System.Drawing.Size(44, 46)
+        Me.Panel13.TabIndex = 19
+        '
+        'RadioButton45
+        '
+        Me.RadioButton45.AutoSize = True
+        Me.RadioButton45.Location = New System.Drawing.Point(3, 26)
+        Me.RadioButton45.Name = "RadioButton45"
+        Me.RadioButton45.Size = New System.Drawing.Size(39, 17)
+        Me.RadioButton45.TabIndex = 45
+        Me.RadioButton45.Text = "Off"
+        Me.RadioButton45.UseVisualStyleBackColor = True
+        '
+        'RadioButton46
+        '
+        Me.RadioButton46.AutoSize = True
+        Me.RadioButton46.Checked = True
+        Me.RadioButton46.Location = New System.Drawing.Point(3, 3)
+        Me.RadioButton46.Name = "RadioButton46"
+        Me.RadioButton46.Size = New System.Drawing.Size(39, 17)
+        Me.RadioButton46.TabIndex = 44
+        Me.RadioButton46.TabStop = True
+        Me.RadioButton46.Text = "On"
+        Me.RadioButton46.UseVisualStyleBackColor = True
+        '
+        'CheckBox6
+        '
+        Me.CheckBox6.AutoSize = True
+        Me.CheckBox6.Location = New System.Drawing.Point(12, 22)
+        Me.CheckBox6.Name = "CheckBox6"
+        Me.CheckBox6.Size = New System.Drawing.Size(116, 17)
+        Me.CheckBox6.TabIndex = 43
+        Me.CheckBox6.Text = "Switch SP2 Output"
+        Me.CheckBox6.UseVisualStyleBackColor = True
+        '
+        'Label32
+        '
+        Me.Label32.AutoSize = True
+        Me.Label32.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label32.ForeColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Label32.Location = New System.Drawing.Point(216, 26)
+        Me.Label32.Name = "Label32"
+        Me.Label32.Size = New System.Drawing.Size(70, 20)
+        Me.Label32.TabIndex = 25
+        Me.Label32.Text = "Alarm 2"
+        '
+        'GroupBox11
+        '
+        Me.GroupBox11.Controls.Add(Me.Label39)
+        Me.GroupBox11.Controls.Add(Me.Label40)
+        Me.GroupBox11.Controls.Add(Me.TextBox11)
+        Me.GroupBox11.Controls.Add(Me.TextBox12)
+        Me.GroupBox11.Controls.Add(Me.Label41)
+        Me.GroupBox11.Controls.Add(Me.Label42)
+        Me.GroupBox11.Location = New System.Drawing.Point(6, 85)
+        Me.GroupBox11.Name = "GroupBox11"
+        Me.GroupBox11.Size = New System.Drawing.Size(357, 73)
+        Me.GroupBox11.TabIndex = 23
+        Me.GroupBox11.TabStop = False
+        '
+        'Label39
+        '
+        Me.Label39.AutoSize = True
+        Me.Label39.Location = New System.Drawing.Point(301, 45)
+        Me.Label39.Name = "Label39"
+        Me.Label39.Size = New System.Drawing.Size(30, 13)
+        Me.Label39.TabIndex = 38
+        Me.Label39.Text = "Volts"
+        '
+        'Label40
+        '
+        Me.Label40.AutoSize = True
+        Me.Label40.Location = New System.Drawing.Point(301, 23)
+        Me.Label40.Name = "Label40"
+        Me.Label40.Size = New System.Drawing.Size(30, 13)
+        Me.Label40.TabIndex = 37
+        Me.Label40.Text = "Volts"
+        '
+        'TextBox11
+        '
+        Me.TextBox11.Location = New System.Drawing.Point(242, 44)
+        Me.TextBox11.Name = "TextBox11"
+        Me.TextBox11.Size = New System.Drawing.Size(53, 20)
+        Me.TextBox11.TabIndex = 42
+        Me.TextBox11.Text = "600"
+        '
+        'TextBox12
+        '
+        Me.TextBox12.Location = New System.Drawing.Point(242, 20)
+        Me.TextBox12.Name = "TextBox12"
+        Me.TextBox12.Size = New System.Drawing.Size(53, 20)
+        Me.TextBox12.TabIndex = 41
+        Me.TextBox12.Text = "0"
+        '
+        'Label41
+        '
+        Me.Label41.AutoSize = True
+        Me.Label41.Location = New System.Drawing.Point(24, 45)
+        Me.Label41.Name = "Label41"
+        Me.Label41.Size = New System.Drawing.Size(212, 13)
+        Me.Label41.TabIndex = 34
+        Me.Label41.Text = "20 mA current is equal to displayed value of"
+        '
+        'Label42
+        '
+        Me.Label42.AutoSize = True
+        Me.Label42.Location = New System.Drawing.Point(30, 23)
+        Me.Label42.Name = "Label42"
+        Me.Label42.Size = New System.Drawing.Size(206, 13)
+        Me.Label42.TabIndex = 33
+        Me.Label42.Text = "4 mA current is equal to displayed value of"
+        '
+        'GroupBox12
+        '
+        Me.GroupBox12.Controls.Add(Me.RadioButton49)
+        Me.GroupBox12.Controls.Add(Me.RadioButton50)
+        Me.GroupBox12.Location = New System.Drawing.Point(6, 6)
+        Me.GroupBox12.Name = "GroupBox12"
+        Me.GroupBox12.Size = New System.Drawing.Size(172, 73)
+        Me.GroupBox12.TabIndex = 22
+        Me.GroupBox12.TabStop = False
+        '
+        'RadioButton49
+        '
+        Me.RadioButton49.AutoSize = True
+        Me.RadioButton49.Checked = True
+        Me.RadioButton49.Location = New System.Drawing.Point(19, 43)
+        Me.RadioButton49.Name = "RadioButton49"
+        Me.RadioButton49.Size = New System.Drawing.Size(89, 17)
+        Me.RadioButton49.TabIndex = 40
+        Me.RadioButton49.TabStop = True
+        Me.RadioButton49.Text = "Digital Output"
+        Me.RadioButton49.UseVisualStyleBackColor = True
+        '
+        'RadioButton50
+        '
+        Me.RadioButton50.AutoSize = True
+        Me.RadioButton50.Location = New System.Drawing.Point(19, 20)
+        Me.RadioButton50.Name = "RadioButton50"
+        Me.RadioButton50.Size = New System.Drawing.Size(105, 17)
+        Me.RadioButton50.TabIndex = 39
+        Me.RadioButton50.Text = "Analogue Output"
+        Me.RadioButton50.UseVisualStyleBackColor = True
+        '
+        'TabPage4
+        '
+        Me.TabPage4.BackColor = System.Drawing.SystemColors.Control
+        Me.TabPage4.Controls.Add(Me.Label8)
+        Me.TabPage4.Controls.Add(Me.Label11)
+        Me.TabPage4.Controls.Add(Me.GroupBox4)
+        Me.TabPage4.Controls.Add(Me.GroupBox3)
+        Me.TabPage4.Controls.Add(Me.Label9)
+        Me.TabPage4.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage4.Name = "TabPage4"
+        Me.TabPage4.Size = New System.Drawing.Size(371, 435)
+        Me.TabPage4.TabIndex = 3
+        Me.TabPage4.Text = "Backlight"
+        '
+        'TabPage3
+        '
+        Me.TabPage3.BackColor = System.Drawing.SystemColors.Control
+        Me.TabPage3.Controls.Add(Me.Label71)
+        Me.TabPage3.Controls.Add(Me.Label53)
+        Me.TabPage3.Controls.Add(Me.GroupBox15)
+        Me.TabPage3.Controls.Add(Me.Label52)
+        Me.TabPage3.Controls.Add(Me.GroupBox14)
+        Me.TabPage3.Controls.Add(Me.Label49)
+        Me.TabPage3.Controls.Add(Me.lstResults)
+        Me.TabPage3.Controls.Add(Me.GroupBox13)
+        Me.TabPage3.Controls.Add(Me.Label25)
+        Me.TabPage3.Controls.Add(Me.Label46)
+        Me.TabPage3.Controls.Add(Me.GroupBox5)
+        Me.TabPage3.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage3.Name = "TabPage3"
+        Me.TabPage3.Size = New System.Drawing.Size(371, 435)
+        Me.TabPage3.TabIndex = 2
+        Me.TabPage3.Text = "Response"
+        '
+        'Label71
+        '
+        Me.Label71.AutoSize = True
+        Me.Label71.Location = New System.Drawing.Point(8, 406)
+        Me.Label71.Name = "Label71"
+        Me.Label71.Size = New System.Drawing.Size(123, 13)
+        Me.Label71.TabIndex = 25
+        Me.Label71.Text = "All times are approximate"
+        '
+        'Label53
+        '
+        Me.Label53.AutoSize = True
+        Me.Label53.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label53.ForeColor = System.Drawing.SystemColors.ActiveCaption
+        Me.Label53.Location = New System.Drawing.Point(216, 26)
+        Me.Label53.Name = "Label53"
+        Me.Label53.Size = New System.Drawing.Size(90, 20)
+        Me.Label53.TabIndex = 24
+        Me.Label53.Text = "Response"
+        '
+        'GroupBox15
+        '
+        Me.GroupBox15.Controls.Add(Me.TrackBar7Label)
+        Me.GroupBox15.Controls.Add(Me.Label50)
+        Me.GroupBox15.Controls.Add(Me.Label51)
+        Me.GroupBox15.Controls.Add(Me.TrackBar7)
+        Me.GroupBox15.Enabled = False
+        Me.GroupBox15.Location = New System.Drawing.Point(7, 328)
+        Me.GroupBox15.Name = "GroupBox15"
+        Me.GroupBox15.Size = New System.Drawing.Size(172, 68)
+        Me.GroupBox15.TabIndex = 23
+        Me.GroupBox15.TabStop = False
+        '
+        'TrackBar7Label
+        '
+        Me.TrackBar7Label.AutoSize = True
+        Me.TrackBar7Label.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TrackBar7Label.Location = New System.Drawing.Point(75, 50)
+        Me.TrackBar7Label.Name = "TrackBar7Label"
+        Me.TrackBar7Label.Size = New System.Drawing.Size(23, 15)
+        Me.TrackBar7Label.TabIndex = 39
+        Me.TrackBar7Label.Text = "5%"
+        '
+        'Label50
+        '
+        Me.Label50.AutoSize = True
+        Me.Label50.Location = New System.Drawing.Point(139, 50)
+        Me.Label50.Name = "Label50"
+        Me.Label50.Size = New System.Drawing.Size(30, 13)
+        Me.Label50.TabIndex = 4
+        Me.Label50.Text = "Slow"
+        '
+        'Label51
+        '
+        Me.Label51.AutoSize = True
+        Me.Label51.Location = New System.Drawing.Point(6, 50)
+        Me.Label51.Name = "Label51"
+        Me.Label51.Size = New System.Drawing.Size(27, 13)
+        Me.Label51.TabIndex = 3
+        Me.Label51.Text = "Fast"
+        '
+        'TrackBar7
+        '
+        Me.TrackBar7.LargeChange = 1
+        Me.TrackBar7.Location = New System.Drawing.Point(6, 15)
+        Me.TrackBar7.Maximum = 8
+        Me.TrackBar7.Name = "TrackBar7"
+        Me.TrackBar7.Size = New System.Drawing.Size(160, 45)
+        Me.TrackBar7.TabIndex = 72
+        '
+        'Label52
+        '
+        Me.Label52.AutoSize = True
+        Me.Label52.Enabled = False
+        Me.Label52.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label52.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label52.Location = New System.Drawing.Point(5, 308)
+        Me.Label52.Name = "Label52"
+        Me.Label52.Size = New System.Drawing.Size(82, 20)
+        Me.Label52.TabIndex = 22
+        Me.Label52.Text = "Peak Bar"
+        '
+        'GroupBox14
+        '
+        Me.GroupBox14.Controls.Add(Me.TrackBar6Label)
+        Me.GroupBox14.Controls.Add(Me.Label47)
+        Me.GroupBox14.Controls.Add(Me.Label48)
+        Me.GroupBox14.Controls.Add(Me.TrackBar6)
+        Me.GroupBox14.Location = New System.Drawing.Point(5, 226)
+        Me.GroupBox14.Name = "GroupBox14"
+        Me.GroupBox14.Size = New System.Drawing.Size(172, 68)
+        Me.GroupBox14.TabIndex = 21
+        Me.GroupBox14.TabStop = False
+        '
+        'TrackBar6Label
+        '
+        Me.TrackBar6Label.AutoSize = True
+        Me.TrackBar6Label.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TrackBar6Label.Location = New System.Drawing.Point(75, 50)
+        Me.TrackBar6Label.Name = "TrackBar6Label"
+        Me.TrackBar6Label.Size = New System.Drawing.Size(23, 15)
+        Me.TrackBar6Label.TabIndex = 39
+        Me.TrackBar6Label.Text = "5%"
+        '
+        'Label47
+        '
+        Me.Label47.AutoSize = True
+        Me.Label47.Location = New System.Drawing.Point(139, 50)
+        Me.Label47.Name = "Label47"
+        Me.Label47.Size = New System.Drawing.Size(30, 13)
+        Me.Label47.TabIndex = 4
+        Me.Label47.Text = "Slow"
+        '
+        'Label48
+        '
+        Me.Label48.AutoSize = True
+        Me.Label48.Location = New System.Drawing.Point(6, 50)
+        Me.Label48.Name = "Label48"
+        Me.Label48.Size = New System.Drawing.Size(27, 13)
+        Me.Label48.TabIndex = 3
+        Me.Label48.Text = "Fast"
+        '
+        'TrackBar6
+        '
+        Me.TrackBar6.LargeChange = 10
+        Me.TrackBar6.Location = New System.Drawing.Point(6, 15)
+        Me.TrackBar6.Maximum = 250
+        Me.TrackBar6.Name = "TrackBar6"
+        Me.TrackBar6.Size = New System.Drawing.Size(160, 45)
+        Me.TrackBar6.TabIndex = 71
+        Me.TrackBar6.TickFrequency = 10
+        Me.TrackBar6.Value = 2
+        '
+        'Label49
+        '
+        Me.Label49.AutoSize = True
+        Me.Label49.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label49.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label49.Location = New System.Drawing.Point(3, 206)
+        Me.Label49.Name = "Label49"
+        Me.Label49.Size = New System.Drawing.Size(55, 20)
+        Me.Label49.TabIndex = 20
+        Me.Label49.Text = "Alarm"
+        '
+        'lstResults
+        '
+        Me.lstResults.FormattingEnabled = True
+        Me.lstResults.Location = New System.Drawing.Point(185, 80)
+        Me.lstResults.Name = "lstResults"
+        Me.lstResults.Size = New System.Drawing.Size(178, 329)
+        Me.lstResults.TabIndex = 19
+        Me.lstResults.Visible = False
+        '
+        'GroupBox13
+        '
+        Me.GroupBox13.Controls.Add(Me.TrackBar5Label)
+        Me.GroupBox13.Controls.Add(Me.Label30)
+        Me.GroupBox13.Controls.Add(Me.Label45)
+        Me.GroupBox13.Controls.Add(Me.TrackBar5)
+        Me.GroupBox13.Location = New System.Drawing.Point(5, 128)
+        Me.GroupBox13.Name = "GroupBox13"
+        Me.GroupBox13.Size = New System.Drawing.Size(172, 68)
+        Me.GroupBox13.TabIndex = 18
+        Me.GroupBox13.TabStop = False
+        '
+        'TrackBar5Label
+        '
+        Me.TrackBar5Label.AutoSize = True
+        Me.TrackBar5Label.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TrackBar5Label.Location = New System.Drawing.Point(75, 50)
+        Me.TrackBar5Label.Name = "TrackBar5Label"
+        Me.TrackBar5Label.Size = New System.Drawing.Size(23, 15)
+        Me.TrackBar5Label.TabIndex = 39
+        Me.TrackBar5Label.Text = "5%"
+        '
+        'Label30
+        '
+        Me.Label30.AutoSize = True
+        Me.Label30.Location = New System.Drawing.Point(139, 50)
+        Me.Label30.Name = "Label30"
+        Me.Label30.Size = New System.Drawing.Size(30, 13)
+        Me.Label30.TabIndex = 4
+        Me.Label30.Text = "Slow"
+        '
+        'Label45
+        '
+        Me.Label45.AutoSize = True
+        Me.Label45.Location = New System.Drawing.Point(6, 50)
+        Me.Label45.Name = "Label45"
+        Me.Label45.Size = New System.Drawing.Size(27, 13)
+        Me.Label45.TabIndex = 3
+        Me.Label45.Text = "Fast"
+        '
+        'TrackBar5
+        '
+        Me.TrackBar5.LargeChange = 10
+        Me.TrackBar5.Location = New System.Drawing.Point(6, 15)
+        Me.TrackBar5.Maximum = 250
+        Me.TrackBar5.Name = "TrackBar5"
+        Me.TrackBar5.Size = New System.Drawing.Size(160, 45)
+        Me.TrackBar5.TabIndex = 70
+        Me.TrackBar5.TickFrequency = 10
+        Me.TrackBar5.Value = 2
+        '
+        'Label25
+        '
+        Me.Label25.AutoSize = True
+        Me.Label25.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label25.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label25.Location = New System.Drawing.Point(3, 8)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(61, 20)
+        Me.Label25.TabIndex = 15
+        Me.Label25.Text = "4 Digit"
+        '
+        'Label46
+        '
+        Me.Label46.AutoSize = True
+        Me.Label46.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label46.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label46.Location = New System.Drawing.Point(3, 108)
+        Me.Label46.Name = "Label46"
+        Me.Label46.Size = New System.Drawing.Size(92, 20)
+        Me.Label46.TabIndex = 17
+        Me.Label46.Text = "Bar Graph"
+        '
+        'GroupBox5
+        '
+        Me.GroupBox5.Controls.Add(Me.TrackBar4Label)
+        Me.GroupBox5.Controls.Add(Me.Label19)
+        Me.GroupBox5.Controls.Add(Me.Label20)
+        Me.GroupBox5.Controls.Add(Me.TrackBar4)
+        Me.GroupBox5.Location = New System.Drawing.Point(7, 31)
+        Me.GroupBox5.Name = "GroupBox5"
+        Me.GroupBox5.Size = New System.Drawing.Size(172, 68)
+        Me.GroupBox5.TabIndex = 16
+        Me.GroupBox5.TabStop = False
+        '
+        'TrackBar4Label
+        '
+        Me.TrackBar4Label.AutoSize = True
+        Me.TrackBar4Label.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.TrackBar4Label.Location = New System.Drawing.Point(75, 50)
+        Me.TrackBar4Label.Name = "TrackBar4Label"
+        Me.TrackBar4Label.Size = New System.Drawing.Size(23, 15)
+        Me.TrackBar4Label.TabIndex = 39
+        Me.TrackBar4Label.Text = "5%"
+        '
+        'Label19
+        '
+        Me.Label19.AutoSize = True
+        Me.Label19.Location = New System.Drawing.Point(139, 50)
+        Me.Label19.Name = "Label19"
+        Me.Label19.Size = New System.Drawing.Size(30, 13)
+        Me.Label19.TabIndex = 4
+        Me.Label19.Text = "Slow"
+        '
+        'Label20
+        '
+        Me.Label20.AutoSize = True
+        Me.Label20.Location = New System.Drawing.Point(6, 50)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(27, 13)
+        Me.Label20.TabIndex = 3
+        Me.Label20.Text = "Fast"
+        '
+        'TrackBar4
+        '
+        Me.TrackBar4.LargeChange = 10
+        Me.TrackBar4.Location = New System.Drawing.Point(6, 15)
+        Me.TrackBar4.Maximum = 250
+        Me.TrackBar4.Name = "TrackBar4"
+        Me.TrackBar4.Size = New System.Drawing.Size(160, 45)
+        Me.TrackBar4.TabIndex = 69
+        Me.TrackBar4.TickFrequency = 10
+        Me.TrackBar4.Value = 8
+        '
+        'TabPage5
+        '
+        Me.TabPage5.BackColor = System.Drawing.SystemColors.Control
+        Me.TabPage5.Controls.Add(Me.Lin_Lab_18)
+        Me.TabPage5.Controls.Add(Me.Lin_Out_18)
+        Me.TabPage5.Controls.Add(Me.Lin_In_18)
+        Me.TabPage5.Controls.Add(Me.Label92)
+        Me.TabPage5.Controls.Add(Me.Lin_Lab_17)
+        Me.TabPage5.Controls.Add(Me.Label94)
+        Me.TabPage5.Controls.Add(Me.Lin_Out_17)
+        Me.TabPage5.Controls.Add(Me.Label75)
+        Me.TabPage5.Controls.Add(Me.Lin_In_17)
+        Me.TabPage5.Controls.Add(Me.Label74)
+        Me.TabPage5.Controls.Add(Me.Label93)
+        Me.TabPage5.Controls.Add(Me.Lin_Lab_16)
+        Me.TabPage5.Controls.Add(Me.Lin_Out_19)
+        Me.TabPage5.Controls.Add(Me.Label95)
+        Me.TabPage5.Controls.Add(Me.Lin_Out_16)
+        Me.TabPage5.Controls.Add(Me.Lin_In_19)
+        Me.TabPage5.Controls.Add(Me.Lin_Lab_0)
+        Me.TabPage5.Controls.Add(Me.Lin_Lab_19)
+        Me.TabPage5.Controls.Add(Me.Label68)
+        Me.TabPage5.Controls.Add(Me.Lin_In_16)
+        Me.TabPage5.Controls.Add(Me.Label96)
+        Me.TabPage5.Controls.Add(Me.Lin_Lab_15)
+        Me.TabPage5.Controls.Add(Me.Label67)
+        Me.TabPage5.Controls.Add(Me.Lin_Out_0)
+        Me.TabPage5.Controls.Add(Me.Label97)
+        Me.TabPage5.Controls.Add(Me.Lin_Lab_14)
+        Me.TabPage5.Controls.Add(Me.Panel5)
+        Me.TabPage5.Controls.Add(Me.Lin_Lab_13)
+        Me.TabPage5.Controls.Add(Me.TrackBar10)
+        Me.TabPage5.Controls.Add(Me.Lin_Out_15)
+        Me.TabPage5.Controls.Add(Me.Lin_In_15)
+        Me.TabPage5.Controls.Add(Me.Lin_In_0)
+        Me.TabPage5.Controls.Add(Me.Lin_Out_14)
+        Me.TabPage5.Controls.Add(Me.Label66)
+        Me.TabPage5.Controls.Add(Me.Lin_In_14)
+        Me.TabPage5.Controls.Add(Me.Label65)
+        Me.TabPage5.Controls.Add(Me.Lin_Out_13)
+        Me.TabPage5.Controls.Add(Me.Lin_In_1)
+        Me.TabPage5.Controls.Add(Me.Lin_In_13)
+        Me.TabPage5.Controls.Add(Me.Lin_Out_1)
+        Me.TabPage5.Controls.Add(Me.Lin_Lab_12)
+        Me.TabPage5.Controls.Add(Me.Lin_In_2)
+        Me.TabPage5.Controls.Add(Me.Lin_Out_12)
+        Me.TabPage5.Controls.Add(Me.Lin_Out_2)
+        Me.TabPage5.Controls.Add(Me.Lin_In_12)
+        Me.TabPage5.Controls.Add(Me.Lin_In_3)
+        Me.TabPage5.Controls.Add(Me.Lin_Lab_11)
+        Me.TabPage5.Controls.Add(Me.Lin_Out_3)
+        Me.TabPage5.Controls.Add(Me.Lin_Out_11)
+        Me.TabPage5.Controls.Add(Me.Lin_Lab_1)
+        Me.TabPage5.Controls.Add(Me.Lin_In_11)
+        Me.TabPage5.Controls.Add(Me.Lin_Lab_2)
+        Me.TabPage5.Controls.Add(Me.Lin_Lab_10)
+        Me.TabPage5.Controls.Add(Me.Lin_Lab_3)
+        Me.TabPage5.Controls.Add(Me.Lin_Out_10)
+        Me.TabPage5.Controls.Add(Me.Lin_In_4)
+        Me.TabPage5.Controls.Add(Me.Lin_In_10)
+        Me.TabPage5.Controls.Add(Me.Lin_Out_4)
+        Me.TabPage5.Controls.Add(Me.Lin_Lab_9)
+        Me.TabPage5.Controls.Add(Me.Lin_Lab_4)
+        Me.TabPage5.Controls.Add(Me.Lin_Lab_8)
+        Me.TabPage5.Controls.Add(Me.Lin_In_5)
+        Me.TabPage5.Controls.Add(Me.Lin_Out_9)
+        Me.TabPage5.Controls.Add(Me.Lin_Out_5)
+        Me.TabPage5.Controls.Add(Me.Lin_In_9)
+        Me.TabPage5.Controls.Add(Me.Lin_Lab_5)
+        Me.TabPage5.Controls.Add(Me.Lin_Out_8)
+        Me.TabPage5.Controls.Add(Me.Lin_In_6)
+        Me.TabPage5.Controls.Add(Me.Lin_In_8)
+        Me.TabPage5.Controls.Add(Me.Lin_Out_6)
+        Me.TabPage5.Controls.Add(Me.Lin_Lab_6)
+        Me.TabPage5.Controls.Add(Me.Lin_Lab_7)
+        Me.TabPage5.Controls.Add(Me.Lin_In_7)
+        Me.TabPage5.Controls.Add(Me.Lin_Out_7)
+        Me.TabPage5.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage5.Name = "TabPage5"
+        Me.TabPage5.Size = New System.Drawing.Size(371, 435)
+        Me.TabPage5.TabIndex = 4
+        Me.TabPage5.Text = "Scale"
+        '
+        'Lin_Lab_18
+        '
+        Me.Lin_Lab_18.AutoSize = True
+        Me.Lin_Lab_18.Location = New System.Drawing.Point(208, 387)
+        Me.Lin_Lab_18.Name = "Lin_Lab_18"
+        Me.Lin_Lab_18.Size = New System.Drawing.Size(19, 13)
+        Me.Lin_Lab_18.TabIndex = 59
+        Me.Lin_Lab_18.Text = "19"
+        '
+        'Lin_Out_18
+        '
+        Me.Lin_Out_18.Location = New System.Drawing.Point(288, 384)
+        Me.Lin_Out_18.Name = "Lin_Out_18"
+        Me.Lin_Out_18.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_Out_18.TabIndex = 111
+        Me.Lin_Out_18.Text = "0.0"
+        '
+        'Lin_In_18
+        '
+        Me.Lin_In_18.Location = New System.Drawing.Point(228, 384)
+        Me.Lin_In_18.Name = "Lin_In_18"
+        Me.Lin_In_18.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_In_18.TabIndex = 110
+        Me.Lin_In_18.Text = "0.0"
+        '
+        'Label92
+        '
+        Me.Label92.AutoSize = True
+        Me.Label92.Location = New System.Drawing.Point(3, 8)
+        Me.Label92.Name = "Label92"
+        Me.Label92.Size = New System.Drawing.Size(137, 13)
+        Me.Label92.TabIndex = 10
+        Me.Label92.Text = "Number of table data points"
+        '
+        'Lin_Lab_17
+        '
+        Me.Lin_Lab_17.AutoSize = True
+        Me.Lin_Lab_17.Location = New System.Drawing.Point(208, 367)
+        Me.Lin_Lab_17.Name = "Lin_Lab_17"
+        Me.Lin_Lab_17.Size = New System.Drawing.Size(19, 13)
+        Me.Lin_Lab_17.TabIndex = 56
+        Me.Lin_Lab_17.Text = "18"
+        '
+        'Label94
+        '
+        Me.Label94.AutoSize = True
+        Me.Label94.Location = New System.Drawing.Point(157, 59)
+        Me.Label94.Name = "Label94"
+        Me.Label94.Size = New System.Drawing.Size(19, 13)
+        Me.Label94.TabIndex = 13
+        Me.Label94.Text = "20"
+        '
+        'Lin_Out_17
+        '
+        Me.Lin_Out_17.Location = New System.Drawing.Point(288, 364)
+        Me.Lin_Out_17.Name = "Lin_Out_17"
+        Me.Lin_Out_17.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_Out_17.TabIndex = 109
+        Me.Lin_Out_17.Text = "0.0"
+        '
+        'Label75
+        '
+        Me.Label75.ForeColor = System.Drawing.Color.Red
+        Me.Label75.Location = New System.Drawing.Point(32, 350)
+        Me.Label75.Name = "Label75"
+        Me.Label75.Size = New System.Drawing.Size(128, 50)
+        Me.Label75.TabIndex = 78
+        Me.Label75.Text = "Input values must be sequential, values highlighted are not legal"
+        '
+        'Lin_In_17
+        '
+        Me.Lin_In_17.Location = New System.Drawing.Point(228, 364)
+        Me.Lin_In_17.Name = "Lin_In_17"
+        Me.Lin_In_17.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_In_17.TabIndex = 108
+        Me.Lin_In_17.Text = "0.0"
+        '
+        'Label74
+        '
+        Me.Label74.AutoSize = True
+        Me.Label74.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label74.ForeColor = System.Drawing.Color.Red
+        Me.Label74.Location = New System.Drawing.Point(33, 320)
+        Me.Label74.Name = "Label74"
+        Me.Label74.Size = New System.Drawing.Size(107, 25)
+        Me.Label74.TabIndex = 77
+        Me.Label74.Text = "WARNING"
+        '
+        'Label93
+        '
+        Me.Label93.AutoSize = True
+        Me.Label93.Location = New System.Drawing.Point(7, 59)
+        Me.Label93.Name = "Label93"
+        Me.Label93.Size = New System.Drawing.Size(13, 13)
+        Me.Label93.TabIndex = 12
+        Me.Label93.Text = "2"
+        '
+        'Lin_Lab_16
+        '
+        Me.Lin_Lab_16.AutoSize = True
+        Me.Lin_Lab_16.Location = New System.Drawing.Point(208, 347)
+        Me.Lin_Lab_16.Name = "Lin_Lab_16"
+        Me.Lin_Lab_16.Size = New System.Drawing.Size(19, 13)
+        Me.Lin_Lab_16.TabIndex = 53
+        Me.Lin_Lab_16.Text = "17"
+        '
+        'Lin_Out_19
+        '
+        Me.Lin_Out_19.Location = New System.Drawing.Point(288, 404)
+        Me.Lin_Out_19.Name = "Lin_Out_19"
+        Me.Lin_Out_19.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_Out_19.TabIndex = 113
+        Me.Lin_Out_19.Text = "0.0"
+        '
+        'Label95
+        '
+        Me.Label95.AutoSize = True
+        Me.Label95.Location = New System.Drawing.Point(70, 59)
+        Me.Label95.Name = "Label95"
+        Me.Label95.Size = New System.Drawing.Size(19, 13)
+        Me.Label95.TabIndex = 14
+        Me.Label95.Text = "10"
+        '
+        'Lin_Out_16
+        '
+        Me.Lin_Out_16.Location = New System.Drawing.Point(288, 344)
+        Me.Lin_Out_16.Name = "Lin_Out_16"
+        Me.Lin_Out_16.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_Out_16.TabIndex = 107
+        Me.Lin_Out_16.Text = "0.0"
+        '
+        'Lin_In_19
+        '
+        Me.Lin_In_19.Location = New System.Drawing.Point(228, 404)
+        Me.Lin_In_19.Name = "Lin_In_19"
+        Me.Lin_In_19.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_In_19.TabIndex = 112
+        Me.Lin_In_19.Text = "0.0"
+        '
+        'Lin_Lab_0
+        '
+        Me.Lin_Lab_0.AutoSize = True
+        Me.Lin_Lab_0.Location = New System.Drawing.Point(208, 27)
+        Me.Lin_Lab_0.Name = "Lin_Lab_0"
+        Me.Lin_Lab_0.Size = New System.Drawing.Size(13, 13)
+        Me.Lin_Lab_0.TabIndex = 5
+        Me.Lin_Lab_0.Text = "1"
+        '
+        'Lin_Lab_19
+        '
+        Me.Lin_Lab_19.AutoSize = True
+        Me.Lin_Lab_19.Location = New System.Drawing.Point(208, 407)
+        Me.Lin_Lab_19.Name = "Lin_Lab_19"
+        Me.Lin_Lab_19.Size = New System.Drawing.Size(19, 13)
+        Me.Lin_Lab_19.TabIndex = 8
+        Me.Lin_Lab_19.Text = "20"
+        '
+        'Label68
+        '
+        Me.Label68.AutoSize = True
+        Me.Label68.Location = New System.Drawing.Point(6, 91)
+        Me.Label68.Name = "Label68"
+        Me.Label68.Size = New System.Drawing.Size(39, 13)
+        Me.Label68.TabIndex = 76
+        Me.Label68.Text = "Output"
+        '
+        'Lin_In_16
+        '
+        Me.Lin_In_16.Location = New System.Drawing.Point(228, 344)
+        Me.Lin_In_16.Name = "Lin_In_16"
+        Me.Lin_In_16.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_In_16.TabIndex = 106
+        Me.Lin_In_16.Text = "0.0"
+        '
+        'Label96
+        '
+        Me.Label96.AutoSize = True
+        Me.Label96.Location = New System.Drawing.Point(32, 59)
+        Me.Label96.Name = "Label96"
+        Me.Label96.Size = New System.Drawing.Size(13, 13)
+        Me.Label96.TabIndex = 15
+        Me.Label96.Text = "5"
+        '
+        'Lin_Lab_15
+        '
+        Me.Lin_Lab_15.AutoSize = True
+        Me.Lin_Lab_15.Location = New System.Drawing.Point(208, 327)
+        Me.Lin_Lab_15.Name = "Lin_Lab_15"
+        Me.Lin_Lab_15.Size = New System.Drawing.Size(19, 13)
+        Me.Lin_Lab_15.TabIndex = 50
+        Me.Lin_Lab_15.Text = "16"
+        '
+        'Label67
+        '
+        Me.Label67.AutoSize = True
+        Me.Label67.Location = New System.Drawing.Point(159, 291)
+        Me.Label67.Name = "Label67"
+        Me.Label67.Size = New System.Drawing.Size(31, 13)
+        Me.Label67.TabIndex = 75
+        Me.Label67.Text = "Input"
+        '
+        'Lin_Out_0
+        '
+        Me.Lin_Out_0.Location = New System.Drawing.Point(288, 24)
+        Me.Lin_Out_0.Name = "Lin_Out_0"
+        Me.Lin_Out_0.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_Out_0.TabIndex = 75
+        Me.Lin_Out_0.Text = "0.0"
+        '
+        'Label97
+        '
+        Me.Label97.AutoSize = True
+        Me.Label97.Location = New System.Drawing.Point(112, 59)
+        Me.Label97.Name = "Label97"
+        Me.Label97.Size = New System.Drawing.Size(19, 13)
+        Me.Label97.TabIndex = 16
+        Me.Label97.Text = "15"
+        '
+        'Lin_Lab_14
+        '
+        Me.Lin_Lab_14.AutoSize = True
+        Me.Lin_Lab_14.Location = New System.Drawing.Point(207, 307)
+        Me.Lin_Lab_14.Name = "Lin_Lab_14"
+        Me.Lin_Lab_14.Size = New System.Drawing.Size(19, 13)
+        Me.Lin_Lab_14.TabIndex = 49
+        Me.Lin_Lab_14.Text = "15"
+        '
+        'Panel5
+        '
+        Me.Panel5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel5.Location = New System.Drawing.Point(10, 107)
+        Me.Panel5.Name = "Panel5"
+        Me.Panel5.Size = New System.Drawing.Size(180, 180)
+        Me.Panel5.TabIndex = 74
+        Me.Panel5.Visible = False
+        '
+        'Lin_Lab_13
+        '
+        Me.Lin_Lab_13.AutoSize = True
+        Me.Lin_Lab_13.Location = New System.Drawing.Point(208, 287)
+        Me.Lin_Lab_13.Name = "Lin_Lab_13"
+        Me.Lin_Lab_13.Size = New System.Drawing.Size(19, 13)
+        Me.Lin_Lab_13.TabIndex = 48
+        Me.Lin_Lab_13.Text = "14"
+        '
+        'TrackBar10
+        '
+        Me.TrackBar10.LargeChange = 1
+        Me.TrackBar10.Location = New System.Drawing.Point(0, 27)
+        Me.TrackBar10.Maximum = 20
+        Me.TrackBar10.Minimum = 2
+        Me.TrackBar10.Name = "TrackBar10"
+        Me.TrackBar10.Size = New System.Drawing.Size(178, 45)
+        Me.TrackBar10.TabIndex = 73
+        Me.TrackBar10.Value = 2
+        '
+        'Lin_Out_15
+        '
+        Me.Lin_Out_15.Location = New System.Drawing.Point(288, 324)
+        Me.Lin_Out_15.Name = "Lin_Out_15"
+        Me.Lin_Out_15.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_Out_15.TabIndex = 105
+        Me.Lin_Out_15.Text = "0.0"
+        '
+        'Lin_In_15
+        '
+        Me.Lin_In_15.Location = New System.Drawing.Point(228, 324)
+        Me.Lin_In_15.Name = "Lin_In_15"
+        Me.Lin_In_15.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_In_15.TabIndex = 104
+        Me.Lin_In_15.Text = "0.0"
+        '
+        'Lin_In_0
+        '
+        Me.Lin_In_0.Location = New System.Drawing.Point(228, 24)
+        Me.Lin_In_0.Name = "Lin_In_0"
+        Me.Lin_In_0.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_In_0.TabIndex = 74
+        Me.Lin_In_0.Text = "0.0"
+        '
+        'Lin_Out_14
+        '
+        Me.Lin_Out_14.Location = New System.Drawing.Point(288, 304)
+        Me.Lin_Out_14.Name = "Lin_Out_14"
+        Me.Lin_Out_14.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_Out_14.TabIndex = 103
+        Me.Lin_Out_14.Text = "0.0"
+        '
+        'Label66
+        '
+        Me.Label66.AutoSize = True
+        Me.Label66.Location = New System.Drawing.Point(286, 8)
+        Me.Label66.Name = "Label66"
+        Me.Label66.Size = New System.Drawing.Size(39, 13)
+        Me.Label66.TabIndex = 2
+        Me.Label66.Text = "Output"
+        '
+        'Lin_In_14
+        '
+        Me.Lin_In_14.Location = New System.Drawing.Point(228, 304)
+        Me.Lin_In_14.Name = "Lin_In_14"
+        Me.Lin_In_14.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_In_14.TabIndex = 102
+        Me.Lin_In_14.Text = "0.0"
+        '
+        'Label65
+        '
+        Me.Label65.AutoSize = True
+        Me.Label65.Location = New System.Drawing.Point(225, 8)
+        Me.Label65.Name = "Label65"
+        Me.Label65.Size = New System.Drawing.Size(31, 13)
+        Me.Label65.TabIndex = 1
+        Me.Label65.Text = "Input"
+        '
+        'Lin_Out_13
+        '
+        Me.Lin_Out_13.Location = New System.Drawing.Point(288, 284)
+        Me.Lin_Out_13.Name = "Lin_Out_13"
+        Me.Lin_Out_13.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_Out_13.TabIndex = 101
+        Me.Lin_Out_13.Text = "0.0"
+        '
+        'Lin_In_1
+        '
+        Me.Lin_In_1.Location = New System.Drawing.Point(228, 44)
+        Me.Lin_In_1.Name = "Lin_In_1"
+        Me.Lin_In_1.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_In_1.TabIndex = 76
+        Me.Lin_In_1.Text = "0.0"
+        '
+        'Lin_In_13
+        '
+        Me.Lin_In_13.Location = New System.Drawing.Point(228, 284)
+        Me.Lin_In_13.Name = "Lin_In_13"
+        Me.Lin_In_13.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_In_13.TabIndex = 100
+        Me.Lin_In_13.Text = "0.0"
+        '
+        'Lin_Out_1
+        '
+        Me.Lin_Out_1.Location = New System.Drawing.Point(288, 44)
+        Me.Lin_Out_1.Name = "Lin_Out_1"
+        Me.Lin_Out_1.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_Out_1.TabIndex = 77
+        Me.Lin_Out_1.Text = "0.0"
+        '
+        'Lin_Lab_12
+        '
+        Me.Lin_Lab_12.AutoSize = True
+        Me.Lin_Lab_12.Location = New System.Drawing.Point(208, 267)
+        Me.Lin_Lab_12.Name = "Lin_Lab_12"
+        Me.Lin_Lab_12.Size = New System.Drawing.Size(19, 13)
+        Me.Lin_Lab_12.TabIndex = 41
+        Me.Lin_Lab_12.Text = "13"
+        '
+        'Lin_In_2
+        '
+        Me.Lin_In_2.Location = New System.Drawing.Point(228, 64)
+        Me.Lin_In_2.Name = "Lin_In_2"
+        Me.Lin_In_2.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_In_2.TabIndex = 78
+        Me.Lin_In_2.Text = "0.0"
+        '
+        'Lin_Out_12
+        '
+        Me.Lin_Out_12.Location = New System.Drawing.Point(288, 264)
+        Me.Lin_Out_12.Name = "Lin_Out_12"
+        Me.Lin_Out_12.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_Out_12.TabIndex = 99
+        Me.Lin_Out_12.Text = "0.0"
+        '
+        'Lin_Out_2
+        '
+        Me.Lin_Out_2.Location = New System.Drawing.Point(288, 64)
+        Me.Lin_Out_2.Name = "Lin_Out_2"
+        Me.Lin_Out_2.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_Out_2.TabIndex = 79
+        Me.Lin_Out_2.Text = "0.0"
+        '
+        'Lin_In_12
+        '
+        Me.Lin_In_12.Location = New System.Drawing.Point(228, 264)
+        Me.Lin_In_12.Name = "Lin_In_12"
+        Me.Lin_In_12.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_In_12.TabIndex = 98
+        Me.Lin_In_12.Text = "0.0"
+        '
+        'Lin_In_3
+        '
+        Me.Lin_In_3.Location = New System.Drawing.Point(228, 84)
+        Me.Lin_In_3.Name = "Lin_In_3"
+        Me.Lin_In_3.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_In_3.TabIndex = 80
+        Me.Lin_In_3.Text = "0.0"
+        '
+        'Lin_Lab_11
+        '
+        Me.Lin_Lab_11.AutoSize = True
+        Me.Lin_Lab_11.Location = New System.Drawing.Point(208, 247)
+        Me.Lin_Lab_11.Name = "Lin_Lab_11"
+        Me.Lin_Lab_11.Size = New System.Drawing.Size(19, 13)
+        Me.Lin_Lab_11.TabIndex = 38
+        Me.Lin_Lab_11.Text = "12"
+        '
+        'Lin_Out_3
+        '
+        Me.Lin_Out_3.Location = New System.Drawing.Point(288, 84)
+        Me.Lin_Out_3.Name = "Lin_Out_3"
+        Me.Lin_Out_3.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_Out_3.TabIndex = 81
+        Me.Lin_Out_3.Text = "0.0"
+        '
+        'Lin_Out_11
+        '
+        Me.Lin_Out_11.Location = New System.Drawing.Point(288, 244)
+        Me.Lin_Out_11.Name = "Lin_Out_11"
+        Me.Lin_Out_11.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_Out_11.TabIndex = 97
+        Me.Lin_Out_11.Text = "0.0"
+        '
+        'Lin_Lab_1
+        '
+        Me.Lin_Lab_1.AutoSize = True
+        Me.Lin_Lab_1.Location = New System.Drawing.Point(208, 47)
+        Me.Lin_Lab_1.Name = "Lin_Lab_1"
+        Me.Lin_Lab_1.Size = New System.Drawing.Size(13, 13)
+        Me.Lin_Lab_1.TabIndex = 10
+        Me.Lin_Lab_1.Text = "2"
+        '
+        'Lin_In_11
+        '
+        Me.Lin_In_11.Location = New System.Drawing.Point(228, 244)
+        Me.Lin_In_11.Name = "Lin_In_11"
+        Me.Lin_In_11.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_In_11.TabIndex = 96
+        Me.Lin_In_11.Text = "0.0"
+        '
+        'Lin_Lab_2
+        '
+        Me.Lin_Lab_2.AutoSize = True
+        Me.Lin_Lab_2.Location = New System.Drawing.Point(208, 67)
+        Me.Lin_Lab_2.Name = "Lin_Lab_2"
+        Me.Lin_Lab_2.Size = New System.Drawing.Size(13, 13)
+        Me.Lin_Lab_2.TabIndex = 11
+        Me.Lin_Lab_2.Text = "3"
+        '
+        'Lin_Lab_10
+        '
+        Me.Lin_Lab_10.AutoSize = True
+        Me.Lin_Lab_10.Location = New System.Drawing.Point(208, 227)
+        Me.Lin_Lab_10.Name = "Lin_Lab_10"
+        Me.Lin_Lab_10.Size = New System.Drawing.Size(19, 13)
+        Me.Lin_Lab_10.TabIndex = 35
+        Me.Lin_Lab_10.Text = "11"
+        '
+        'Lin_Lab_3
+        '
+        Me.Lin_Lab_3.AutoSize = True
+        Me.Lin_Lab_3.Location = New System.Drawing.Point(208, 87)
+        Me.Lin_Lab_3.Name = "Lin_Lab_3"
+        Me.Lin_Lab_3.Size = New System.Drawing.Size(13, 13)
+        Me.Lin_Lab_3.TabIndex = 12
+        Me.Lin_Lab_3.Text = "4"
+        '
+        'Lin_Out_10
+        '
+        Me.Lin_Out_10.Location = New System.Drawing.Point(288, 224)
+        Me.Lin_Out_10.Name = "Lin_Out_10"
+        Me.Lin_Out_10.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_Out_10.TabIndex = 95
+        Me.Lin_Out_10.Text = "0.0"
+        '
+        'Lin_In_4
+        '
+        Me.Lin_In_4.Location = New System.Drawing.Point(228, 104)
+        Me.Lin_In_4.Name = "Lin_In_4"
+        Me.Lin_In_4.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_In_4.TabIndex = 82
+        Me.Lin_In_4.Text = "0.0"
+        '
+        'Lin_In_10
+        '
+        Me.Lin_In_10.Location = New System.Drawing.Point(228, 224)
+        Me.Lin_In_10.Name = "Lin_In_10"
+        Me.Lin_In_10.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_In_10.TabIndex = 94
+        Me.Lin_In_10.Text = "0.0"
+        '
+        'Lin_Out_4
+        '
+        Me.Lin_Out_4.Location = New System.Drawing.Point(288, 104)
+        Me.Lin_Out_4.Name = "Lin_Out_4"
+        Me.Lin_Out_4.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_Out_4.TabIndex = 83
+        Me.Lin_Out_4.Text = "0.0"
+        '
+        'Lin_Lab_9
+        '
+        Me.Lin_Lab_9.AutoSize = True
+        Me.Lin_Lab_9.Location = New System.Drawing.Point(208, 207)
+        Me.Lin_Lab_9.Name = "Lin_Lab_9"
+        Me.Lin_Lab_9.Size = New System.Drawing.Size(19, 13)
+        Me.Lin_Lab_9.TabIndex = 32
+        Me.Lin_Lab_9.Text = "10"
+        '
+        'Lin_Lab_4
+        '
+        Me.Lin_Lab_4.AutoSize = True
+        Me.Lin_Lab_4.Location = New System.Drawing.Point(208, 107)
+        Me.Lin_Lab_4.Name = "Lin_Lab_4"
+        Me.Lin_Lab_4.Size = New System.Drawing.Size(13, 13)
+        Me.Lin_Lab_4.TabIndex = 15
+        Me.Lin_Lab_4.Text = "5"
+        '
+        'Lin_Lab_8
+        '
+        Me.Lin_Lab_8.AutoSize = True
+        Me.Lin_Lab_8.Location = New System.Drawing.Point(208, 187)
+        Me.Lin_Lab_8.Name = "Lin_Lab_8"
+        Me.Lin_Lab_8.Size = New System.Drawing.Size(13, 13)
+        Me.Lin_Lab_8.TabIndex = 31
+        Me.Lin_Lab_8.Text = "9"
+        '
+        'Lin_In_5
+        '
+        Me.Lin_In_5.Location = New System.Drawing.Point(228, 124)
+        Me.Lin_In_5.Name = "Lin_In_5"
+        Me.Lin_In_5.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_In_5.TabIndex = 84
+        Me.Lin_In_5.Text = "0.0"
+        '
+        'Lin_Out_9
+        '
+        Me.Lin_Out_9.Location = New System.Drawing.Point(288, 204)
+        Me.Lin_Out_9.Name = "Lin_Out_9"
+        Me.Lin_Out_9.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_Out_9.TabIndex = 93
+        Me.Lin_Out_9.Text = "0.0"
+        '
+        'Lin_Out_5
+        '
+        Me.Lin_Out_5.Location = New System.Drawing.Point(288, 124)
+        Me.Lin_Out_5.Name = "Lin_Out_5"
+        Me.Lin_Out_5.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_Out_5.TabIndex = 85
+        Me.Lin_Out_5.Text = "0.0"
+        '
+        'Lin_In_9
+        '
+        Me.Lin_In_9.Location = New System.Drawing.Point(228, 204)
+        Me.Lin_In_9.Name = "Lin_In_9"
+        Me.Lin_In_9.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_In_9.TabIndex = 92
+        Me.Lin_In_9.Text = "0.0"
+        '
+        'Lin_Lab_5
+        '
+        Me.Lin_Lab_5.AutoSize = True
+        Me.Lin_Lab_5.Location = New System.Drawing.Point(208, 127)
+        Me.Lin_Lab_5.Name = "Lin_Lab_5"
+        Me.Lin_Lab_5.Size = New System.Drawing.Size(13, 13)
+        Me.Lin_Lab_5.TabIndex = 18
+        Me.Lin_Lab_5.Text = "6"
+        '
+        'Lin_Out_8
+        '
+        Me.Lin_Out_8.Location = New System.Drawing.Point(288, 184)
+        Me.Lin_Out_8.Name = "Lin_Out_8"
+        Me.Lin_Out_8.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_Out_8.TabIndex = 91
+        Me.Lin_Out_8.Text = "0.0"
+        '
+        'Lin_In_6
+        '
+        Me.Lin_In_6.Location = New System.Drawing.Point(228, 144)
+        Me.Lin_In_6.Name = "Lin_In_6"
+        Me.Lin_In_6.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_In_6.TabIndex = 86
+        Me.Lin_In_6.Text = "0.0"
+        '
+        'Lin_In_8
+        '
+        Me.Lin_In_8.Location = New System.Drawing.Point(228, 184)
+        Me.Lin_In_8.Name = "Lin_In_8"
+        Me.Lin_In_8.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_In_8.TabIndex = 90
+        Me.Lin_In_8.Text = "0.0"
+        '
+        'Lin_Out_6
+        '
+        Me.Lin_Out_6.Location = New System.Drawing.Point(288, 144)
+        Me.Lin_Out_6.Name = "Lin_Out_6"
+        Me.Lin_Out_6.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_Out_6.TabIndex = 87
+        Me.Lin_Out_6.Text = "0.0"
+        '
+        'Lin_Lab_6
+        '
+        Me.Lin_Lab_6.AutoSize = True
+        Me.Lin_Lab_6.Location = New System.Drawing.Point(208, 147)
+        Me.Lin_Lab_6.Name = "Lin_Lab_6"
+        Me.Lin_Lab_6.Size = New System.Drawing.Size(13, 13)
+        Me.Lin_Lab_6.TabIndex = 21
+        Me.Lin_Lab_6.Text = "7"
+        '
+        'Lin_Lab_7
+        '
+        Me.Lin_Lab_7.AutoSize = True
+        Me.Lin_Lab_7.Location = New System.Drawing.Point(208, 167)
+        Me.Lin_Lab_7.Name = "Lin_Lab_7"
+        Me.Lin_Lab_7.Size = New System.Drawing.Size(13, 13)
+        Me.Lin_Lab_7.TabIndex = 30
+        Me.Lin_Lab_7.Text = "8"
+        '
+        'Lin_In_7
+        '
+        Me.Lin_In_7.Location = New System.Drawing.Point(228, 164)
+        Me.Lin_In_7.Name = "Lin_In_7"
+        Me.Lin_In_7.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_In_7.TabIndex = 88
+        Me.Lin_In_7.Text = "0.0"
+        '
+        'Lin_Out_7
+        '
+        Me.Lin_Out_7.Location = New System.Drawing.Point(288, 164)
+        Me.Lin_Out_7.Name = "Lin_Out_7"
+        Me.Lin_Out_7.Size = New System.Drawing.Size(54, 20)
+        Me.Lin_Out_7.TabIndex = 89
+        Me.Lin_Out_7.Text = "0.0"
+        '
+        'StatusStrip1
+        '
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel1, Me.ToolStripStatusLabel2})
+        Me.StatusStrip1.Location = New System.Drawing.Point(0, 489)
+        Me.StatusStrip1.Name = "StatusStrip1"
+        Me.StatusStrip1.Size = New System.Drawing.Size(806, 25)
+        Me.StatusStrip1.TabIndex = 4
+        Me.StatusStrip1.Text = "StatusStrip1"
+        '
+        'ToolStripStatusLabel1
+        '
+        Me.ToolStripStatusLabel1.Name = "ToolStripStatusLabel1"
+        Me.ToolStripStatusLabel1.Size = New System.Drawing.Size(87, 20)
+        Me.ToolStripStatusLabel1.Text = "APM Status:"
+        '
+        'ToolStripStatusLabel2
+        '
+        Me.ToolStripStatusLabel2.Name = "ToolStripStatusLabel2"
+        Me.ToolStripStatusLabel2.Size = New System.Drawing.Size(99, 20)
+        Me.ToolStripStatusLabel2.Text = "Disconnected"
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.APMToolStripMenuItem, Me.AboutToolStripMenuItem})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Size = New System.Drawing.Size(806, 28)
+        Me.MenuStrip1.TabIndex = 5
+        Me.MenuStrip1.Text = "MenuStrip1"
+        '
+        'FileToolStripMenuItem
+        '
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenToolStripMenuItem, Me.ToolStripSeparator2, Me.SaveToolStripMenuItem, Me.ToolStripSeparator5, Me.LoadFactoryDefaultsToolStripMenuItem, Me.ToolStripSeparator3, Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
+        Me.FileToolStripMenuItem.Size = New System.Drawing.Size(44, 24)
+        Me.FileToolStripMenuItem.Text = "&File"
+        '
+        'OpenToolStripMenuItem
+        '
+        Me.OpenToolStripMenuItem.Name = "OpenToolStripMenuItem"
+        Me.OpenToolStripMenuItem.Size = New System.Drawing.Size(236, 24)
+        Me.OpenToolStripMenuItem.Text = "&Open Configuration File"
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(233, 6)
+        '
+        'SaveToolStripMenuItem
+        '
+        Me.SaveToolStripMenuItem.Name = "SaveToolStripMenuItem"
+        Me.SaveToolStripMenuItem.Size = New System.Drawing.Size(236, 24)
+        Me.SaveToolStripMenuItem.Text = "&Save Configuration File"
+        '
+        'ToolStripSeparator5
+        '
+        Me.ToolStripSeparator5.Name = "ToolStripSeparator5"
+        Me.ToolStripSeparator5.Size = New System.Drawing.Size(233, 6)
+        '
+        'LoadFactoryDefaultsToolStripMenuItem
+        '
+        Me.LoadFactoryDefaultsToolStripMenuItem.Name = "LoadFactoryDefaultsToolStripMenuItem"
+        Me.LoadFactoryDefaultsToolStripMenuItem.Size = New System.Drawing.Size(236, 24)
+        Me.LoadFactoryDefaultsToolStripMenuItem.Text = "&Load Factory Defaults"
+        '
+        'ToolStripSeparator3
+        '
+        Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
+        Me.ToolStripSeparator3.Size = New System.Drawing.Size(233, 6)
+        '
+        'ExitToolStripMenuItem
+        '
+        Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
+        Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(236, 24)
+        Me.ExitToolStripMenuItem.Text = "E&xit"
+        '
+        'APMToolStripMenuItem
+        '
+        Me.APMToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LoadToolStripMenuItem, Me.ToolStripSeparator1, Me.SaveToolStripMenuItem1})
+        Me.APMToolStripMenuItem.Name = "APMToolStripMenuItem"
+        Me.APMToolStripMenuItem.Size = New System.Drawing.Size(52, 24)
+        Me.APMToolStripMenuItem.Text = "&APM"
+        '
+        'LoadToolStripMenuItem
+        '
+        Me.LoadToolStripMenuItem.Name = "LoadToolStripMenuItem"
+        Me.LoadToolStripMenuItem.Size = New System.Drawing.Size(284, 24)
+        Me.LoadToolStripMenuItem.Text = "&Read  Configuration From APM"
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(281, 6)
+        '
+        'SaveToolStripMenuItem1
+        '
+        Me.SaveToolStripMenuItem1.Name = "SaveToolStripMenuItem1"
+        Me.SaveToolStripMenuItem1.Size = New System.Drawing.Size(284, 24)
+        Me.SaveToolStripMenuItem1.Text = "&Write  Configuration To APM"
+        '
+        'AboutToolStripMenuItem
+        '
+        Me.AboutToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutDorderiaConfiguratorToolStripMenuItem1})
+        Me.AboutToolStripMenuItem.Name = "AboutToolStripMenuItem"
+        Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(62, 24)
+        Me.AboutToolStripMenuItem.Text = "Abo&ut"
+        '
+        'AboutDorderiaConfiguratorToolStripMenuItem1
+        '
+        Me.AboutDorderiaConfiguratorToolStripMenuItem1.Name = "AboutDorderiaConfiguratorToolStripMenuItem1"
+        Me.AboutDorderiaConfiguratorToolStripMenuItem1.Size = New System.Drawing.Size(242, 24)
+        Me.AboutDorderiaConfiguratorToolStripMenuItem1.Text = "&About APM Configurator"
+        '
+        'OpenFileDialog1
+        '
+        Me.OpenFileDialog1.FileName = "OpenFileDialog1"
+        '
+        'Form1
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(806, 514)
+        Me.Controls.Add(Me.StatusStrip1)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.Controls.Add(Me.TabControl1)
+        Me.Controls.Add(Me.Panel2)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MainMenuStrip = Me.MenuStrip1
+        Me.Name = "Form1"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Dorderia Temperature Meter APM Configurator"
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.GroupBox17.ResumeLayout(False)
+        Me.GroupBox17.PerformLayout()
+        Me.GroupBox20.ResumeLayout(False)
+        Me.GroupBox20.PerformLayout()
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox2.PerformLayout()
+        Me.GroupBox6.ResumeLayout(False)
+        Me.GroupBox6.PerformLayout()
+        Me.GroupBox19.ResumeLayout(False)
+        Me.GroupBox19.PerformLayout()
+        Me.GroupBox4.ResumeLayout(False)
+        Me.GroupBox4.PerformLayout()
+        CType(Me.TrackBar9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TrackBar8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TrackBar1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox3.ResumeLayout(False)
+        Me.GroupBox3.PerformLayout()
+        Me.TabControl1.ResumeLayout(False)
+        Me.TabPage1.ResumeLayout(False)
+        Me.TabPage1.PerformLayout()
+        Me.GroupBox9.ResumeLayout(False)
+        Me.GroupBox9.PerformLayout()
+        Me.GroupBox16.ResumeLayout(False)
+        Me.GroupBox16.PerformLayout()
+        Me.Panel11.ResumeLayout(False)
+        Me.Panel11.PerformLayout()
+        Me.Panel8.ResumeLayout(False)
+        Me.Panel8.PerformLayout()
+        CType(Me.TrackBar2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel4.ResumeLayout(False)
+        Me.Panel4.PerformLayout()
+        Me.Panel9.ResumeLayout(False)
+        Me.Panel9.PerformLayout()
+        Me.Panel3.ResumeLayout(False)
+        Me.Panel3.PerformLayout()
+        Me.Panel7.ResumeLayout(False)
+        Me.Panel7.PerformLayout()
+        Me.Panel6.ResumeLayout(False)
+        Me.Panel6.PerformLayout()
+        Me.GroupBox8.ResumeLayout(False)
+        Me.GroupBox8.PerformLayout()
+        Me.GroupBox7.ResumeLayout(False)
+        Me.GroupBox7.PerformLayout()
+        Me.TabPage2.ResumeLayout(False)
+        Me.TabPage2.PerformLayout()
+        Me.GroupBox10.ResumeLayout(False)
+        Me.GroupBox10.PerformLayout()
+        Me.GroupBox18.ResumeLayout(False)
+        Me.GroupBox18.PerformLayout()
+        Me.Panel10.ResumeLayout(False)
+        Me.Panel10.PerformLayout()
+        CType(Me.TrackBar3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        Me.Panel12.ResumeLayout(False)
+        Me.Panel12.PerformLayout()
+        Me.Panel13.ResumeLayout(False)
+        Me.Panel13.PerformLayout()
+        Me.GroupBox11.ResumeLayout(False)
+        Me.GroupBox11.PerformLayout()
+        Me.GroupBox12.ResumeLayout(False)
+        Me.GroupBox12.PerformLayout()
+        Me.TabPage4.ResumeLayout(False)
+        Me.TabPage4.PerformLayout()
+        Me.TabPage3.ResumeLayout(False)
+        Me.TabPage3.PerformLayout()
+        Me.GroupBox15.ResumeLayout(False)
+        Me.GroupBox15.PerformLayout()
+        CType(Me.TrackBar7, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox14.ResumeLayout(False)
+        Me.GroupBox14.PerformLayout()
+        CType(Me.TrackBar6, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox13.ResumeLayout(False)
+        Me.GroupBox13.PerformLayout()
+        CType(Me.TrackBar5, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox5.ResumeLayout(False)
+        Me.GroupBox5.PerformLayout()
+        CType(Me.TrackBar4, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TabPage5.ResumeLayout(False)
+        Me.TabPage5.PerformLayout()
+        CType(Me.TrackBar10, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.StatusStrip1.ResumeLayout(False)
+        Me.StatusStrip1.PerformLayout()
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+End Class

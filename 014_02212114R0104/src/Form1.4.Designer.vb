@@ -1,0 +1,54 @@
+Partial Class Form1
+  Inherits System.Windows.Forms.Form
+
+  Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+  Friend WithEvents LoadFactoryDefaultsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+  Friend WithEvents Lin_In_0 As Windows.Forms.TextBox
+  Friend WithEvents Lin_Out_0 As Windows.Forms.TextBox
+  Friend WithEvents Label66 As Windows.Forms.Label
+  Friend WithEvents Label65 As Windows.Forms.Label
+  Friend WithEvents Lin_Lab_19 As Windows.Forms.Label
+  Friend WithEvents Lin_Out_19 As Windows.Forms.TextBox
+  Friend WithEvents Lin_In_19 As Windows.Forms.TextBox
+  Friend WithEvents Lin_Lab_0 As Windows.Forms.Label
+  Friend WithEvents Lin_Out_3 As Windows.Forms.TextBox
+  Friend WithEvents Lin_In_3 As Windows.Forms.TextBox
+  Friend WithEvents Lin_Out_2 As Windows.Forms.TextBox
+  Friend WithEvents Lin_In_2 As Windows.Forms.TextBox
+  Friend WithEvents Lin_Out_1 As Windows.Forms.TextBox
+  Friend WithEvents Lin_In_1 As Windows.Forms.TextBox
+  Friend WithEvents Lin_Lab_18 As Windows.Forms.Label
+  Friend WithEvents Lin_Out_18 As Windows.Forms.TextBox
+  Friend WithEvents Lin_In_18 As Windows.Forms.TextBox
+  Friend WithEvents Lin_Lab_17 As Windows.Forms.Label
+  Friend WithEvents Lin_Out_17 As Windows.Forms.TextBox
+  Friend WithEvents Lin_In_17 As Windows.Forms.TextBox
+  Friend WithEvents Lin_Lab_16 As Windows.Forms.Label
+  Friend WithEvents Lin_Out_16 As Windows.Forms.TextBox
+  Friend WithEvents Lin_In_16 As Windows.Forms.TextBox
+  Friend WithEvents Lin_Lab_15 As Windows.Forms.Label
+  Friend WithEvents Lin_Lab_14 As Windows.Forms.Label
+  Friend WithEvents Lin_Lab_13 As Windows.Forms.Label
+  Friend WithEvents Lin_Out_15 As Windows.Forms.TextBox
+  Friend WithEvents Lin_In_15 As Windows.Forms.TextBox
+  Friend WithEvents Lin_Out_14 As Windows.Forms.TextBox
+  Friend WithEvents Lin_In_14 As Windows.Forms.TextBox
+  Friend WithEvents Lin_Out_13 As Windows.Forms.TextBox
+  Friend WithEvents Lin_In_13 As Windows.Forms.TextBox
+  Friend WithEvents Lin_Lab_12 As Windows.Forms.Label
+  Friend WithEvents Lin_Out_12 As Windows.Forms.TextBox
+  Friend WithEvents Lin_In_12 As Windows.Forms.TextBox
+  Friend WithEvents Lin_Lab_11 As Windows.Forms.Label
+  Friend WithEvents Lin_Out_11 As Windows.Forms.TextBox
+  Friend WithEvents Lin_In_11 As Windows.Forms.TextBox
+  Friend WithEvents Lin_Lab_10 As Windows.Forms.Label
+  Friend WithEvents Lin_Out_10 As Windows.Forms.TextBox
+  Friend WithEvents Lin_In_10 As Windows.Forms.TextBox
+  Friend WithEvents Lin_Lab_9 As Windows.Forms.Label
+  Friend WithEvents Lin_Lab_8 As Windows.Forms.Label
+  Friend WithEvents Lin_Lab_7 As Windows.Forms.Label
+  Friend WithEvents Lin_Out_9 As Windows.Forms.TextBox
+  Friend WithEvents Lin_In_9 As Windows.Forms.TextBox
+  Friend WithEvents Lin_Out_8 As Windows.Forms.TextBox
+End Class

@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lin_In_8 As TextBox
+    Friend WithEvents Lin_Out_7 As TextBox
+    Friend WithEvents Lin_In_7 As TextBox
+    Friend WithEvents Lin_Lab_6 As Label
+    Friend WithEvents Lin_Out_6 As TextBox
+    Friend WithEvents Lin_In_6 As TextBox
+    Friend WithEvents Lin_Lab_5 As Label
+    Friend WithEvents Lin_Out_5 As TextBox
+    Friend WithEvents Lin_In_5 As TextBox
+    Friend WithEvents Lin_Lab_4 As Label
+    Friend WithEvents Lin_Out_4 As TextBox
+    Friend WithEvents Lin_In_4 As TextBox
+    Friend WithEvents Lin_Lab_3 As Label
+    Friend WithEvents Lin_Lab_2 As Label
+    Friend WithEvents Lin_Lab_1 As Label
+    Friend WithEvents Label97 As Label
+    Friend WithEvents Label96 As Label
+    Friend WithEvents Label95 As Label
+    Friend WithEvents Label94 As Label
+    Friend WithEvents Label93 As Label
+    Friend WithEvents Label92 As Label
+    Friend WithEvents TrackBar10 As TrackBar
+    Friend WithEvents Panel5 As Panel
+    Friend WithEvents Label68 As Label
+    Friend WithEvents Label67 As Label
+    Friend WithEvents Label75 As Label
+    Friend WithEvents Label74 As Label
+    Friend WithEvents RadioButton13 As RadioButton
+    Friend WithEvents RadioButton14 As RadioButton
+    Friend WithEvents Label76 As Label
+    Friend WithEvents GroupBox17 As GroupBox
+    Friend WithEvents Preset4 As Button
+    Friend WithEvents Preset3 As Button
+    Friend WithEvents Preset2 As Button
+    Friend WithEvents Preset1 As Button
+    Friend WithEvents Label85 As Label
+    Friend WithEvents TextDefBut As Button
+    Friend WithEvents CheckBox10 As CheckBox
+    Friend WithEvents CheckBox9 As CheckBox
+    Friend WithEvents TextOp1But As Button
+    Friend WithEvents TextOp2But As Button
+    Friend WithEvents Label83 As Label
+    Friend WithEvents Label82 As Label
+    Friend WithEvents Label81 As Label
+    Friend WithEvents Label80 As Label
+    Friend WithEvents TextBox18 As TextBox
+    Friend WithEvents TextBox17 As TextBox
+    Friend WithEvents TextBox16 As TextBox
+    Friend WithEvents TextBox15 As TextBox
+    Friend WithEvents Panel4 As Panel
+    Friend WithEvents CheckBox11 As CheckBox
+    Friend WithEvents Panel8 As Panel
+    Friend WithEvents Panel11 As Panel
+End Class

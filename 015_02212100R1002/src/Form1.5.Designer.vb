@@ -1,0 +1,53 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabPageAlm As TabPage
+    Friend WithEvents GB_Alm_T As GroupBox
+    Friend WithEvents Lab_Alm_T_V_H_Value As Label
+    Friend WithEvents Label22 As Label
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label23 As Label
+    Friend WithEvents Label43 As Label
+    Friend WithEvents Label44 As Label
+    Friend WithEvents StatusStrip1 As StatusStrip
+    Friend WithEvents MenuStrip1 As MenuStrip
+    Friend WithEvents FileToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents OpenToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SaveToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents APMToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LoadToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents SaveToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents AboutDorderiaConfiguratorToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents GB_Resp_Bar As GroupBox
+    Friend WithEvents Label25 As Label
+    Friend WithEvents TabPageResponse As TabPage
+    Friend WithEvents ToolStripStatusLabel1 As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel2 As ToolStripStatusLabel
+    Friend WithEvents OpenFileDialog1 As OpenFileDialog
+    Friend WithEvents SaveFileDialog1 As SaveFileDialog
+    Friend WithEvents LB_Resp_Peak As Label
+    Friend WithEvents ToolStripSeparator2 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator3 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents ToolStripSeparator5 As ToolStripSeparator
+    Friend WithEvents LoadFactoryDefaultsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents TabPage_Display As TabPage
+    Friend WithEvents GB_Outputs_Range_1 As GroupBox
+    Friend WithEvents TB_Outputs_1_Range_20 As TextBox
+    Friend WithEvents TB_Outputs_1_Range_4 As TextBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents Lab_AO_R_4 As Label
+    Friend WithEvents LB_Outputs_Range_1 As Label
+    Friend WithEvents RB_Resp_B_VSlow As RadioButton
+    Friend WithEvents RB_Resp_B_Fast As RadioButton
+    Friend WithEvents RB_Resp_B_Medium As RadioButton
+    Friend WithEvents RB_Resp_B_Slow As RadioButton
+    Friend WithEvents GB_Resp_Digit As GroupBox
+    Friend WithEvents RB_Resp_Alm_VSlow As RadioButton
+    Friend WithEvents RB_Resp_Alm_Fast As RadioButton
+    Friend WithEvents RB_Resp_Alm_Medium As RadioButton
+    Friend WithEvents RB_Resp_Alm_Slow As RadioButton
+    Friend WithEvents RB_Resp_D_Vslow As RadioButton
+End Class

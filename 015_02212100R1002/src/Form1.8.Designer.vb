@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lin_Out_7 As TextBox
+    Friend WithEvents Lin_Lab_19 As Label
+    Friend WithEvents Lin_In_7 As TextBox
+    Friend WithEvents Lin_In_16 As TextBox
+    Friend WithEvents Lin_Lab_7 As Label
+    Friend WithEvents Lin_Lab_15 As Label
+    Friend WithEvents Lin_Lab_6 As Label
+    Friend WithEvents Lin_Out_0 As TextBox
+    Friend WithEvents Lin_Out_6 As TextBox
+    Friend WithEvents Lin_Lab_14 As Label
+    Friend WithEvents Lin_In_8 As TextBox
+    Friend WithEvents Lin_Lab_13 As Label
+    Friend WithEvents Lin_In_6 As TextBox
+    Friend WithEvents Lin_Out_15 As TextBox
+    Friend WithEvents Lin_Out_8 As TextBox
+    Friend WithEvents Lin_In_15 As TextBox
+    Friend WithEvents Lin_Lab_5 As Label
+    Friend WithEvents Lin_In_0 As TextBox
+    Friend WithEvents Lin_In_9 As TextBox
+    Friend WithEvents Lin_Out_14 As TextBox
+    Friend WithEvents Lin_Out_5 As TextBox
+    Friend WithEvents Label57 As Label
+    Friend WithEvents Lin_Out_9 As TextBox
+    Friend WithEvents Lin_In_14 As TextBox
+    Friend WithEvents Lin_In_5 As TextBox
+    Friend WithEvents Lin_Lab_8 As Label
+    Friend WithEvents Lin_Out_13 As TextBox
+    Friend WithEvents Lin_Lab_4 As Label
+    Friend WithEvents Lin_In_1 As TextBox
+    Friend WithEvents Lin_Lab_9 As Label
+    Friend WithEvents Lin_In_13 As TextBox
+    Friend WithEvents Lin_Out_4 As TextBox
+    Friend WithEvents Lin_Out_1 As TextBox
+    Friend WithEvents Lin_In_10 As TextBox
+    Friend WithEvents Lin_Lab_12 As Label
+    Friend WithEvents Lin_In_4 As TextBox
+    Friend WithEvents Lin_In_2 As TextBox
+    Friend WithEvents Lin_Out_10 As TextBox
+    Friend WithEvents Lin_Out_12 As TextBox
+    Friend WithEvents Lin_Lab_3 As Label
+    Friend WithEvents Lin_Out_2 As TextBox
+    Friend WithEvents Lin_Lab_10 As Label
+    Friend WithEvents Lin_In_12 As TextBox
+    Friend WithEvents Lin_Lab_2 As Label
+    Friend WithEvents Lin_In_3 As TextBox
+    Friend WithEvents Lin_In_11 As TextBox
+    Friend WithEvents Lin_Lab_11 As Label
+    Friend WithEvents Lin_Lab_1 As Label
+    Friend WithEvents Lin_Out_3 As TextBox
+    Friend WithEvents Lin_Out_11 As TextBox
+End Class
