@@ -11,7 +11,7 @@ Public Class EditMess
     ''' <summary>
     ''' Must run before the dialog is shown, since it binds the target label and sets the cursor.
     ''' </summary>
-    Sub EditInit(ByVal sender As Object, ByVal DefText As String)
+    Sub EditInit(ByVal sender As Object, Optional ByVal DefText As String = "")
         ' Dir returns "" when the file is absent, so the designer icon stays.
         If Dir(Form1.BrandInstallPath & "\Brand.Ico") <> "" Then
             Me.Icon = New System.Drawing.Icon(Form1.BrandInstallPath & "\Brand.Ico")

@@ -12,7 +12,7 @@ Partial Public Class Form1
     ''' default is used when its key is missing, so a first run works before anything has been
     ''' saved.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         '*************************************************************
@@ -374,7 +374,7 @@ Partial Public Class Form1
         APM_M2.APM_M2_Cal_Text() '' Asign Size To Gage
 
     End Sub
-    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         Dim Mess As String
         Mess = "DeviceSelector.exe"
         ' Dir with a bare name resolves against the current directory, not the install path. If it
@@ -383,7 +383,7 @@ Partial Public Class Form1
             Shell(Mess, AppWinStyle.NormalFocus)
         End If
     End Sub
-    Private Sub Form1_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub Form1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         Try
             ' Errors during shutdown are shown and then rethrown, not swallowed.
             Shutdown()

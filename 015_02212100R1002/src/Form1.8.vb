@@ -19,7 +19,12 @@ Partial Public Class Form1
     Public Shared ApmDeviceDetected As Boolean
     Public Shared ApmDeviceProductFirmware As String
     Public Shared BrandProdCodeName As String
-    Public Shared DevCalImage() As Byte
+    Public Shared DevCalImage(255) As Byte
+    Public Shared DevMemImgWorking(1023) As Byte
+    Public Shared DevMemImgStored(1023) As Byte
+    Public Shared DevMemImgWorkingAlarm(279) As Byte
+    Public Shared AlarmNumber As Integer
+    Public Shared ModbusInBuffer() As Byte
 
     ''' <summary>
     ''' Recolours the trigger value boxes. A box that breaks the required order gets white text on
