@@ -224,32 +224,6 @@ Partial Module Functions
 
     End Sub
 
-    ''' <summary>
-    ''' Compares all 512 bytes and returns False at the first mismatch. Both arrays must hold at
-    ''' least 512 elements.
-    ''' </summary>
-    Public Function IsWorkingSameAsStored() As Boolean
-        Dim LC As Short
-
-        For LC = 0 To 511
-            If Form1.DevMemImgWorking(LC) <> Form1.DevMemImgStored(LC) Then
-                IsWorkingSameAsStored = False
-                Exit Function
-            End If
-        Next LC
-        IsWorkingSameAsStored = True
-    End Function
-
-    ''' <summary>
-    ''' Overwrites every byte, so IsWorkingSameAsStored returns True afterwards.
-    ''' </summary>
-    Public Sub CopyWorkingToStored()
-        Dim LC As Short
-        For LC = 0 To 511
-            Form1.DevMemImgStored(LC) = Form1.DevMemImgWorking(LC)
-        Next LC
-    End Sub
-
     Public Sub CopyStoredToWorking()
         Dim LC As Short
 
