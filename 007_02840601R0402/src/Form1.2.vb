@@ -11,7 +11,7 @@ Imports System.Text
 Partial Public Class Form1
 
 
-    Private Sub CtrlB_Cal_LoadCal_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CtrlB_Cal_LoadCal_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CtrlB_Cal_LoadCal.Click
         Dim FilePath As String
         Dim FileName As String
 
@@ -79,7 +79,39 @@ Partial Public Class Form1
         MyFile.Close()
     End Sub
 
-    Private Sub EnableFullConfiguratorToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    ''' <summary>
+    ''' Shows DevCalImage in the calibration boxes. The image holds the metering chip's 16-bit
+    ''' registers, low byte first, in the tab's column order from byte 0: the 3CT volt and amp
+    ''' scales and offsets, the 1CT ones, the power offsets, energy gains and phase angles, then the
+    ''' fundamental power gains and offsets. The volt and amp scales are unsigned, the others two's
+    ''' complement. DAC scale and offset are 4-byte floats at 500 and 504; bytes 511 down to 508 are
+    ''' the serial number, in hex.
+    ''' </summary>
+    Private Sub TransferCalDataFromMemoryToForm()
+        Dim Registers() As TextBox = {TB_Cal_AC_UgainA, TB_Cal_AC_UoffsetA, TB_Cal_AC_UgainB, TB_Cal_AC_UoffsetB, TB_Cal_AC_UgainC, TB_Cal_AC_UoffsetC,
+            TB_Cal_AC_IgainA, TB_Cal_AC_IoffsetA, TB_Cal_AC_IgainB, TB_Cal_AC_IoffsetB, TB_Cal_AC_IgainC, TB_Cal_AC_IoffsetC,
+            TB_Cal_AC_UgainAltA, TB_Cal_AC_UoffsetAltA, TB_Cal_AC_UgainAltB, TB_Cal_AC_UoffsetAltB, TB_Cal_AC_UgainAltC, TB_Cal_AC_UoffsetAltC,
+            TB_Cal_AC_IgainAltA, TB_Cal_AC_IoffsetAltA, TB_Cal_AC_IgainAltB, TB_Cal_AC_IoffsetAltB, TB_Cal_AC_IgainAltC, TB_Cal_AC_IoffsetAltC,
+            TB_Cal_AC_PoffsetA, TB_Cal_AC_QoffsetA, TB_Cal_AC_PoffsetB, TB_Cal_AC_QoffsetB, TB_Cal_AC_PoffsetC, TB_Cal_AC_QoffsetC,
+            TB_Cal_AC_GainA, TB_Cal_AC_PhiA, TB_Cal_AC_GainB, TB_Cal_AC_PhiB, TB_Cal_AC_GainC, TB_Cal_AC_PhiC,
+            TB_Cal_AC_PgainAF, TB_Cal_AC_PoffsetAF, TB_Cal_AC_PgainBF, TB_Cal_AC_PoffsetBF, TB_Cal_AC_PgainCF, TB_Cal_AC_PoffsetCF}
+        Dim Index As Integer
+        Dim SgnVal As Long
+
+        For Index = 0 To Registers.Length - 1
+            SgnVal = DevCalImage(Index * 2 + 1) * 256 + DevCalImage(Index * 2)
+            If SgnVal > 32767 And Not Registers(Index).Name Like "TB_Cal_AC_[UI]gain*" Then SgnVal = SgnVal - 65536
+            Registers(Index).Text = Format(SgnVal, "###0")
+        Next
+        TB_Cal_M_DACS.Text = Convert_Array_To_Double(DevCalImage, 500)
+        TB_Cal_M_DACO.Text = Convert_Array_To_Double(DevCalImage, 504)
+        TB_Cal_M_SN1.Text = Strings.Right("00" & Hex(DevCalImage(511)), 2)
+        TB_Cal_M_SN2.Text = Strings.Right("00" & Hex(DevCalImage(510)), 2)
+        TB_Cal_M_SN3.Text = Strings.Right("00" & Hex(DevCalImage(509)), 2)
+        TB_Cal_M_SN4.Text = Strings.Right("00" & Hex(DevCalImage(508)), 2)
+    End Sub
+
+    Private Sub EnableFullConfiguratorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EnableFullConfiguratorToolStripMenuItem.Click
         If EnableFullConfiguratorToolStripMenuItem.Checked Then
             EnableFullConfiguratorToolStripMenuItemCheckedIsTrue()
             ' Stored as the text "True" or "False". Whatever reads it back must compare against
@@ -123,7 +155,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CtrlB_Cal_Ram2Rom_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CtrlB_Cal_Ram2Rom_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CtrlB_Cal_Ram2Rom.Click
         Dim Buffer(0 To 64) As Byte
 
 
@@ -143,7 +175,7 @@ Partial Public Class Form1
     ''' AlarmNumber must still hold the previous tab's index when the form is saved. Changing it
     ''' first would write the edits into the newly selected alarm.
     ''' </summary>
-    Private Sub TC_Alm_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub TC_Alm_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TC_Alm.SelectedIndexChanged
 
         'Transfer Form Data for previous alarm into Device Memory Image Working Array
         TransferFormToDevMemImgWorkingAlarm(AlarmNumber)
@@ -155,18 +187,18 @@ Partial Public Class Form1
         TransferDevMemImgWorkingToFormAlarm(AlarmNumber)
     End Sub
 
-    Private Sub TabPageModbusReg_Enter(sender As Object, e As EventArgs)
+    Private Sub TabPageModbusReg_Enter(sender As Object, e As EventArgs) Handles TabPageModbusReg.Enter
         ' Entering the tab always begins at port setup, whatever mode was left when polling last
         ' stopped.
         TimerMode = 0
         Timer1.Enabled = True
     End Sub
 
-    Private Sub TabPageModbusReg_Leave(sender As Object, e As EventArgs)
+    Private Sub TabPageModbusReg_Leave(sender As Object, e As EventArgs) Handles TabPageModbusReg.Leave
         Timer1.Enabled = False
     End Sub
 
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ' Polling state machine. Mode 0 opens the port and requests registers. Mode 1 waits one
         ' tick. Mode 2 shows the registers and requests coils. Mode 3 shows the alarms and starts
         ' over. The timer is stopped while a tick runs and restarted at RestartTimer. Exit Select

@@ -13,8 +13,38 @@ Partial Public Class Form1
     ''' <summary>
     ''' Working copy of the unit's configuration memory, moved between the form, files and the unit.
     ''' </summary>
-    Public Shared DevMemImgWorking As Byte()
+    Public Shared DevMemImgWorking(511) As Byte
     Public Shared DevMemImgDefault As Byte()
+    Public Shared DevMemImgStored(511) As Byte
+    Public Shared DevMemImgWorkingAlarm(511) As Byte
+    Public Shared DevCalImage(511) As Byte
+    Public Shared AlarmNumber As Integer
+    Public Shared Brand, BrandProdFamilyName, BrandWebSite, BrandPath, BrandInstallPath As String
+    Public Shared ApmDevicePathName, ApmDeviceManufacturer, ApmDeviceProductName, ApmDeviceProductFirmware As String
+    ''' <summary>Set once Form1 is loaded: handlers that reach Form1 through the modules wait for it.</summary>
+    Public FormConstructionFinished As Boolean
+
+    ''' <summary>
+    ''' Modbus diagnostics polling: Timer1's step, the request sent and the reply read (a Modbus RTU
+    ''' frame is at most 256 bytes), and the input registers asked for, 2 per parameter.
+    ''' </summary>
+    Public Shared TimerMode As Integer
+    Public Shared ModbusOutBuffer As String
+    Public Shared ModbusInBuffer(255) As Byte
+    Public Shared ModbusRegistersSupported As Integer
+
+    ''' <summary>USB command codes and option counts (see Func_WriteAPM).</summary>
+    Enum reldat As Byte
+        GetConfigInfo = 22
+        ActivateConfig = 23
+    End Enum
+    Enum relrpt As Byte
+        SetCnfg = 21
+    End Enum
+    Enum pkttyp As Byte
+        GetData = 3
+        SetData = 35
+    End Enum
 
     Friend WithEvents OpenFileDialog1 As OpenFileDialog
     Friend WithEvents SaveFileDialog1 As SaveFileDialog
@@ -84,7 +114,7 @@ Partial Public Class Form1
 
             ' A blank or unset Tag means no log file is open yet, so a new file is named and its
             ' header row written; later calls reuse the path kept in Tag.
-            If RTrim(CB_ModbusReg_Log.Tag = "") Then
+            If RTrim(CB_ModbusReg_Log.Tag) = "" Then
 
                 ' The file goes in My Documents and is named from the time logging started, in the
                 ' pattern yyyy-MMM-dd hh-mm-ss.csv.
@@ -268,7 +298,7 @@ Partial Public Class Form1
     ''' Loads a configuration file and then writes it to the unit; the unit is not written if the
     ''' file step is cancelled.
     ''' </summary>
-    Private Sub Btn_ReadFile_WriteAPM_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_ReadFile_WriteAPM_Click(sender As Object, e As EventArgs) Handles Btn_ReadFile_WriteAPM.Click
 
         Dim Func_Completed As Boolean
         Func_Completed = True
@@ -292,7 +322,7 @@ Partial Public Class Form1
     ''' Reads the unit and saves the result to a file; no file dialog is shown if the unit is not
     ''' connected.
     ''' </summary>
-    Private Sub Btn_ReadAPM_WriteFile_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_ReadAPM_WriteFile_Click(sender As Object, e As EventArgs) Handles Btn_ReadAPM_WriteFile.Click
 
         Dim Func_Completed As Boolean
         Func_Completed = True
@@ -313,7 +343,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Btn_RestoreAPM_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_RestoreAPM_Click(sender As Object, e As EventArgs) Handles Btn_RestoreAPM.Click
 
         Dim VarB_Chk As UInt16
         Dim Func_Completed As Boolean
@@ -344,7 +374,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub Btn_ReadFile_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_ReadFile_Click(sender As Object, e As EventArgs) Handles Btn_ReadFile.Click
 
         Dim VarB_Chk As Boolean
 
@@ -415,7 +445,7 @@ Partial Public Class Form1
 
     End Function
 
-    Private Sub Btn_WriteFile_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_WriteFile_Click(sender As Object, e As EventArgs) Handles Btn_WriteFile.Click
 
         TransferFormToDevMemImgWorking()
 
@@ -424,7 +454,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub CB_Alm_1_D_Enable_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CB_Alm_1_D_Enable_CheckedChanged(sender As Object, e As EventArgs) Handles CB_Alm_1_D_Enable.CheckedChanged
 
         ' The alarm's control panel can be edited only while the alarm is enabled.
         If (CB_Alm_1_D_Enable.Checked) Then
@@ -435,7 +465,22 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub TB_Alm_1_D_Activate_TextChanged(sender As Object, e As EventArgs)
+    ''' <summary>
+    ''' The alarm message and its Edit button can be used only while the message is shown.
+    ''' </summary>
+    Private Sub CB_Alm_1_A_Mess_Enab_CheckedChanged(sender As Object, e As EventArgs) Handles CB_Alm_1_A_Mess_Enab.CheckedChanged
+        Lab_Alm_1_A_Mess_Text.Enabled = CB_Alm_1_A_Mess_Enab.Checked
+        CtrlB_Alm_1_A_Mess_Edit.Enabled = CB_Alm_1_A_Mess_Enab.Checked
+    End Sub
+
+    Private Sub CtrlB_Alm_1_A_Mess_Edit_Click(sender As Object, e As EventArgs) Handles CtrlB_Alm_1_A_Mess_Edit.Click, Lab_Alm_1_A_Mess_Text.Click
+        EditMess.Visible = True
+        EditMess.Enabled = True
+        EditMess.Focus()
+        EditMess.EditInit(Lab_Alm_1_A_Mess_Text)
+    End Sub
+
+    Private Sub TB_Alm_1_D_Activate_TextChanged(sender As Object, e As EventArgs) Handles TB_Alm_1_D_Activate.TextChanged
 
         Dim Varn As Object
 
@@ -512,7 +557,7 @@ Partial Public Class Form1
 
     End Function
 
-    Private Sub Btn_ReadAPM_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_ReadAPM_Click(sender As Object, e As EventArgs) Handles Btn_ReadAPM.Click
 
         Func_ReadAPM()
 
@@ -531,7 +576,7 @@ Partial Public Class Form1
 
     End Function
 
-    Private Sub Btn_WriteAPM_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_WriteAPM_Click(sender As Object, e As EventArgs) Handles Btn_WriteAPM.Click
 
         TransferFormToDevMemImgWorking()
         Func_WriteAPM()

@@ -8,11 +8,6 @@ Partial Module Functions
 
 #Region "Global Constant Declarations"
 
-    ''' <summary>
-    ''' This is the SetupDiGetClassDevs flag for listing devices that expose an interface of the
-    ''' given class.
-    ''' </summary>
-    Friend Const DIGCF_DEVICEINTERFACE As Integer = 16
 
 #End Region
     Public Sub GoLoadDefaults()
@@ -214,11 +209,16 @@ Partial Module Functions
         Form1.DevMemImgWorking(73) = 1
         Form1.DevMemImgWorking(74) = 0
 
+        ' "Reset PD to Defaults" sends this factory image.
+        Form1.DevMemImgDefault = Form1.DevMemImgWorking.Clone()
+
     End Sub
     Public Sub UpdateScrollBarValues()
 
         Form1.Lab_Gen_Intensity.Text = Format(Form1.Track_Gen_Intensity.Value, "") & "%"
         Form1.Lab_Gen_Alarm_Intensity.Text = Format(Form1.Track_Gen_Alarm_Intensity.Value, "") & "%"
+        ' The alarm hysteresis slider counts tenths of a percent.
+        Form1.Lab_Alm_1_T_V_H_Value.Text = Format(Form1.Track_Alm_1_T_V_H_Value.Value / 10, "") + "%"
 
     End Sub
 

@@ -7,7 +7,7 @@ Imports Microsoft.Win32
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs)
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Brand = GetSetting("DeviceSelector", "Brand", "Name", "Dorderia")
         BrandProdFamilyName = GetSetting("DeviceSelector", "Brand", "ProdFamilyName", "APM")
         BrandProdCodeName = GetSetting("DeviceSelector", "Brand", "ProdCodeName", "APM")
@@ -17,8 +17,8 @@ Partial Public Class Form1
 
         Text = Brand + " Micro Meter (Custom with Outputs) " & BrandProdFamilyName & " Configurator"
         APMToolStripMenuItem.Text = BrandProdFamilyName
-        LoadToolStripMenuItem.Text = "&Read  Configuration From " & BrandProdFamilyName
-        SaveToolStripMenuItem1.Text = "&Write  Configuration To " & BrandProdFamilyName
+        Btn_ReadAPM.Text = "&Read  Configuration From " & BrandProdFamilyName
+        Btn_WriteAPM.Text = "&Write  Configuration To " & BrandProdFamilyName
         AboutDorderiaConfiguratorToolStripMenuItem1.Text = "&About " + BrandProdFamilyName + " Configurator"
         ToolStripStatusLabel1.Text = BrandProdFamilyName + " Status:"
 
@@ -100,24 +100,24 @@ Partial Public Class Form1
                 GroupBox6.Height = 70
                 GroupBox10.Height = 70
                 GroupBox16.Height = 70
-                CB_Gen_Dout_1_Latch.Visible = False
-                CB_Gen_Dout_2_Latch.Visible = False
-                CB_Gen_Dout_3_Latch.Visible = False
         End Select
         ' Reads characters 12 and 13 of the firmware ID as a number, padding first so Mid$ always
         ' has them. With the default "027929-01" those characters are blanks, Val gives 0, and the
-        ' Modbus parameter 44 field is hidden.
+        ' Modbus parameter 44 field is hidden; Timer1 then asks for 88 registers (parameters 0 to 43).
         If Val(Mid$(ApmDeviceProductFirmware & "                ", 12, 2)) < 5.0 Then
             TB_ModbusReg_Param_44.Visible = False
             Label211.Visible = False
             Label8.Visible = False
+            ModbusRegistersSupported = 88
+        Else
+            ModbusRegistersSupported = 90
         End If
 
         ScanCommPorts()
 
     End Sub
 
-    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         Dim strAppNameWithExt As String
         strAppNameWithExt = "DeviceSelector.exe"
         ' Dir$ looks for the selector in the current working directory. It is started only when
@@ -125,7 +125,7 @@ Partial Public Class Form1
         If Dir$(strAppNameWithExt) <> "" Then Shell(strAppNameWithExt, AppWinStyle.NormalFocus)
     End Sub
 
-    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         Try
             ' Errors during shutdown are shown and then rethrown, not swallowed.
             Shutdown()
@@ -141,17 +141,17 @@ Partial Public Class Form1
 
         Info.Visible = True
     End Sub
-    Private Sub AllTrackBars_Scroll(sender As Object, e As EventArgs)
+    Private Sub AllTrackBars_Scroll(sender As Object, e As EventArgs) Handles Track_Gen_Intensity.Scroll, Track_Gen_Alarm_Intensity.Scroll, Track_Alm_1_T_V_H_Value.Scroll
         UpdateScrollBarValues()
     End Sub
 
-    Private Sub AboutDorderiaConfiguratorToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub AboutDorderiaConfiguratorToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles AboutDorderiaConfiguratorToolStripMenuItem1.Click
         Me.Enabled = False
         Info.Visible = True
 
     End Sub
 
-    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
         ' Closes without asking when Working matches Stored. Otherwise it closes only if the user
         ' does not cancel.
         If IsWorkingSameAsStored() OrElse MsgBox("Changes have been made, Exit?", MsgBoxStyle.OkCancel, "Confirm") <> MsgBoxResult.Cancel Then Close()
@@ -350,7 +350,7 @@ Partial Public Class Form1
         GoSaveConfigurationData(DirName, fileName)
     End Sub
 
-    Private Sub LoadFactoryDefaultsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub LoadFactoryDefaultsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LoadFactoryDefaultsToolStripMenuItem.Click
         TransferFormToDevMemImgWorking()  'read the form screen values into _Working
         ' Same change check as opening a file: the screen is captured first, then the user may
         ' cancel.
@@ -427,7 +427,7 @@ Partial Public Class Form1
 
     End Sub
 #Region "System Config command click routines"
-    Private Sub RB_Gen_Net_1_Phase_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RB_Gen_Net_1_Phase_CheckedChanged(sender As Object, e As EventArgs) Handles RB_Gen_Net_1_Phase.CheckedChanged, RB_Gen_Net_2_Phase.CheckedChanged, RB_Gen_Net_3_Phase.CheckedChanged
         Phase_Selection()
     End Sub
 
@@ -435,15 +435,16 @@ Partial Public Class Form1
 
 #Region "Parameters click routines"
 
-    Private Sub RB_Param_PDC_Units_CheckedChanged(sender As Object, e As EventArgs)
-        RB_Param_PDC_Units_Update()
+    Private Sub RB_Param_PDC_Units_CheckedChanged(sender As Object, e As EventArgs) Handles RB_Param_PDC_Units_MVLL.CheckedChanged, RB_Param_PDC_Units_VLL.CheckedChanged, RB_Param_PDC_Units_KVLL.CheckedChanged, RB_Param_PDC_Units_MVLN.CheckedChanged, RB_Param_PDC_Units_VLN.CheckedChanged, RB_Param_PDC_Units_KVLN.CheckedChanged, RB_Param_PDC_Units_MA.CheckedChanged, RB_Param_PDC_Units_A.CheckedChanged, RB_Param_PDC_Units_KA.CheckedChanged, RB_Param_PDC_Units_MW.CheckedChanged, RB_Param_PDC_Units_W.CheckedChanged, RB_Param_PDC_Units_KW.CheckedChanged, RB_Param_PDC_Units_MVA.CheckedChanged, RB_Param_PDC_Units_VA.CheckedChanged, RB_Param_PDC_Units_KVA.CheckedChanged, RB_Param_PDC_Units_MVAR.CheckedChanged, RB_Param_PDC_Units_VAR.CheckedChanged, RB_Param_PDC_Units_KVAR.CheckedChanged, RB_Param_PDC_Units_TW.CheckedChanged, RB_Param_PDC_Units_TVA.CheckedChanged, RB_Param_PDC_Units_TVAr.CheckedChanged
+        ' The designer checks a unit before Form1 exists; the labels are set at load.
+        If FormConstructionFinished Then RB_Param_PDC_Units_Update()
     End Sub
 
 #End Region 'end of Parameters command click routines
 
 #Region "Analog Input click routines"
 
-    Private Sub RB_AI_PS_Source_Changed(sender As Object, e As EventArgs)
+    Private Sub RB_AI_PS_Source_Changed(sender As Object, e As EventArgs) Handles RB_AI_PS_VLL.CheckedChanged, RB_AI_PS_VLN.CheckedChanged, RB_AI_PS_A.CheckedChanged, RB_AI_PS_W.CheckedChanged, RB_AI_PS_VA.CheckedChanged, RB_AI_PS_VAR.CheckedChanged, RB_AI_PS_HP.CheckedChanged
         Dim AI_ML_Units_Temp As String
 
         ' The prefix follows the scale chosen on the Parameters tab. For example, source W with kW
@@ -510,7 +511,7 @@ Partial Public Class Form1
 
 #Region "Analog Outputs click routines"
 
-    Private Sub RB_AO_OS_Source_Changed(sender As Object, e As EventArgs)
+    Private Sub RB_AO_OS_Source_Changed(sender As Object, e As EventArgs) Handles RB_AO_OS_F.CheckedChanged, RB_AO_OS_VLL.CheckedChanged, RB_AO_OS_VLN.CheckedChanged, RB_AO_OS_A.CheckedChanged, RB_AO_OS_W.CheckedChanged, RB_AO_OS_VA.CheckedChanged, RB_AO_OS_VAR.CheckedChanged, RB_AO_OS_PF.CheckedChanged, RB_AO_OS_VTHD.CheckedChanged, RB_AO_OS_ATHD.CheckedChanged, RB_AO_OS_ML.CheckedChanged, RB_AO_OS_HP.CheckedChanged
         Dim AO_ML_Units_Temp As String
 
         ' Frequency also serves as the fallback unit when no source is checked.

@@ -23,7 +23,6 @@ Partial Module Functions
     Friend Const GENERIC_READ As UInteger = &H80000000UI
     Friend Const GENERIC_WRITE As UInteger = &H40000000
     Friend Const DIGCF_PRESENT As Integer = &H2
-    Friend Const DIGCF_DEVICEINTERFACE As Integer = &H10
     Friend Const DEVICE_NOTIFY_WINDOW_HANDLE As Integer = &H0
     ''' <summary>
     ''' WAIT_OBJECT_0 and WAIT_TIMEOUT are return codes of WaitForSingleObject, tested in UsbDataIO.
@@ -32,17 +31,12 @@ Partial Module Functions
     Friend Const WAIT_TIMEOUT As Integer = &H102S
     ' WAIT_TIMEOUT (&H102) : the time-out interval elapsed, 
     'and the object's state is nonsignaled.
-    Dim readHandle As SafeFileHandle
-    Dim writeHandle As SafeFileHandle
     ''' <summary>
     ''' FrmMy's window handle is the recipient registered for device notifications.
     ''' </summary>
     Friend FrmMy As Form1
 
-    Dim hidHandle As SafeFileHandle
-    Dim deviceNotificationHandle As IntPtr
     Dim exclusiveAccess As Boolean
-    Public Capabilities As HIDP_CAPS
     ''' <summary>
     ''' FindTheHid only accepts a device whose attributes match both of these IDs.
     ''' </summary>
@@ -149,8 +143,8 @@ Partial Module Functions
                     Form1.lstResults.Items.Add("My device attached.")
                     Form1.ToolStripStatusLabel2.Text = "Connected"
                     Form1.ApmDeviceDetected = True
-                    Form1.LoadToolStripMenuItem.Enabled = True
-                    Form1.SaveToolStripMenuItem1.Enabled = True
+                    Form1.Btn_ReadAPM.Enabled = True
+                    Form1.Btn_WriteAPM.Enabled = True
                     GetApmInfo()
                 End If
             ElseIf m.WParam.ToInt64 = DBT_DEVICEREMOVECOMPLETE Then
@@ -159,8 +153,8 @@ Partial Module Functions
                     Form1.lstResults.Items.Add("My device removed.")
                     Form1.ToolStripStatusLabel2.Text = "Disconnected"
                     Form1.ApmDeviceDetected = False
-                    Form1.LoadToolStripMenuItem.Enabled = False
-                    Form1.SaveToolStripMenuItem1.Enabled = False
+                    Form1.Btn_ReadAPM.Enabled = False
+                    Form1.Btn_WriteAPM.Enabled = False
                     Form1.ApmDeviceManufacturer = ""
                     Form1.ApmDeviceProductName = ""
                     Form1.ApmDeviceProductFirmware = ""
@@ -446,8 +440,8 @@ Partial Module Functions
         Try
             Form1.ApmDeviceDetected = False
             Form1.ToolStripStatusLabel2.Text = "Disconnected"
-            Form1.LoadToolStripMenuItem.Enabled = False
-            Form1.SaveToolStripMenuItem1.Enabled = False
+            Form1.Btn_ReadAPM.Enabled = False
+            Form1.Btn_WriteAPM.Enabled = False
             Dim myGuid As Guid
             ' Request to receive a notification about change in the HID interface.
             HidD_GetHidGuid(myGuid)
@@ -504,8 +498,8 @@ Partial Module Functions
                     ' matching interface triggers GetApmInfo.
                     If Form1.ApmDevicePathName = strSysName Then
                         Form1.ApmDeviceDetected = True
-                        Form1.LoadToolStripMenuItem.Enabled = True
-                        Form1.SaveToolStripMenuItem1.Enabled = True
+                        Form1.Btn_ReadAPM.Enabled = True
+                        Form1.Btn_WriteAPM.Enabled = True
                         GetApmInfo()
                     End If
 
@@ -536,73 +530,6 @@ Partial Module Functions
         Catch ex As Exception
             DisplayException("RegisterMyApm", ex)
             Throw
-        End Try
-    End Function
-    ''' <summary>
-    ''' Fills devicePathName in enumeration order and returns True if at least one interface was
-    ''' found. The array must be longer than the number of interfaces.
-    ''' </summary>
-    Friend Function FindDeviceFromGuid(ByVal myGuid As Guid, ByRef devicePathName() As String) As Boolean
-        Dim deviceInfoSet As IntPtr
-        Dim detailDataBuffer As IntPtr
-        Try
-            Dim deviceInterfaceData As SP_DEVICE_INTERFACE_DATA
-            Dim RequiredSize As Int32
-            ' This local only records that some interface was found. It is not the form's flag of
-            ' the same name.
-            Dim ApmDeviceDetected As Boolean
-            Dim MemberIndex As Int32
-            Dim Result As Boolean
-
-            'Get a handle to a device information set for all detected devices.
-            deviceInfoSet = SetupDiGetClassDevs(myGuid, IntPtr.Zero, IntPtr.Zero, DIGCF_PRESENT Or DIGCF_DEVICEINTERFACE)
-            ApmDeviceDetected = False
-            MemberIndex = 0
-            deviceInterfaceData.cbSize = Marshal.SizeOf(deviceInterfaceData)
-
-            Do
-                ' Call SetupDiEnumDeviceInterfaces to get device interface information for each device in the 
-                ' information set obtained by SetupDiGetClassDevs. Starts with dwIndex = 0 and increments until the function returns false.
-                Result = SetupDiEnumDeviceInterfaces(deviceInfoSet, IntPtr.Zero, myGuid, MemberIndex, deviceInterfaceData)
-                ' SetupDiEnumDeviceInterfaces returns False when MemberIndex passes the last
-                ' interface, which ends the loop.
-                If Not Result Then Exit Do
-
-                ' SetupDiGetDeviceInterfaceDetail expects a reference to the interface
-                ' data returned from SetupDiEnumDeviceInterface. Call the function with 
-                ' your required buffer length and IntPtr.Zero as the output buffer.
-                'Returns an error because the buffer is too small but provides RequiredSize 
-                'for the device path name.
-                SetupDiGetDeviceInterfaceDetail(deviceInfoSet, deviceInterfaceData, IntPtr.Zero, 0, RequiredSize, IntPtr.Zero)
-                'Allocate memory for the SP_DEVICE_INTERFACE_DETAIL_DATA structure using the returned buffer size.
-                detailDataBuffer = Marshal.AllocHGlobal(RequiredSize)
-
-                ' Store cbSize in the first bytes of the array. The number of bytes varies with 32- and 64-bit systems. 
-                Marshal.WriteInt32(detailDataBuffer, CInt(Convert.ToInt64(IIf(IntPtr.Size = 4, 4 + Marshal.SystemDefaultCharSize, 8))))
-
-                ' Call SetupDiGetDeviceInterfaceDetail again. This time, pass a pointer to DetailDataBuffer and 
-                ' the returned required buffer size.
-                SetupDiGetDeviceInterfaceDetail(deviceInfoSet, deviceInterfaceData, detailDataBuffer, RequiredSize, RequiredSize, IntPtr.Zero)
-
-                ' Skip over cbsize (4 bytes) to get the address of the devicePathName.
-                Dim pdevicePathName As New IntPtr(detailDataBuffer.ToInt64 + 4)
-                ' Get the String containing the devicePathName.
-                devicePathName(MemberIndex) = Marshal.PtrToStringAuto(pdevicePathName)
-                ApmDeviceDetected = True
-                MemberIndex = MemberIndex + 1
-            Loop Until Result = False
-            Return ApmDeviceDetected
-        Catch ex As Exception
-            Throw
-        Finally
-
-            ' Free the memory allocated previously by AllocHGlobal.
-            If (detailDataBuffer <> IntPtr.Zero) Then
-                Marshal.FreeHGlobal(detailDataBuffer)
-            End If
-            If (deviceInfoSet <> IntPtr.Zero) Then
-                SetupDiDestroyDeviceInfoList(deviceInfoSet)
-            End If
         End Try
     End Function
 End Module
