@@ -9,6 +9,46 @@ namespace _022121_13_R01_04
     public partial class Form1 : System.Windows.Forms.Form
     {
         /// <summary>
+        /// The start: branding from the settings DeviceSelector keeps, the meter path from the
+        /// command line (started by hand: the last one DeviceSelector used), the meter found and
+        /// identified, then the factory defaults shown in the form.
+        /// </summary>
+        private void Form1_Load(object sender, EventArgs e)
+        {
+            Brand = Interaction.GetSetting("DeviceSelector", "Brand", "Name", "Dorderia");
+            BrandProdFamilyName = Interaction.GetSetting("DeviceSelector", "Brand", "ProdFamilyName", "APM");
+            BrandProdCodeName = Interaction.GetSetting("DeviceSelector", "Brand", "ProdCodeName", "APM");
+            BrandInstallPath = Interaction.GetSetting("DeviceSelector", "Brand", "InstallPath", Application.StartupPath);
+            Text = Brand + " Multi-Input Meter " + BrandProdFamilyName + " Configurator";
+            APMToolStripMenuItem.Text = BrandProdFamilyName;
+            LoadToolStripMenuItem.Text = "&Read  Configuration From " + BrandProdFamilyName;
+            SaveToolStripMenuItem1.Text = "&Write  Configuration To " + BrandProdFamilyName;
+            AboutDorderiaConfiguratorToolStripMenuItem1.Text = "&About " + BrandProdFamilyName + " Configurator";
+            ToolStripStatusLabel1.Text = BrandProdFamilyName + " Status:";
+            if (FileSystem.Dir(BrandInstallPath + @"\Brand.ico") != "")
+                Icon = new Icon(BrandInstallPath + @"\Brand.ico");
+
+            if (Interaction.Command() == "")
+            {
+                // Cancel ends the program.
+                if (Interaction.MsgBox("Program started manually, " + BrandProdFamilyName + " functions disabled", MsgBoxStyle.OkCancel, "Warning") == MsgBoxResult.Cancel)
+                {
+                    Close();
+                    ProjectData.EndApp();
+                }
+                ApmDevicePathName = Interaction.GetSetting("DeviceSelector", "Program", "Hid", @"\\?\hid#vid_04d8&pid_003f&mi_01#8&392214b3&0&0000#{4d1e55b2-f16f-11cf-88cb-001111000030}");
+            }
+            else
+            {
+                ApmDevicePathName = Interaction.Command();
+            }
+
+            Functions.RegisterMyApm();
+            Functions.GoLoadDefaults();
+            Functions.TransferDevMemImgWorkingToForm();
+        }
+
+        /// <summary>
         /// Polling of bootloader status runs only while the firmware tab has focus; entering the
         /// tab starts Timer2 and leaving it stops it.
         /// </summary>
@@ -542,6 +582,124 @@ namespace _022121_13_R01_04
             if (RecDat == null || RecDat[1] != 0X83)
             {
                 Interaction.MsgBox(BrandProdCodeName + " Ram 2 Rom Failed", MsgBoxStyle.OkOnly, "Error");
+            }
+        }
+
+        /// <summary>
+        /// The Modbus TCP tab polls the meter's network status while it is shown, as the firmware
+        /// tab polls the bootloader.
+        /// </summary>
+        private void TabPageModbusTcp_Enter(object sender, EventArgs e)
+        {
+            Timer1.Enabled = true;
+        }
+
+        private void TabPageModbusTcp_Leave(object sender, EventArgs e)
+        {
+            Timer1.Enabled = false;
+        }
+
+        private void Timer1_Tick(object sender, EventArgs e)
+        {
+            Functions.UpDateModBusInformation();
+        }
+
+        private void Track_Scale_NoDataPnts_Scroll(object sender, EventArgs e)
+        {
+            Functions.UpdateScrollBar10Values();
+        }
+
+        /// <summary>
+        /// Any edit in the linearisation table validates it again and redraws its graph.
+        /// </summary>
+        private void Lin_InOut_TextChanged(object sender, EventArgs e)
+        {
+            Functions.ValidateAndShowLinear();
+        }
+
+        /// <summary>
+        /// Draws the in/out table as a polyline scaled to fill Panel5. The scan of minimum and
+        /// maximum covers the first Track_Scale_NoDataPnts.Value rows, so the slider has to hold the current
+        /// row count before the panel repaints.
+        /// </summary>
+        private void Panel5_Paint(object sender, PaintEventArgs e)
+        {
+            // Nothing is drawn while Label74 is visible.
+            if (!Label74.Visible)
+            {
+                short pointCount;
+                short i;
+                short lastSegment;
+                short x1;
+                short x2;
+                short y1;
+                // Row 0 seeds both the minimum and the maximum, so the loop below starts at 1.
+                double maxIn = Functions.CDbl_Chk(((Control)FormActions.Get_Lin_In_Ref(0)).Text);
+                double minIn = maxIn;
+                double maxOut = Functions.CDbl_Chk(((Control)FormActions.Get_Lin_Out_Ref(0)).Text);
+                double minOut = maxOut;
+                pointCount = Convert.ToInt16(Track_Scale_NoDataPnts.Value);
+                short lastIndex = Convert.ToInt16(pointCount - 1);
+                i = 1;
+                // Inside this block an overflow in arithmetic or a narrowing cast throws, but the
+                // loop counters step in an unchecked context.
+                checked
+                {
+                    while (i <= lastIndex)
+                    {
+                        if (Functions.CDbl_Chk(((Control)FormActions.Get_Lin_In_Ref((byte)i)).Text) > maxIn)
+                        {
+                            maxIn = Functions.CDbl_Chk(((Control)FormActions.Get_Lin_In_Ref((byte)i)).Text);
+                        }
+
+                        if (Functions.CDbl_Chk(((Control)FormActions.Get_Lin_In_Ref((byte)i)).Text) < minIn)
+                        {
+                            minIn = Functions.CDbl_Chk(((Control)FormActions.Get_Lin_In_Ref((byte)i)).Text);
+                        }
+
+                        if (Functions.CDbl_Chk(((Control)FormActions.Get_Lin_Out_Ref((byte)i)).Text) > maxOut)
+                        {
+                            maxOut = Functions.CDbl_Chk(((Control)FormActions.Get_Lin_Out_Ref((byte)i)).Text);
+                        }
+
+                        if (Functions.CDbl_Chk(((Control)FormActions.Get_Lin_Out_Ref((byte)i)).Text) < minOut)
+                        {
+                            minOut = Functions.CDbl_Chk(((Control)FormActions.Get_Lin_Out_Ref((byte)i)).Text);
+                        }
+
+                        i = (short)unchecked(i + 1);
+                    }
+
+                    // When every output is the same the scale would divide by zero, so a flat line
+                    // across the middle is drawn instead. The same guard is not applied to the
+                    // inputs.
+                    if (maxOut == minOut)
+                    {
+                        e.Graphics.DrawLine(Pens.Black, 0, unchecked(Panel5.Height / 2), Panel5.Width, unchecked(Panel5.Height / 2));
+                    }
+                    else
+                    {
+                        // With n rows there are n - 1 segments, and segment i joins row i to row i
+                        // + 1.
+                        lastSegment = Convert.ToInt16(pointCount - 2);
+                        i = 0;
+                        while (i <= lastSegment)
+                        {
+                            // Each point is mapped linearly onto 0 to Width - 1. For example, with
+                            // inputs from -10 to 10 on a panel 201 pixels wide, an input of 0
+                            // gives (0 + 10) / 20 * 200 = 100.
+                            x1 = Convert.ToInt16(Math.Round((Functions.CDbl_Chk(((Control)FormActions.Get_Lin_In_Ref((byte)i)).Text) - minIn) / (maxIn - minIn) * (Panel5.Width - 1)));
+                            y1 = Convert.ToInt16(Math.Round((Functions.CDbl_Chk(((Control)FormActions.Get_Lin_Out_Ref((byte)i)).Text) - minOut) / (maxOut - minOut) * (Panel5.Height - 1)));
+                            x2 = Convert.ToInt16(Math.Round((Functions.CDbl_Chk(((Control)FormActions.Get_Lin_In_Ref((byte)(i + 1))).Text) - minIn) / (maxIn - minIn) * (Panel5.Width - 1)));
+                            short y2 = Convert.ToInt16(Math.Round((Functions.CDbl_Chk(((Control)FormActions.Get_Lin_Out_Ref((byte)(i + 1))).Text) - minOut) / (maxOut - minOut) * (Panel5.Height - 1)));
+                            // The y axis is flipped so that larger outputs sit higher. The "- 1"
+                            // and "- 2" offsets shift the line one pixel left and up from the raw
+                            // scaled values.
+                            e.Graphics.DrawLine(Pens.Black, x1 - 1, Panel5.Height - 2 - y1, x2 - 1, Panel5.Height - 2 - y2);
+                            i = (short)unchecked(i + 1);
+                        }
+                    }
+                }
             }
         }
 

@@ -902,168 +902,6 @@ namespace _022121_13_R01_04
         [AccessedThroughProperty("RB_Disp_DC_LED_Orange")]
         private RadioButton _RB_Disp_DC_LED_Orange;
 
-        [AccessedThroughProperty("Label74")]
-        private Label _Label74;
-
-        [AccessedThroughProperty("Label75")]
-        private Label _Label75;
-
-        [AccessedThroughProperty("Label68")]
-        private Label _Label68;
-
-        [AccessedThroughProperty("Panel_Scale_Lin")]
-        private Panel _Panel_Scale_Lin;
-
-        [AccessedThroughProperty("Panel5")]
-        private Panel _Panel5;
-
-        [AccessedThroughProperty("Label97")]
-        private Label _Label97;
-
-        [AccessedThroughProperty("Label65")]
-        private Label _Label65;
-
-        [AccessedThroughProperty("Label67")]
-        private Label _Label67;
-
-        [AccessedThroughProperty("Lin_Lab_18")]
-        private Label _Lin_Lab_18;
-
-        [AccessedThroughProperty("Label96")]
-        private Label _Label96;
-
-        [AccessedThroughProperty("Lin_Out_11")]
-        private TextBox _Lin_Out_11;
-
-        [AccessedThroughProperty("Label92")]
-        private Label _Label92;
-
-        [AccessedThroughProperty("Lin_Out_3")]
-        private TextBox _Lin_Out_3;
-
-        [AccessedThroughProperty("Label95")]
-        private Label _Label95;
-
-        [AccessedThroughProperty("Lin_Out_18")]
-        private TextBox _Lin_Out_18;
-
-        [AccessedThroughProperty("Label93")]
-        private Label _Label93;
-
-        [AccessedThroughProperty("Lin_Lab_1")]
-        private Label _Lin_Lab_1;
-
-        [AccessedThroughProperty("Label94")]
-        private Label _Label94;
-
-        [AccessedThroughProperty("Lin_Lab_11")]
-        private Label _Lin_Lab_11;
-
-        [AccessedThroughProperty("Lin_In_18")]
-        private TextBox _Lin_In_18;
-
-        [AccessedThroughProperty("Lin_In_11")]
-        private TextBox _Lin_In_11;
-
-        [AccessedThroughProperty("Lin_In_3")]
-        private TextBox _Lin_In_3;
-
-        [AccessedThroughProperty("Lin_Lab_17")]
-        private Label _Lin_Lab_17;
-
-        [AccessedThroughProperty("Lin_Lab_2")]
-        private Label _Lin_Lab_2;
-
-        [AccessedThroughProperty("Lin_In_12")]
-        private TextBox _Lin_In_12;
-
-        [AccessedThroughProperty("Lin_Out_17")]
-        private TextBox _Lin_Out_17;
-
-        [AccessedThroughProperty("Lin_Lab_10")]
-        private Label _Lin_Lab_10;
-
-        [AccessedThroughProperty("Lin_Out_2")]
-        private TextBox _Lin_Out_2;
-
-        [AccessedThroughProperty("Lin_In_17")]
-        private TextBox _Lin_In_17;
-
-        [AccessedThroughProperty("Lin_Lab_3")]
-        private Label _Lin_Lab_3;
-
-        [AccessedThroughProperty("Lin_Out_12")]
-        private TextBox _Lin_Out_12;
-
-        [AccessedThroughProperty("Lin_Lab_16")]
-        private Label _Lin_Lab_16;
-
-        [AccessedThroughProperty("Lin_Out_10")]
-        private TextBox _Lin_Out_10;
-
-        [AccessedThroughProperty("Lin_In_2")]
-        private TextBox _Lin_In_2;
-
-        [AccessedThroughProperty("Lin_Out_19")]
-        private TextBox _Lin_Out_19;
-
-        [AccessedThroughProperty("Lin_In_4")]
-        private TextBox _Lin_In_4;
-
-        [AccessedThroughProperty("Lin_Lab_12")]
-        private Label _Lin_Lab_12;
-
-        [AccessedThroughProperty("Lin_Out_16")]
-        private TextBox _Lin_Out_16;
-
-        [AccessedThroughProperty("Lin_In_10")]
-        private TextBox _Lin_In_10;
-
-        [AccessedThroughProperty("Lin_Out_1")]
-        private TextBox _Lin_Out_1;
-
-        [AccessedThroughProperty("Lin_In_19")]
-        private TextBox _Lin_In_19;
-
-        [AccessedThroughProperty("Lin_Out_4")]
-        private TextBox _Lin_Out_4;
-
-        [AccessedThroughProperty("Lin_In_13")]
-        private TextBox _Lin_In_13;
-
-        [AccessedThroughProperty("Lin_Lab_0")]
-        private Label _Lin_Lab_0;
-
-        [AccessedThroughProperty("Lin_Lab_9")]
-        private Label _Lin_Lab_9;
-
-        [AccessedThroughProperty("Lin_Out_7")]
-        private TextBox _Lin_Out_7;
-
-        [AccessedThroughProperty("Lin_In_1")]
-        private TextBox _Lin_In_1;
-
-        [AccessedThroughProperty("Lin_Lab_19")]
-        private Label _Lin_Lab_19;
-
-        [AccessedThroughProperty("Lin_Lab_4")]
-        private Label _Lin_Lab_4;
-
-        [AccessedThroughProperty("Lin_In_7")]
-        private TextBox _Lin_In_7;
-
-        [AccessedThroughProperty("Lin_Out_13")]
-        private TextBox _Lin_Out_13;
-
-        [AccessedThroughProperty("Lin_In_16")]
-        private TextBox _Lin_In_16;
-
-        [AccessedThroughProperty("Lin_Lab_8")]
-        private Label _Lin_Lab_8;
-
-        [AccessedThroughProperty("Lin_Lab_7")]
-        private Label _Lin_Lab_7;
-
         [AccessedThroughProperty("Lin_In_5")]
         private TextBox _Lin_In_5;
 
@@ -1942,6 +1780,11 @@ namespace _022121_13_R01_04
         public static string ApmDeviceProductName;
 
         public static string ApmDeviceProductFirmware;
+
+        // The meter's configuration image (the code reaches up to byte 607) and its calibration image.
+        public static byte[] DevMemImgWorking = new byte[1024];
+
+        public static byte[] DevCalImage = new byte[512];
 
         private bool CalPasswordEntered;
 

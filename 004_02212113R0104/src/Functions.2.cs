@@ -6,7 +6,7 @@ using _022121_13_R01_04.My;
 
 namespace _022121_13_R01_04
 {
-	internal sealed partial class Functions
+	internal static partial class Functions
 	{
 		public static void TransferFormToDevMemImgWorking()
 		{

@@ -5,7 +5,7 @@ using Microsoft.VisualBasic.CompilerServices;
 
 namespace _022121_13_R01_04
 {
-	internal sealed partial class Functions
+	internal static partial class Functions
 	{
 		// ----------------------------------------------------------
 // Function:      TransferDevMemImgWorkingToForm
