@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Brand = GetSetting("DeviceSelector", "Brand", "Name", "Dorderia")
         BrandProdFamilyName = GetSetting("DeviceSelector", "Brand", "ProdFamilyName", "APM")
         BrandProdCodeName = GetSetting("DeviceSelector", "Brand", "ProdCodeName", "APM")
@@ -78,7 +78,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Dim strCmdText As String
         strCmdText = "DeviceSelector.exe" ' getapplication name
         ' Dir with a bare file name searches the current directory, not the install path.
@@ -87,7 +87,7 @@ Partial Public Class Form1
             Shell(strCmdText, vbNormalFocus, False, -1)
         End If
     End Sub
-    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         Try
             ' Shutdown runs on every close path; a failure is reported and then rethrown.
             Shutdown()
@@ -356,7 +356,7 @@ Partial Public Class Form1
         UpdateScrollBarValues()
     End Sub
     Private Sub TrackBar10_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar10.Scroll
-        UpdateScrollBar10Values()
+        UpdateSTrack_ScaleValues()
     End Sub
     Private Sub AboutDorderiaConfiguratorToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutDorderiaConfiguratorToolStripMenuItem1.Click
         Me.Enabled = False

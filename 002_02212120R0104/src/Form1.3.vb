@@ -88,14 +88,14 @@ Partial Public Class Form1
 #Region "005 Pressure Linearizations"
     ''' <summary>
     ''' Fills in a two-point curve with input 0 to 10 in the voltage mode, and output 0 up to the
-    ''' value in TextBox2. The point count is set, and UpdateScrollBar10Values called, before the
+    ''' value in TextBox2. The point count is set, and UpdateSTrack_ScaleValues called, before the
     ''' text boxes are filled.
     ''' </summary>
     Private Sub Preset1_Click(sender As Object, e As EventArgs)       ' Fixed the issue with index value for Event Handlers.    978 005 Pressure Linearization Graph Issues
         RadioButton14.Checked = True
         TabControl1.SelectTab(4)                                      '005 Pressure Linearization Page is 4.
         Me.TrackBar10.Value = 2
-        UpdateScrollBar10Values()
+        UpdateSTrack_ScaleValues()
         Me.Lin_In_0.Text = 0
         Me.Lin_In_1.Text = 10
         Me.Lin_Out_0.Text = 0
@@ -112,7 +112,7 @@ Partial Public Class Form1
         RadioButton14.Checked = True
         TabControl1.SelectTab(4)                                      '005 Pressure Linearization Page is 4.
         Me.TrackBar10.Value = 2
-        UpdateScrollBar10Values()
+        UpdateSTrack_ScaleValues()
         Me.Lin_In_0.Text = -10
         Me.Lin_In_1.Text = 10
         Me.Lin_Out_0.Text = 0
@@ -127,7 +127,7 @@ Partial Public Class Form1
         RadioButton13.Checked = True
         TabControl1.SelectTab(4)
         Me.TrackBar10.Value = 2
-        UpdateScrollBar10Values()
+        UpdateSTrack_ScaleValues()
         Me.Lin_In_0.Text = 4
         Me.Lin_In_1.Text = 20
         Me.Lin_Out_0.Text = 0
@@ -142,7 +142,7 @@ Partial Public Class Form1
         RadioButton13.Checked = True
         TabControl1.SelectTab(4)
         Me.TrackBar10.Value = 2
-        UpdateScrollBar10Values()
+        UpdateSTrack_ScaleValues()
         Me.Lin_In_0.Text = 10
         Me.Lin_In_1.Text = 50
         Me.Lin_Out_0.Text = 0

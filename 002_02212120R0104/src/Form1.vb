@@ -120,6 +120,14 @@ Partial Public Class Form1
     Public Shared BrandAdmin As Boolean
 
     ''' <summary>
+    ''' The meter's settings memory (512 bytes) as the form holds it, and as last read, written or
+    ''' saved; IsWorkingSameAsStored compares the two. Handlers that test FormConstructionFinished
+    ''' do nothing until Form1_Load sets it.
+    ''' </summary>
+    Public Shared DevMemImgWorking(511), DevMemImgStored(511) As Byte
+    Public Shared FormConstructionFinished As Boolean
+
+    ''' <summary>
     ''' Unlike the fields above, this belongs to each instance and is private to Form1. Every new
     ''' form starts with it False.
     ''' </summary>

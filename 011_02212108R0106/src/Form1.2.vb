@@ -3,7 +3,7 @@ Partial Public Class Form1
 
 #Region "Form "
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' GetSetting falls back to the given default when a key is absent, so a fresh install
         ' still gets a brand, names and paths.
@@ -61,7 +61,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
         Dim FullPath As String
         ' This relative path resolves against the current working directory. The selector is
@@ -75,7 +75,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
 
         Try
             ' A shutdown failure is shown and then rethrown.
@@ -141,7 +141,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CheckBox7_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox7_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox7.CheckedChanged
 
         ' GroupBox15 and Label52 are enabled only when CheckBox7 is checked and CheckBox8 is not.
         ' CheckBox8 itself is usable only with CheckBox7 checked.

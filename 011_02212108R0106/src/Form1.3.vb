@@ -10,7 +10,9 @@ Partial Public Class Form1
     ''' Configuration image for the unit. Every transfer indexes it from 0 to 511, so it must hold
     ''' at least 512 bytes.
     ''' </summary>
-    Public Shared DevMemImgWorking As Byte()
+    Public Shared DevMemImgWorking(511) As Byte
+    ''' <summary>The settings as last read, written or saved, which IsWorkingSameAsStored compares against.</summary>
+    Public Shared DevMemImgStored(511) As Byte
 
 
 #Region "Event Handling & In Form Functions"
@@ -387,7 +389,7 @@ Partial Public Class Form1
         EditMess.EditInit(TextOp2, "AL 2")
     End Sub
 
-    Private Sub TextDef_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextDef_TextChanged(sender As Object, e As EventArgs) Handles TextDef.TextChanged
         UpdateWorkingUnits()
     End Sub
 #End Region
@@ -445,7 +447,7 @@ Partial Public Class Form1
     ''' TextBox13 = TextBox16 / TextBox15 and TextBox16 = TextBox13 * TextBox15. RadioButton13 picks
     ''' which one is derived. An empty TextBox15 counts as 1, e.g. 100 and 4 give 25.
     ''' </summary>
-    Private Sub TextBox15_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox15_TextChanged(sender As Object, e As EventArgs) Handles TextBox15.TextChanged
 
         If RadioButton13.Checked Then
             Dim textformat As String
@@ -477,7 +479,7 @@ Partial Public Class Form1
     ''' Changing TextBox13 here fires TextBox13_TextChanged. The Enabled checks decide which side
     ''' recalculates, which stops the two boxes updating each other in a loop.
     ''' </summary>
-    Private Sub TextBox16_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox16_TextChanged(sender As Object, e As EventArgs) Handles TextBox16.TextChanged
         If TextBox16.Enabled Then
             Try
                 Dim textformat As String = Format((TextBox16.Text / TextBox15.Text), "")

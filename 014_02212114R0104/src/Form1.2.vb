@@ -17,9 +17,11 @@ Partial Public Class Form1
     ''' device, a file or the defaults. CopyWorkingToStored and IsWorkingSameAsStored compare it
     ''' against the stored copy.
     ''' </summary>
-    Public Shared DevMemImgWorking As Byte() '          Form device data linked-list to the MinMax function and USB Devices
+    Public Shared DevMemImgWorking(511) As Byte '          Form device data linked-list to the MinMax function and USB Devices
+    ''' <summary>The settings as last read, written or saved, which IsWorkingSameAsStored compares against.</summary>
+    Public Shared DevMemImgStored(511) As Byte
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '  This code has 4 interfaces
         '  1 to the user, take care to make this seamless and simple
         '  2 to the device , the 12 byte report is 4 byte address plus up to 8 character data
@@ -84,14 +86,14 @@ Partial Public Class Form1
         RegisterMyApm()                                                ' add a routine to specifically handle this devuce here
         If ApmDeviceDetected Then LoadToolStripMenuItem_Click(sender, e)    ' Initial load if APM is connected (else try the use the menu item to load)
     End Sub
-    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' Reactivate the APM Launcher form
         Dim TestFil As String
         TestFil = "DeviceSelector.exe"
         ' The relative name is looked up in the current working directory, not the install folder.
         If Dir(TestFil) <> "" Then Shell(TestFil, AppWinStyle.NormalFocus)           ' restart the launcher app if it is present
     End Sub
-    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         Try
             ' A failure here is shown to the user and then rethrown, so it is not swallowed.
             Shutdown()                                  ' Shutdown + and -
@@ -399,7 +401,7 @@ Partial Public Class Form1
         UpdateScrollBarValues()
     End Sub
     Private Sub TrackBar10_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar10.Scroll    'Making it a seperate sub best way to update textbox10 to match Trackbar10
-        UpdateScrollBar10Values()
+        UpdateSTrack_ScaleValues()
     End Sub
     Private Sub AboutDorderiaConfiguratorToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutDorderiaConfiguratorToolStripMenuItem1.Click
         Me.Enabled = False                          ' Disable this form
@@ -675,30 +677,6 @@ Partial Public Class Form1
         Me.Label38.Text = TextDef.Text
         Me.Label39.Text = TextDef.Text
         Me.Label40.Text = TextDef.Text
-    End Sub
-    Private Sub Lin_InOut_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
-       Lin_In_0.TextChanged, Lin_Out_0.TextChanged, _
-       Lin_In_1.TextChanged, Lin_Out_1.TextChanged, _
-       Lin_In_2.TextChanged, Lin_Out_2.TextChanged, _
-       Lin_In_3.TextChanged, Lin_Out_3.TextChanged, _
-       Lin_In_4.TextChanged, Lin_Out_4.TextChanged, _
-       Lin_In_5.TextChanged, Lin_Out_5.TextChanged, _
-       Lin_In_6.TextChanged, Lin_Out_6.TextChanged, _
-       Lin_In_7.TextChanged, Lin_Out_7.TextChanged, _
-       Lin_In_8.TextChanged, Lin_Out_8.TextChanged, _
-       Lin_In_9.TextChanged, Lin_Out_9.TextChanged, _
-       Lin_In_10.TextChanged, Lin_Out_10.TextChanged, _
-       Lin_In_11.TextChanged, Lin_Out_11.TextChanged, _
-       Lin_In_12.TextChanged, Lin_Out_12.TextChanged, _
-       Lin_In_13.TextChanged, Lin_Out_13.TextChanged, _
-       Lin_In_14.TextChanged, Lin_Out_14.TextChanged, _
-       Lin_In_15.TextChanged, Lin_Out_15.TextChanged, _
-       Lin_In_16.TextChanged, Lin_Out_16.TextChanged, _
-       Lin_In_17.TextChanged, Lin_Out_17.TextChanged, _
-       Lin_In_18.TextChanged, Lin_Out_18.TextChanged, _
-       Lin_In_19.TextChanged, Lin_Out_19.TextChanged
-        ' Edits made while Panel5 is hidden are not validated here.
-        If Panel5.Visible Then ValidateAndShowLinear()
     End Sub
 
 

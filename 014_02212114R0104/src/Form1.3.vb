@@ -1,80 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Panel5_Paint(sender As Object, e As PaintEventArgs) Handles Panel5.Paint
-
-        ' The curve is only drawn while Label74 is hidden.
-        If Not Label74.Visible Then                                     'fix extensions
-
-            Dim x As Short
-            Dim p_x As Short                                        'pixel coordinates actual points
-            Dim p_y As Short
-            Dim p_old_x As Short                                    'pixel coordinates actual points
-            Dim p_old_y As Short
-            Dim max_x, max_y As Double                      'calculate plot extensions
-            Dim min_x, min_y As Double
-
-            ' Extents start from point 0 so min and max always come from a real entry rather than
-            ' from zero.
-            max_x = CDbl_Chk(FormActions.Get_Lin_In_Ref(0).text)
-            min_x = max_x
-            max_y = CDbl_Chk(FormActions.Get_Lin_Out_Ref(0).text)
-            min_y = max_y
-
-
-            ' TrackBar10 holds the number of points in use, so this covers points 1 to Value - 1.
-            ' Point 0 already seeded the extents above.
-            For x = 1 To TrackBar10.Value - 1           'calculate plot extensions         
-                If CDbl_Chk(FormActions.Get_Lin_In_Ref(x).text) > max_x Then                'max value linearization in x direction
-                    max_x = CDbl_Chk(FormActions.Get_Lin_In_Ref(x).text)
-                End If
-
-                If CDbl_Chk(FormActions.Get_Lin_In_Ref(x).text) < min_x Then               'min value linearization in x direction
-                    min_x = CDbl_Chk(FormActions.Get_Lin_In_Ref(x).text)
-                End If
-
-                If CDbl_Chk(FormActions.Get_Lin_Out_Ref(x).text) > max_y Then               'max value linearization in y direction
-                    max_y = CDbl_Chk(FormActions.Get_Lin_Out_Ref(x).text)
-                End If
-
-                If CDbl_Chk(FormActions.Get_Lin_Out_Ref(x).text) < min_y Then               'min value linearization in y direction
-                    min_y = CDbl_Chk(FormActions.Get_Lin_Out_Ref(x).text)
-                End If
-            Next
-
-
-            ' A zero span in either direction would divide by zero below. Then a flat line at half
-            ' height is drawn even if the other direction varies.
-            If max_y = min_y Or max_x = min_x Then                       ' all same -> math. error divider = 0
-
-                e.Graphics.DrawLine(Pens.Black, 0, Panel5.Height \ 2, Panel5.Width, Panel5.Height \ 2)      'draw line
-                Exit Sub
-
-            End If
-
-            ' Each pass joins point x to point x + 1, so the last pass stops one short of the
-            ' final point.
-            For x = 0 To TrackBar10.Value - 2                           'draw panel contents       
-
-                ' Each value is scaled from its range onto the panel, for example input 5 in 0 to
-                ' 10 on a 201 pixel wide panel gives 0.5 * 200 = 100. Assigning to Short rounds to
-                ' the nearest pixel.
-                p_x = (CDbl_Chk(FormActions.Get_Lin_In_Ref(x).text) - min_x) / (max_x - min_x) * (Panel5.Width - 1)                 'calculate pixel positions 
-                p_y = (CDbl_Chk(FormActions.Get_Lin_Out_Ref(x).text) - min_y) / (max_y - min_y) * (Panel5.Height - 1)              'calculate pixel positions               
-                ' Despite the names, p_old_x and p_old_y hold the following point x + 1.
-                p_old_x = (CDbl_Chk(FormActions.Get_Lin_In_Ref(x + 1).text) - min_x) / (max_x - min_x) * (Panel5.Width - 1)             'calculate pixel positions 
-                p_old_y = (CDbl_Chk(FormActions.Get_Lin_Out_Ref(x + 1).text) - min_y) / (max_y - min_y) * (Panel5.Height - 1)          'calculate pixel positions
-
-                ' Screen y grows downward, so the y value is flipped to draw larger outputs
-                ' higher. Segments join the points in entry order, not sorted by input.
-                e.Graphics.DrawLine(Pens.Black, p_x - 1, Panel5.Height - 2 - p_y, p_old_x - 1, Panel5.Height - 2 - p_old_y)         'draw line
-
-            Next
-
-        End If
-
-    End Sub
-
     Private Sub Preset1_Click(sender As Object, e As EventArgs) Handles Preset1.Click
         ' Checking the input type first makes the CheckedChanged handler switch the unit label to
         ' V.
@@ -83,7 +9,7 @@ Partial Public Class Form1
         ' Two points are used, so only Lin_In_0, Lin_In_1, Lin_Out_0 and Lin_Out_1 are filled
         ' below.
         TrackBar10.Value = 2                                                                   'Number of points
-        UpdateScrollBar10Values()
+        UpdateSTrack_ScaleValues()
         ' The numbers are converted to text on assignment. Output maximum is copied from TextBox2
         ' as it stands, without checking.
         Lin_In_0.Text = 0                                                                   'i min
@@ -96,7 +22,7 @@ Partial Public Class Form1
         RadioButton14.Checked = True                                                        'RadioButton input type
         TabControl1.SelectTab(4)                                                            'TabControl to tab index 4            
         TrackBar10.Value = 2                                                                   'Number of points
-        UpdateScrollBar10Values()
+        UpdateSTrack_ScaleValues()
         ' Symmetric input range, output still runs from 0 to the precomputed maximum.
         Lin_In_0.Text = -10                                                                   'i min
         Lin_In_1.Text = 10                                                                  'i max
@@ -110,7 +36,7 @@ Partial Public Class Form1
         RadioButton13.Checked = True                                                        'RadioButton input type
         TabControl1.SelectTab(4)                                                            'TabControl to tab index 4            
         TrackBar10.Value = 2                                                                   'Number of points
-        UpdateScrollBar10Values()
+        UpdateSTrack_ScaleValues()
         Lin_In_0.Text = 0                                                                   'i min
         Lin_In_1.Text = 200                                                                  'i max
         Lin_Out_0.Text = 0                                                                  'q min
@@ -121,7 +47,7 @@ Partial Public Class Form1
         RadioButton13.Checked = True                                                        'RadioButton input type
         TabControl1.SelectTab(4)                                                            'TabControl to tab index 4               
         TrackBar10.Value = 2                                                                   'Number of points
-        UpdateScrollBar10Values()
+        UpdateSTrack_ScaleValues()
         ' Symmetric input range, output still runs from 0 to the precomputed maximum.
         Lin_In_0.Text = -200                                                                   'i min
         Lin_In_1.Text = 200                                                                  'i max
