@@ -5,7 +5,7 @@ Partial Public Class Form1
     ''' Swaps the deviation unit label: type B shows "V  %", type E shows "I  %". Any other label
     ''' text is left unchanged.
     ''' </summary>
-    Private Sub RadioButton14_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RadioButton14_CheckedChanged(sender As Object, e As EventArgs) Handles RB_Thermo_Type_B.CheckedChanged, RB_Thermo_Type_E.CheckedChanged
         If RB_Thermo_Type_B.Checked Then
             ' RTrim ignores trailing spaces only, so the two inner spaces must still match
             ' exactly.
