@@ -174,17 +174,9 @@ Partial Module Functions
         SetTrackBar(Form1.TrackBar7, DevMemImgWorking(59))
 
         'Alarm 1
-        Form1.RadioButton19.Checked = (DevMemImgWorking(2) And &H1) <> 0
-        Form1.RadioButton20.Checked = Not Form1.RadioButton19.Checked
-        Form1.CheckBox1.Checked = (DevMemImgWorking(2) And &H4) <> 0
-        Form1.RadioButton21.Checked = (DevMemImgWorking(2) And &H8) <> 0
-        Form1.RadioButton22.Checked = Not Form1.RadioButton21.Checked
-        Form1.CheckBox2.Checked = (DevMemImgWorking(2) And &H10) <> 0
-        PickRadioButton((DevMemImgWorking(2) \ 32) And 3, Form1.RadioButton26, Form1.RadioButton25, Form1.RadioButton24, Form1.RadioButton23)
-        Form1.CheckBox3.Checked = (DevMemImgWorking(2) And &H80) <> 0
-        PickRadioButton(DevMemImgWorking(3) And 3, Form1.RadioButton33, Form1.RadioButton32, Form1.RadioButton31, Form1.RadioButton27)
-        Form1.RadioButton11.Checked = (DevMemImgWorking(3) And &H4) <> 0
-        Form1.RadioButton12.Checked = Not Form1.RadioButton11.Checked
+        ShowAlarmFlags(2, Form1.RadioButton19, Form1.RadioButton20, Form1.CheckBox1, Form1.RadioButton21, Form1.RadioButton22, Form1.CheckBox2,
+                       {Form1.RadioButton26, Form1.RadioButton25, Form1.RadioButton24, Form1.RadioButton23}, Form1.CheckBox3,
+                       {Form1.RadioButton33, Form1.RadioButton32, Form1.RadioButton31, Form1.RadioButton27}, Form1.RadioButton11, Form1.RadioButton12)
         Form1.TextOp1.Text = GetText(64, 4)
         SetTrackBar(Form1.TrackBar8, DevMemImgWorking(68))
         Form1.TextBox9.Text = GetFloat(74)
@@ -194,17 +186,9 @@ Partial Module Functions
         SetTrackBar(Form1.TrackBar2, DevMemImgWorking(106))
 
         'Alarm 2
-        Form1.RadioButton49.Checked = (DevMemImgWorking(4) And &H1) <> 0
-        Form1.RadioButton50.Checked = Not Form1.RadioButton49.Checked
-        Form1.CheckBox6.Checked = (DevMemImgWorking(4) And &H4) <> 0
-        Form1.RadioButton45.Checked = (DevMemImgWorking(4) And &H8) <> 0
-        Form1.RadioButton46.Checked = Not Form1.RadioButton45.Checked
-        Form1.CheckBox5.Checked = (DevMemImgWorking(4) And &H10) <> 0
-        PickRadioButton((DevMemImgWorking(4) \ 32) And 3, Form1.RadioButton44, Form1.RadioButton43, Form1.RadioButton42, Form1.RadioButton41)
-        Form1.CheckBox4.Checked = (DevMemImgWorking(4) And &H80) <> 0
-        PickRadioButton(DevMemImgWorking(5) And 3, Form1.RadioButton37, Form1.RadioButton36, Form1.RadioButton35, Form1.RadioButton34)
-        Form1.RadioButton9.Checked = (DevMemImgWorking(5) And &H4) <> 0
-        Form1.RadioButton10.Checked = Not Form1.RadioButton9.Checked
+        ShowAlarmFlags(4, Form1.RadioButton49, Form1.RadioButton50, Form1.CheckBox6, Form1.RadioButton45, Form1.RadioButton46, Form1.CheckBox5,
+                       {Form1.RadioButton44, Form1.RadioButton43, Form1.RadioButton42, Form1.RadioButton41}, Form1.CheckBox4,
+                       {Form1.RadioButton37, Form1.RadioButton36, Form1.RadioButton35, Form1.RadioButton34}, Form1.RadioButton9, Form1.RadioButton10)
         Form1.TextOp2.Text = GetText(112, 4)
         SetTrackBar(Form1.TrackBar9, DevMemImgWorking(116))
         Form1.TextBox12.Text = GetFloat(122)
@@ -246,8 +230,22 @@ Partial Module Functions
         DevMemImgWorking(Index + 1) = (Below And 1) Or (Between And 2) Or (Outside And 3) Or (Steady And &H4)
     End Sub
 
-    Private Sub PickRadioButton(ByVal Code As Integer, ByVal ParamArray Buttons() As RadioButton)
-        Buttons(Code).Checked = True
+    ''' <summary>Colours and conditions are given in code order (off, red, green, white; above, below, between, outside).</summary>
+    Private Sub ShowAlarmFlags(ByVal Index As Integer, ByVal Digital As RadioButton, ByVal Analogue As RadioButton, ByVal Switch As CheckBox,
+                               ByVal OutputOff As RadioButton, ByVal OutputOn As RadioButton, ByVal Backlight As CheckBox,
+                               ByVal Colours() As RadioButton, ByVal Message As CheckBox, ByVal Conditions() As RadioButton,
+                               ByVal Steady As RadioButton, ByVal Flash As RadioButton)
+        Digital.Checked = (DevMemImgWorking(Index) And &H1) <> 0
+        Analogue.Checked = Not Digital.Checked
+        Switch.Checked = (DevMemImgWorking(Index) And &H4) <> 0
+        OutputOff.Checked = (DevMemImgWorking(Index) And &H8) <> 0
+        OutputOn.Checked = Not OutputOff.Checked
+        Backlight.Checked = (DevMemImgWorking(Index) And &H10) <> 0
+        Colours((DevMemImgWorking(Index) \ 32) And 3).Checked = True
+        Message.Checked = (DevMemImgWorking(Index) And &H80) <> 0
+        Conditions(DevMemImgWorking(Index + 1) And 3).Checked = True
+        Steady.Checked = (DevMemImgWorking(Index + 1) And &H4) <> 0
+        Flash.Checked = Not Steady.Checked
     End Sub
 
     Friend Sub SetTrackBar(ByVal Bar As TrackBar, ByVal Value As Integer)
