@@ -466,6 +466,17 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' An alarm's trigger, actions and delay can be edited only while the alarm is enabled.
+    ''' </summary>
+    Private Sub CB_Alm_1_E_Enabled_CheckedChanged(sender As Object, e As EventArgs) Handles CB_Alm_1_E_Enabled.CheckedChanged
+        Lab_Alm_1_T.Enabled = CB_Alm_1_E_Enabled.Checked
+        GB_Alm_1_T.Enabled = CB_Alm_1_E_Enabled.Checked
+        Lab_Alm_1_A.Enabled = CB_Alm_1_E_Enabled.Checked
+        GB_Alm_1_A.Enabled = CB_Alm_1_E_Enabled.Checked
+        Lab_Alm_1_D.Enabled = CB_Alm_1_E_Enabled.Checked
+    End Sub
+
+    ''' <summary>
     ''' The alarm message and its Edit button can be used only while the message is shown.
     ''' </summary>
     Private Sub CB_Alm_1_A_Mess_Enab_CheckedChanged(sender As Object, e As EventArgs) Handles CB_Alm_1_A_Mess_Enab.CheckedChanged

@@ -70,6 +70,13 @@ Partial Public Class Form1
         If GetSetting("DeviceSelector", "Program", "Code", "Disabled") <> "Enabled" Then
             TabControl1.TabPages.Remove(TabPageCal)
         End If
+        ' The view last chosen with Enable Full Configurator, saved by its handler.
+        EnableFullConfiguratorToolStripMenuItem.Checked = GetSetting("D304", "Configurator", "Full", "True") = "True"
+        If EnableFullConfiguratorToolStripMenuItem.Checked Then
+            EnableFullConfiguratorToolStripMenuItemCheckedIsTrue()
+        Else
+            EnableFullConfiguratorToolStripMenuItemCheckedIsFalse()
+        End If
 
         ' When no device reported firmware, this ID is used, which selects the Case Else layout.
         If ApmDeviceProductFirmware = "" Then
