@@ -9,9 +9,11 @@ Public Module Start
     Private Function mono_runtime_set_main_args(argc As Integer, argv As String()) As Integer
     End Function
 
+    Private ReadOnly Host As String = Environment.GetCommandLineArgs()(0)
+
     ''' <summary>The command line the program under test sees through Command().</summary>
     Public Sub CommandLine(ParamArray args As String())
-        Dim argv = {"program.exe"}.Concat(args).ToArray()
+        Dim argv = {Host}.Concat(args).ToArray()
         mono_runtime_set_main_args(argv.Length, argv)
     End Sub
 
