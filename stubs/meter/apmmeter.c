@@ -13,7 +13,8 @@
  *   APM_METER_VID/_PID      hex ids (default 04D8 / 0E42); APM_METER_BOOT_PID while in boot mode
  *   APM_METER_PATH          device path (default built from the ids in use)
  *   APM_METER_MANUFACTURER, _PRODUCT, _FIRMWARE, _CONFIGURATOR, _CALDATE (year.month)
- *   APM_METER_LAYOUT        reply layout where the programs differ: R10 (default), R01
+ *   APM_METER_MAC           the network module's MAC address, 12 hex digits (default 0004A3000001)
+ *   APM_METER_LAYOUT        reply layout where the programs differ: R10 (default), R01, R01-13
  */
 #include <stdint.h>
 #include <stdio.h>
@@ -119,6 +120,37 @@ static void take(uint8_t *image, size_t size, size_t at, const uint8_t *from, si
         memcpy(image + at, from, at + n > size ? size - at : n);
 }
 
+/*
+ * The network module's status, from the settings in the configuration image (022121-13 layout):
+ * IP 508, mask 512, gateway 516, DNS 520 and 524, Modbus address 500, host name 576, interface
+ * name 592. Nothing is contacted: with Modbus TCP on (image byte 2, bit 0x10) the module waits for
+ * a connection (state 3), else it waits to be set up (state 0).
+ */
+static void network_status(void)
+{
+    const char *mac = env("APM_METER_MAC", "0004A3000001");
+    int i;
+    memcpy(reply + 2, mem.config + 508, 8);
+    for (i = 0; i < 6 && mac[2 * i] && mac[2 * i + 1]; i++) {
+        char hex[3] = { mac[2 * i], mac[2 * i + 1], 0 };
+        reply[10 + i] = (uint8_t)strtoul(hex, NULL, 16);
+    }
+    reply[16] = mem.config[2] & 0x10 ? 3 : 0;
+    memcpy(reply + 17, mem.config + 500, 2);
+    memcpy(reply + 19, mem.config + 516, 12);
+    memcpy(reply + 31, mem.config + 576, 32);
+}
+
+/* The network module's firmware: the number and revision of APM_METER_FIRMWARE, at reply[8..10]. */
+static void network_firmware(void)
+{
+    const char *fw = env("APM_METER_FIRMWARE", "022173-09-R10"), *rev = strrchr(fw, 'R');
+    unsigned number = (unsigned)atoi(fw);
+    reply[8] = (uint8_t)(number & 0xFF);
+    reply[9] = (uint8_t)(number >> 8);
+    reply[10] = rev ? (uint8_t)atoi(rev + 1) : 0;
+}
+
 /* Answers one output report: report[1] is the command, report[2..] its options. */
 static void answer(const uint8_t *report)
 {
@@ -156,15 +188,30 @@ static void answer(const uint8_t *report)
         take(mem.config, sizeof mem.config, addr, opt + 3, opt[0] > 32 ? 32 : opt[0]);
         save();
         break;
-    case 0x84: /* read a calibration page: [offset, 32] */
+    case 0x84: /* read a calibration page: [offset, 32]; R01-13: [32, lo, hi], data from reply[5] */
+        if (layout("R01-13")) {
+            memcpy(reply + 2, opt, 3);
+            if (addr < sizeof mem.cal)
+                memcpy(reply + 5, mem.cal + addr, addr + 32 > sizeof mem.cal ? sizeof mem.cal - addr : 32);
+            break;
+        }
         memcpy(reply + 2, opt, 2);
         memcpy(reply + 4, mem.cal + opt[0], 32);
         break;
-    case 0x85: /* write a calibration page: [offset, 32, 32 bytes] */
-        take(mem.cal, sizeof mem.cal, opt[0], opt + 2, opt[1] > 32 ? 32 : opt[1]);
+    case 0x85: /* write a calibration page: [offset, 32, 32 bytes]; R01-13: [32, lo, hi, 32 bytes] */
+        if (layout("R01-13"))
+            take(mem.cal, sizeof mem.cal, addr, opt + 3, opt[0] > 32 ? 32 : opt[0]);
+        else
+            take(mem.cal, sizeof mem.cal, opt[0], opt + 2, opt[1] > 32 ? 32 : opt[1]);
         save();
         break;
-    default: /* 0x17 commit, 0x19 identify, 0x82 calibration ROM to RAM: acknowledged */
+    case 0x87: /* R01-13 network module: [0xFF] its firmware, else its status */
+        if (opt[0] == 0xFF)
+            network_firmware();
+        else
+            network_status();
+        break;
+    default: /* 0x17 commit, 0x19 identify, 0x82/0x83 calibration ROM to RAM and back, 0x8B: acknowledged */
         break;
     }
     reply_ready = 1;
