@@ -8,6 +8,13 @@ namespace _022121_13_R01_04
             InitializeComponent();
         }
 
+        protected override void Dispose(bool disposing)
+        {
+            if (disposing && components != null)
+                components.Dispose();
+            base.Dispose(disposing);
+        }
+
         /// <summary>
         /// The form's view, written plainly: every control the code uses, on the tab page its
         /// name names, with each group of option buttons in its own container.
