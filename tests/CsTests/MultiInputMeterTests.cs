@@ -59,7 +59,7 @@ namespace CsTests
             f.TabControl1.SelectedTab = f.TabPageCal;
             f.CtrlB_Cal_Rom2Ram.PerformClick();
             f.CtrlB_Cal_ReadCal.PerformClick();
-            var before = f.TB_Cal_AC_Ugain.Text;
+            Assert.Equal("0", f.TB_Cal_AC_Ugain.Text);
             f.TB_Cal_AC_Ugain.Text = "512";
             f.TB_Cal_LC_VC0S.Text = "1.5";
             f.TB_Cal_M_SN.Text = "12345678";
@@ -70,7 +70,7 @@ namespace CsTests
             }
             Assert.False(f.CtrlB_Cal_Ram2Rom.Enabled);
             f.CtrlB_Cal_ReadCal.PerformClick();
-            Assert.Equal(before, f.TB_Cal_AC_Ugain.Text);
+            Assert.Equal("0", f.TB_Cal_AC_Ugain.Text);
 
             f.TB_Cal_AC_Ugain.Text = "512";
             f.TB_Cal_LC_VC0S.Text = "1.5";
