@@ -2,6 +2,10 @@ Imports System.Reflection
 Imports System.Runtime.InteropServices
 Imports Microsoft.VisualBasic.ApplicationServices
 
+' One test at a time: the stand-ins read process-wide environment variables, and Mono's Windows
+' Forms does not build forms on several threads at once.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>Starts a program the way its My.Application does and hands back its main window.</summary>
 Public Module Start
 
