@@ -15,6 +15,10 @@
  *   APM_METER_MANUFACTURER, _PRODUCT, _FIRMWARE, _CONFIGURATOR, _CALDATE (year.month)
  *   APM_METER_MAC           the network module's MAC address, 12 hex digits (default 0004A3000001)
  *   APM_METER_LAYOUT        reply layout where the programs differ: R10 (default), R01, R01-13
+ *
+ * DeviceSelector's firmware update: command 0x10 puts the meter into its bootloader, where it
+ * enumerates with its boot PID and answers the bootloader's commands (2 query, 4 erase, 5 write,
+ * 6 end of a run, 8 reset) on a program memory of 1 KiB at address 0, kept in the state file.
  */
 #include <stdint.h>
 #include <stdio.h>
@@ -34,6 +38,7 @@ static struct memory {
     uint8_t boot;            /* 1 while the meter runs its bootloader */
     uint8_t config[1024];    /* configuration image */
     uint8_t cal[512];        /* calibration image */
+    uint8_t flash[1024];     /* program memory the bootloader writes */
 } mem;
 
 static uint8_t reply[REPORT];
@@ -113,6 +118,26 @@ static void text(const char *s)
     memcpy(reply + 3, s, n);
 }
 
+/* The firmware id: the one in a programmed image (at 0x20, where the update site stand-in's test
+   firmware keeps it), else the one set. */
+static const char *firmware(void)
+{
+    static char id[14];
+    const uint8_t *f = mem.flash + 0x20;
+    if (f[0] != '0' || f[6] != '-' || f[9] != '-' || f[10] != 'R')
+        return env("APM_METER_FIRMWARE", "022173-09-R10");
+    memcpy(id, f, 13);
+    return id;
+}
+
+static void put32(uint8_t *at, uint32_t v)
+{
+    at[0] = (uint8_t)v;
+    at[1] = (uint8_t)(v >> 8);
+    at[2] = (uint8_t)(v >> 16);
+    at[3] = (uint8_t)(v >> 24);
+}
+
 /* Copies n bytes between the reply and an image, within the image's bounds. */
 static void take(uint8_t *image, size_t size, size_t at, const uint8_t *from, size_t n)
 {
@@ -151,6 +176,38 @@ static void network_firmware(void)
     reply[10] = rev ? (uint8_t)atoi(rev + 1) : 0;
 }
 
+/* The bootloader's commands, as DeviceSelector's UpdateFirmware.ProgramApm reads the replies. */
+static void bootloader(uint8_t cmd, const uint8_t *opt)
+{
+    unsigned pid = pid_in_use();
+    switch (cmd) {
+    case 2: /* query: page size, write mask, program memory writable, its address and length, the
+               configuration page size (3 on Gen II, 0 on Gen IV) and region, boot version 255 */
+        reply[2] = 32;
+        reply[4] = 1;
+        put32(reply + 9, sizeof mem.flash);
+        reply[13] = pid == 0x003C || pid == 0x7950 ? 3 : 0;
+        put32(reply + 14, sizeof mem.flash);
+        reply[22] = 255;
+        break;
+    case 4: /* erase; opt[0] = 1 erases the configuration region, which is empty */
+        if (opt[0] != 1)
+            memset(mem.flash, 0xFF, sizeof mem.flash);
+        save();
+        break;
+    case 5: /* write: address (little-endian), count, data */
+        take(mem.flash, sizeof mem.flash, opt[0] | opt[1] << 8 | opt[2] << 16 | (unsigned)opt[3] << 24, opt + 5, opt[4]);
+        save();
+        break;
+    case 8: /* reset: the meter starts its firmware again */
+        mem.boot = 0;
+        save();
+        break;
+    default: /* 6: end of a run of blank pages */
+        break;
+    }
+}
+
 /* Answers one output report: report[1] is the command, report[2..] its options. */
 static void answer(const uint8_t *report)
 {
@@ -160,6 +217,11 @@ static void answer(const uint8_t *report)
     memset(reply, 0, sizeof reply);
     reply[1] = cmd;
 
+    if (mem.boot) {
+        bootloader(cmd, opt);
+        reply_ready = 1;
+        return;
+    }
     switch (cmd) {
     case 0x11:
         text(env("APM_METER_MANUFACTURER", "Dorderia"));
@@ -171,7 +233,7 @@ static void answer(const uint8_t *report)
         text(env("APM_METER_CONFIGURATOR", "022121-00-R10"));
         break;
     case 0x1A:
-        text(env("APM_METER_FIRMWARE", "022173-09-R10"));
+        text(firmware());
         break;
     case 0x1C: {
         const char *date = env("APM_METER_CALDATE", "19.1"), *dot = strchr(date, '.');
@@ -211,7 +273,11 @@ static void answer(const uint8_t *report)
         else
             network_status();
         break;
-    default: /* 0x17 commit, 0x19 identify, 0x82/0x83 calibration ROM to RAM and back, 0x8B: acknowledged */
+    case 0x10: /* enter the bootloader */
+        mem.boot = 1;
+        save();
+        break;
+    default: /* 0x08 reset, 0x17 commit, 0x18 flash, 0x19 identify, 0x82/0x83 calibration ROM to RAM and back, 0x8B: acknowledged */
         break;
     }
     reply_ready = 1;
