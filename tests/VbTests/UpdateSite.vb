@@ -48,6 +48,28 @@ Public Class UpdateSite
 
 End Class
 
+''' <summary>
+''' The processes of this machine whose command line holds the text (and whose environment holds the
+''' variable, when one is given): the programs a test had started.
+''' </summary>
+Public Module Processes
+
+    Public Function Running(text As String, Optional variable As String = Nothing) As List(Of Process)
+        Dim found As New List(Of Process)
+        For Each folder In Directory.GetDirectories("/proc").Where(Function(d) IsNumeric(Path.GetFileName(d)))
+            Try
+                If File.ReadAllText(folder & "/cmdline").Contains(text) AndAlso
+                   (variable Is Nothing OrElse File.ReadAllText(folder & "/environ").Split(ChrW(0)).Contains(variable)) Then
+                    found.Add(Process.GetProcessById(CInt(Path.GetFileName(folder))))
+                End If
+            Catch ex As Exception
+            End Try
+        Next
+        Return found
+    End Function
+
+End Module
+
 <CollectionDefinition("Update site")>
 Public Class UpdateSiteCollection
     Implements ICollectionFixture(Of UpdateSite)
@@ -84,16 +106,7 @@ Public Class Child
 
     ''' <summary>The processes started with this HOME whose command line names the program.</summary>
     Public Function Started(program As String) As List(Of Process)
-        Dim found As New List(Of Process)
-        For Each folder In Directory.GetDirectories("/proc").Where(Function(d) IsNumeric(Path.GetFileName(d)))
-            Try
-                If File.ReadAllText(folder & "/environ").Split(ChrW(0)).Contains("HOME=" & Home) AndAlso File.ReadAllText(folder & "/cmdline").Contains(program) Then
-                    found.Add(Process.GetProcessById(CInt(Path.GetFileName(folder))))
-                End If
-            Catch ex As Exception
-            End Try
-        Next
-        Return found
+        Return Running(program, "HOME=" & Home)
     End Function
 
     ''' <summary>Waits for the program to end, pressing the keys (X keysyms) now and then for the box it shows.</summary>
