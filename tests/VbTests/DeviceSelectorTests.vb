@@ -20,7 +20,6 @@ Public Class DeviceSelectorTests
         Directory.CreateDirectory(Updates)
         SaveSetting("DeviceSelector", "Brand", "WorkingPath", Path.GetDirectoryName(Apm))
         SaveSetting("DeviceSelector", "Brand", "UpdateWebSite", site.Address)
-        SaveSetting("DeviceSelector", "Program", "Code", "Disabled")
         SaveSetting("DeviceSelector", "WebSite", "Test", "Disabled")
         SaveSetting("DeviceSelector", "Updates", "Auto", "Disabled")
         Environment.SetEnvironmentVariable("MONO_PATH", Programs)
@@ -48,9 +47,10 @@ Public Class DeviceSelectorTests
                          f.APM_Firmware.Items(0) = firmware AndAlso f.APM_Function.SelectedIndex = 0)
     End Function
 
-    Private Sub Install(ParamArray names As String())
-        For Each name In names
-            File.Copy(Path.Combine(Site.Folder, name), Path.Combine(If(name.Length = 17, Updates, Apm), name))
+    ''' <summary>The site's test firmware, as a download has stored it.</summary>
+    Private Sub DownloadedFirmware()
+        For Each name In {"022173-09-R11.enc", "022173-09-R11.txt"}
+            File.Copy(Path.Combine(Site.Folder, name), Path.Combine(Updates, name))
         Next
     End Sub
 
@@ -159,7 +159,7 @@ Public Class DeviceSelectorTests
 
     <Fact>
     Public Sub InstallUpdatesProgramsTheNewerFirmwareIntoTheMeter()
-        Install("022173-09-R11.enc", "022173-09-R11.txt")
+        DownloadedFirmware()
         Dim f = Start()
         Assert.True(Listed(f, "APM"))
         Assert.Equal(" Update Available", f.ToolStripStatusLabel5.Text)
@@ -187,7 +187,7 @@ Public Class DeviceSelectorTests
 
     <Fact>
     Public Sub ConfigureModelTypeProgramsAMeterInBootMode()
-        Install("022173-09-R11.enc", "022173-09-R11.txt")
+        DownloadedFirmware()
         File.WriteAllBytes(State, {CByte(1)})
         Dim f = Start("Enabled")
         Assert.True(Listed(f, "Boot Mode APM", "XXXXXX.XX"))
