@@ -22,7 +22,6 @@ Public Class DeviceSelectorTests
         SaveSetting("DeviceSelector", "Brand", "UpdateWebSite", site.Address)
         SaveSetting("DeviceSelector", "WebSite", "Test", "Disabled")
         SaveSetting("DeviceSelector", "Updates", "Auto", "Disabled")
-        Environment.SetEnvironmentVariable("MONO_PATH", Programs)
     End Sub
 
     Private Function Start(Optional code As String = "Disabled") As Form1

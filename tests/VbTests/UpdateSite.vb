@@ -77,7 +77,7 @@ End Class
 
 ''' <summary>
 ''' A program run as a process of its own (it ends with End), with its own HOME (so its own Mono
-''' registry) and the build's library folder on MONO_PATH, as a single downloaded exe needs it.
+''' registry).
 ''' Inside, /usr/share (Mono's CommonApplicationData, where ApmConfigurator installs) is an overlay
 ''' whose writes land in Share. Disposing it ends what it started.
 ''' </summary>
@@ -94,7 +94,6 @@ Public Class Child
         Dim info As New ProcessStartInfo("unshare", "--user --map-root-user --mount sh -c """ & mount & " && exec mono '" & exe & "'""") With {.UseShellExecute = False}
         info.EnvironmentVariables("HOME") = Home
         info.EnvironmentVariables("http_proxy") = proxy
-        info.EnvironmentVariables("MONO_PATH") = Path.Combine(UpdateSite.Out, "Programs")
         Process = Process.Start(info)
     End Sub
 
