@@ -124,7 +124,7 @@ Partial Public Class Form1
                 ' (Project Name, File Name, Section, Key)
                 SaveSetting(Path.GetFileName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase), "DataStorage", "Path", DataStoragePath)
             End If
-            If Dir(CalPath & "\" & "*.*", FileAttribute.Normal) = "" Then
+            If Dir(CalPath & "\" & "*.*", FileAttribute.Normal) = "" AndAlso Not Directory.Exists(CalPath) Then
                 MkDir(CalPath)
             End If
 

@@ -115,7 +115,7 @@ Partial Public Class Form1
         CB_Alm_A_OP_1_Enab.Visible = False
         CB_Alm_A_OP_2_Enab.Visible = False
     End Sub
-    Private Sub RB_Alm_1_T_C_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RB_Alm_1_T_C_CheckedChanged(sender As Object, e As EventArgs) Handles CB_Alm_T_Advanced.CheckedChanged, RB_Alm_T_C_Above.CheckedChanged, RB_Alm_T_C_Below.CheckedChanged, RB_Alm_T_C_Between.CheckedChanged, RB_Alm_T_C_Outside.CheckedChanged
         'Updates the alarms panels and labels based on user selection----------
         If CB_Alm_T_Advanced.Checked = False Then
             Panel_Alm_T_V_D_Val.Enabled = False

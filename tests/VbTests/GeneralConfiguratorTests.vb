@@ -1,6 +1,7 @@
 Imports System.IO
 Imports System.Reflection
 Imports _022121_00_R10_02
+Imports _022121_00_R10_02.Functions
 
 ''' <summary>022121-00-R10-02 (015), the general configurator, with the meter stand-in.</summary>
 Public Class GeneralConfiguratorTests
@@ -163,6 +164,133 @@ Public Class GeneralConfiguratorTests
             Threading.Thread.Sleep(50)
         Next
         Assert.True(File.Exists(marker))
+    End Sub
+
+    <Fact>
+    Public Sub CalibrationIsWrittenOnlyWithThePasswordAndReadBackByANewRun()
+        SaveSetting("DeviceSelector", "Program", "Code", "Enabled")
+        Dim state = Attach(Image("AMPS"))
+        Dim cal(255) As Byte
+        cal(128) = &H10 : cal(129) = &H27 : cal(255) = 42
+        File.WriteAllBytes(state, {CByte(0)}.Concat(Image("AMPS")).Concat(cal).ToArray())
+        Dim f = StartWithMeter()
+        f.TabControl1.SelectedTab = f.TabPageCal
+        f.CtrlB_Cal_Rom2Ram.PerformClick()
+        f.CtrlB_Cal_ReadCal.PerformClick()
+        Assert.Equal({"10000", "42"}, {f.TB_Cal_32.Text, f.TB_Cal_M_SN4.Text})
+        f.TB_Cal_0.Text = "1.5"
+        f.TB_Cal_33.Text = "300"
+        f.TB_Cal_M_SN1.Text = "7"
+        Using New Answers("OK|guess")
+            f.CtrlB_Cal_WriteCal.PerformClick()
+        End Using
+        Assert.Equal(cal, Meter.Config(state, 1024 + 256).Skip(1024))
+        Using New Answers("OK|CAL_PASSWORD_PLACEHOLDER")
+            f.CtrlB_Cal_WriteCal.PerformClick()
+        End Using
+        Assert.True(f.CtrlB_Cal_Ram2Rom.Enabled)
+        f.Close()
+
+        f = StartWithMeter()
+        f.TabControl1.SelectedTab = f.TabPageCal
+        f.CtrlB_Cal_Rom2Ram.PerformClick()
+        f.CtrlB_Cal_ReadCal.PerformClick()
+        Assert.Equal({"1.5", "10000", "300", "7", "42"}, {f.TB_Cal_0.Text, f.TB_Cal_32.Text, f.TB_Cal_33.Text, f.TB_Cal_M_SN1.Text, f.TB_Cal_M_SN4.Text})
+        f.Close()
+        SaveSetting("DeviceSelector", "Program", "Code", "Disabled")
+    End Sub
+
+    <Fact>
+    Public Sub CalibrationFileLoadsWithOrWithoutTheSerialNumber()
+        SaveSetting("DeviceSelector", "Program", "Code", "Enabled")
+        Attach(Image("AMPS"))
+        Dim dir = Folder(), saved = Path.Combine(dir, "m.caldata")
+        Dim f = StartWithMeter()
+        f.TabControl1.SelectedTab = f.TabPageCal
+        f.TB_Cal_5.Text = "2.25"
+        f.TB_Cal_M_SN2.Text = "9"
+        Using New Answers("Save|" & saved, "No")
+            f.CtrlB_Cal_StoreCal.PerformClick()
+        End Using
+        Assert.Equal(72, File.ReadAllLines(saved).Length)
+        f.TB_Cal_5.Text = "0"
+        f.TB_Cal_M_SN2.Text = "1"
+        Using a As New Answers("Open|" & saved, "No", "No")
+            f.CtrlB_Cal_LoadCal.PerformClick()
+            Assert.Equal("022121-00-R10-02: Overwrite Serial Number", a.Shown.Last())
+        End Using
+        Assert.Equal({"2.25", "1"}, {f.TB_Cal_5.Text, f.TB_Cal_M_SN2.Text})
+        Using New Answers("Open|" & saved, "No", "Yes")
+            f.CtrlB_Cal_LoadCal.PerformClick()
+        End Using
+        Assert.Equal("9", f.TB_Cal_M_SN2.Text)
+        f.Close()
+        SaveSetting("DeviceSelector", "Program", "Code", "Disabled")
+    End Sub
+
+    Private Shared Sub Click(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Scroll(bar As TrackBar, value As Integer)
+        bar.Value = value
+        GetType(TrackBar).GetMethod("OnScroll", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(bar, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub MessageEditorWritesTheLabelOnOkOnly()
+        Attach(Image("AMPS"))
+        Dim f = StartWithMeter()
+        f.TextDefBut.PerformClick()
+        Dim editor = _022121_00_R10_02.My.MyProject.Forms.EditMess
+        Click(editor.LR) : Click(editor.LP) : Click(editor.LM)
+        editor.ButOk.PerformClick()
+        Assert.Equal("RPMS", RTrim(f.TB_Disp_Message.Text))
+        TransferFormToDevMemImgWorking()
+        Assert.Equal("RPMS", Text.Encoding.ASCII.GetString(Form1.DevMemImgWorking, 580, 4))
+
+        f.TabControl1.SelectedTab = f.TabPageAlm
+        f.RB_Alm_S_Enable.Checked = True
+        f.CB_Alm_A_Mess_Enab.Checked = True
+        Dim before = f.Lab_Alm_A_Mess_Text.Text
+        Click(f.Lab_Alm_A_Mess_Text)
+        editor = _022121_00_R10_02.My.MyProject.Forms.EditMess
+        Click(editor.LX)
+        editor.ButCancel.PerformClick()
+        Assert.Equal(before, f.Lab_Alm_A_Mess_Text.Text)
+        f.CtrlB_Alm_A_Mess_Edit.PerformClick()
+        editor = _022121_00_R10_02.My.MyProject.Forms.EditMess
+        Click(editor.LH) : Click(editor.LI)
+        editor.ButOk.PerformClick()
+        Assert.StartsWith("HI", f.Lab_Alm_A_Mess_Text.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AlarmTabsKeepEachAlarmAndTheConditionSetsTheFields()
+        Attach(Image("AMPS"))
+        Dim f = StartWithMeter()
+        f.TabControl1.SelectedTab = f.TabPageAlm
+        f.RB_Alm_S_Enable.Checked = True
+        f.RB_Alm_T_C_Above.Checked = True
+        f.TB_Alm_T_V_H_Above.Text = "100"
+        Scroll(f.Track_Alm_T_V_H_Value, 50)
+        Assert.Equal("95", f.TB_Alm_T_V_D_TopLower.Text)
+        Assert.False(f.TB_Alm_T_V_H_Below.Visible)
+        f.RB_Alm_T_C_Outside.Checked = True
+        Assert.True(f.TB_Alm_T_V_H_Below.Visible)
+        Assert.Equal("Active Outside", f.Lab_Alm_T_V_H_Upper.Text)
+        f.CB_Alm_T_Advanced.Checked = True
+        Assert.False(f.Panel_Alm_T_V_H_Val.Enabled)
+        Assert.True(f.Panel_Alm_T_V_D_Val.Enabled)
+
+        f.TC_Alm.SelectedIndex = 3
+        Assert.Equal(3, Form1.AlarmNumber)
+        Assert.False(f.CB_Alm_T_Advanced.Checked)
+        f.TC_Alm.SelectedIndex = 0
+        Assert.True(f.CB_Alm_T_Advanced.Checked)
+        Assert.Equal("100", f.TB_Alm_T_V_H_Above.Text)
+        f.Close()
     End Sub
 
 End Class
