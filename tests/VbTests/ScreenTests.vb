@@ -25,6 +25,25 @@ Public Class ScreenTests
         AssertOpens(f, _022121_21_R01_00.My.MyProject.Forms.Form1.TabControl1, "Dorderia Temperature Meter APM Configurator", "Alarm 1", "Alarm 2", "Backlight", "Response", "Scale")
     End Sub
 
+    ''' <summary>
+    ''' 003 has nothing that shows the graph panel, whose visibility the table's handler checks
+    ''' first; the test shows it.
+    ''' </summary>
+    <Fact>
+    Public Sub TemperatureMeterTableMarksInputsOutOfOrder()
+        Dim f = CType(MainForm(New _022121_21_R01_00.My.MyApplication()), _022121_21_R01_00.Form1)
+        Open(f)
+        f.TabControl1.SelectedTab = f.TabPage5
+        f.Panel5.Visible = True
+        f.Lin_In_1.Text = "10"
+        Assert.False(f.Label74.Visible)
+        f.Lin_In_1.Text = "-5"
+        Assert.Equal(Drawing.Color.LightPink, f.Lin_In_1.BackColor)
+        Assert.True(f.Label74.Visible)
+        Assert.True(f.Label75.Visible)
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub M1M2MeterOpensItsWindow()
         Dim f = MainForm(New _022121_15_R01_03.My.MyApplication())
