@@ -380,7 +380,7 @@ Partial Public Class Form1
         ' Dir with a bare name resolves against the current directory, not the install path. If it
         ' isn't found there, nothing is launched.
         If Dir(Mess) <> "" Then
-            Shell(Mess, AppWinStyle.NormalFocus)
+            Shell(CurDir() & "\" & Mess, AppWinStyle.NormalFocus)
         End If
     End Sub
     Private Sub Form1_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed

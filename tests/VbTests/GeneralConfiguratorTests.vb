@@ -155,19 +155,20 @@ Public Class GeneralConfiguratorTests
     <Fact>
     Public Sub ExitShutsDownAndStartsTheDeviceSelector()
         Attach(Image("AMPS"))
-        Dim dir = Folder(), marker = Path.Combine(dir, "started")
-        File.WriteAllText(Path.Combine(dir, "DeviceSelector.exe"), "#!/bin/sh" & vbLf & "touch '" & marker & "'" & vbLf)
-        Process.Start("chmod", "+x " & Path.Combine(dir, "DeviceSelector.exe")).WaitForExit()
         Dim f = StartWithMeter()
-        Environment.CurrentDirectory = dir
+        ' A small built program stands in for DeviceSelector.exe, not marked executable as built.
+        Dim dir = Environment.CurrentDirectory
+        File.Copy(Path.Combine(UpdateSite.Out, "Programs", "022121-09-R01-05.exe"), Path.Combine(dir, "DeviceSelector.exe"))
         f.ExitToolStripMenuItem.PerformClick()
         Assert.True(f.IsDisposed)
         Assert.True(CType(GetType(Functions).GetField("readHandle", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Microsoft.Win32.SafeHandles.SafeFileHandle).IsClosed)
+        Dim started = Running(dir)
         For i = 1 To 100
-            If File.Exists(marker) Then Exit For
+            If started.Count > 0 Then Exit For
             Threading.Thread.Sleep(50)
+            started = Running(dir)
         Next
-        Assert.True(File.Exists(marker))
+        Assert.Single(started).Kill()
     End Sub
 
     <Fact>
