@@ -84,7 +84,7 @@ Partial Public Class Form1
         ' Dir with a bare file name searches the current directory, not the install path.
         If (Dir(strCmdText)) <> "" Then
             ' Shell does not wait, so closing continues while the selector starts.
-            Shell(strCmdText, vbNormalFocus, False, -1)
+            Shell(CurDir() & "\" & strCmdText, vbNormalFocus, False, -1)
         End If
     End Sub
     Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed

@@ -129,7 +129,7 @@ Partial Public Class Form1
         strAppNameWithExt = "DeviceSelector.exe"
         ' Dir$ looks for the selector in the current working directory. It is started only when
         ' found there.
-        If Dir$(strAppNameWithExt) <> "" Then Shell(strAppNameWithExt, AppWinStyle.NormalFocus)
+        If Dir$(strAppNameWithExt) <> "" Then Shell(CurDir() & "\" & strAppNameWithExt, AppWinStyle.NormalFocus)
     End Sub
 
     Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed

@@ -70,7 +70,7 @@ Partial Public Class Form1
 
         If Dir(FullPath, FileAttribute.Normal) <> "" Then
             ' Wait is False, so closing continues without waiting for the selector.
-            Shell(FullPath, AppWinStyle.NormalFocus, False, -1)
+            Shell(CurDir() & "\" & FullPath, AppWinStyle.NormalFocus, False, -1)
         End If
 
     End Sub

@@ -91,7 +91,7 @@ Partial Public Class Form1
         Dim TestFil As String
         TestFil = "DeviceSelector.exe"
         ' The relative name is looked up in the current working directory, not the install folder.
-        If Dir(TestFil) <> "" Then Shell(TestFil, AppWinStyle.NormalFocus)           ' restart the launcher app if it is present
+        If Dir(TestFil) <> "" Then Shell(CurDir() & "\" & TestFil, AppWinStyle.NormalFocus)           ' restart the launcher app if it is present
     End Sub
     Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         Try
