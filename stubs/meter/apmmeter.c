@@ -138,11 +138,18 @@ static void put32(uint8_t *at, uint32_t v)
     at[3] = (uint8_t)(v >> 24);
 }
 
-/* Copies n bytes between the reply and an image, within the image's bounds. */
+/* Copies n bytes from a report into an image, within the image's bounds. */
 static void take(uint8_t *image, size_t size, size_t at, const uint8_t *from, size_t n)
 {
     if (at < size)
         memcpy(image + at, from, at + n > size ? size - at : n);
+}
+
+/* Copies a 32-byte block of an image into the reply from reply[to], within the image's bounds. */
+static void give(size_t to, const uint8_t *image, size_t size, size_t at)
+{
+    if (at < size)
+        memcpy(reply + to, image + at, at + 32 > size ? size - at : 32);
 }
 
 /*
@@ -243,8 +250,7 @@ static void answer(const uint8_t *report)
     }
     case 0x16: /* read a configuration block: [32, lo, hi] */
         memcpy(reply + 2, opt, 3);
-        if (addr < sizeof mem.config)
-            memcpy(reply + (layout("R01") ? 2 : 5), mem.config + addr, addr + 32 > sizeof mem.config ? sizeof mem.config - addr : 32);
+        give(layout("R01") ? 2 : 5, mem.config, sizeof mem.config, addr);
         break;
     case 0x15: /* write a configuration block: [32, lo, hi, 32 bytes] */
         take(mem.config, sizeof mem.config, addr, opt + 3, opt[0] > 32 ? 32 : opt[0]);
@@ -253,8 +259,7 @@ static void answer(const uint8_t *report)
     case 0x84: /* read a calibration page: [offset, 32]; R01-13: [32, lo, hi], data from reply[5] */
         if (layout("R01-13")) {
             memcpy(reply + 2, opt, 3);
-            if (addr < sizeof mem.cal)
-                memcpy(reply + 5, mem.cal + addr, addr + 32 > sizeof mem.cal ? sizeof mem.cal - addr : 32);
+            give(5, mem.cal, sizeof mem.cal, addr);
             break;
         }
         memcpy(reply + 2, opt, 2);

@@ -231,11 +231,6 @@ Public Class GeneralConfiguratorTests
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    Private Shared Sub Scroll(bar As TrackBar, value As Integer)
-        bar.Value = value
-        GetType(TrackBar).GetMethod("OnScroll", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(bar, {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub MessageEditorWritesTheLabelOnOkOnly()
         Attach(Image("AMPS"))

@@ -49,11 +49,6 @@ Public Class OldLayoutTests
         Return f.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f)
     End Function
 
-    Private Shared Sub Scroll(bar As TrackBar, value As Integer)
-        bar.Value = value
-        GetType(TrackBar).GetMethod("OnScroll", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(bar, {EventArgs.Empty})
-    End Sub
-
     Private Shared Function Image(message As String) As Byte()
         Dim config(511) As Byte
         Text.Encoding.ASCII.GetBytes(message).CopyTo(config, 16)

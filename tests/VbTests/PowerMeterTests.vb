@@ -199,8 +199,7 @@ Public Class PowerMeterTests
         edit.ButOk.PerformClick()
         Assert.Equal("SRIP   ", f.Lab_Alm_1_A_Mess_Text.Text)
 
-        f.Track_Alm_1_T_V_H_Value.Value = 55
-        GetType(TrackBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.Track_Alm_1_T_V_H_Value, {EventArgs.Empty})
+        Scroll(f.Track_Alm_1_T_V_H_Value, 55)
         Assert.Equal("5.5%", f.Lab_Alm_1_T_V_H_Value.Text)
 
         f.RB_Param_PDC_Units_KW.Checked = True

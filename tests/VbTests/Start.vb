@@ -27,6 +27,12 @@ Public Module Start
         Return CType(GetType(WindowsFormsApplicationBase).GetProperty("MainForm", flags).GetValue(app), Form)
     End Function
 
+    ''' <summary>Moves the track bar as a user would: its value, then its Scroll event.</summary>
+    Public Sub Scroll(bar As TrackBar, value As Integer)
+        bar.Value = value
+        GetType(TrackBar).GetMethod("OnScroll", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(bar, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Shows the form and lets it handle its pending messages.</summary>
     Public Sub Open(f As Form)
         f.Show()
