@@ -21,6 +21,18 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' Leaves the Scale tab as 014's scale defaults do: its graph shown and the table laid out.
+    ''' </summary>
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Panel5.Visible = True
+        UpdateSTrack_ScaleValues()
+    End Sub
+
+    Private Sub TrackBar10_Scroll(sender As Object, e As EventArgs) Handles TrackBar10.Scroll
+        UpdateSTrack_ScaleValues()
+    End Sub
+
     Private Sub Label16_Click(sender As Object, e As EventArgs)
 
     End Sub

@@ -25,21 +25,23 @@ Public Class ScreenTests
         AssertOpens(f, _022121_21_R01_00.My.MyProject.Forms.Form1.TabControl1, "Dorderia Temperature Meter APM Configurator", "Alarm 1", "Alarm 2", "Backlight", "Response", "Scale")
     End Sub
 
-    ''' <summary>
-    ''' 003 has nothing that shows the graph panel, whose visibility the table's handler checks
-    ''' first; the test shows it.
-    ''' </summary>
     <Fact>
     Public Sub TemperatureMeterTableMarksInputsOutOfOrder()
         Dim f = CType(MainForm(New _022121_21_R01_00.My.MyApplication()), _022121_21_R01_00.Form1)
         Open(f)
         f.TabControl1.SelectedTab = f.TabPage5
-        f.Panel5.Visible = True
-        f.Lin_In_1.Text = "10"
+        Scroll(f.TrackBar10, 5)
+        Assert.True(f.Lin_In_4.Visible)
+        Assert.False(f.Lin_In_5.Visible)
+        For i = 0 To 4
+            _022121_21_R01_00.FormActions.Get_Lin_In_Ref(i).Text = CStr(10 * i)
+            _022121_21_R01_00.FormActions.Get_Lin_Out_Ref(i).Text = CStr(100 * i)
+        Next
+        Assert.True(f.Panel5.Visible)
         Assert.False(f.Label74.Visible)
-        f.Lin_In_1.Text = "-5"
-        Assert.Equal(Drawing.Color.LightPink, f.Lin_In_1.BackColor)
-        Assert.True(f.Label74.Visible)
+        Assert.False(f.Label75.Visible)
+        f.Lin_In_2.Text = "5"
+        Assert.Equal(Drawing.Color.LightPink, f.Lin_In_2.BackColor)
         Assert.True(f.Label75.Visible)
         f.Close()
     End Sub
