@@ -11,7 +11,8 @@ namespace _022121_13_R01_04
         /// <summary>
         /// The start: branding from the settings DeviceSelector keeps, the meter path from the
         /// command line (started by hand: the last one DeviceSelector used), the meter found and
-        /// identified, then the factory defaults shown in the form.
+        /// identified, then the factory defaults, and the meter's own configuration when it is
+        /// connected, shown in the form.
         /// </summary>
         private void Form1_Load(object sender, EventArgs e)
         {
@@ -45,7 +46,115 @@ namespace _022121_13_R01_04
 
             Functions.RegisterMyApm();
             Functions.GoLoadDefaults();
+            if (ApmDeviceDetected)
+                LoadApmConfigInfo();
             Functions.TransferDevMemImgWorkingToForm();
+        }
+
+        private void ExitToolStripMenuItem_Click(object sender, EventArgs e)
+        {
+            Close();
+        }
+
+        private void LoadFactoryDefaultsToolStripMenuItem_Click(object sender, EventArgs e)
+        {
+            Functions.GoLoadDefaults();
+            Functions.TransferDevMemImgWorkingToForm();
+        }
+
+        private void AllTrackBars_Scroll(object sender, EventArgs e)
+        {
+            Functions.UpdateScrollBarValues();
+        }
+
+        private void LoadToolStripMenuItem_Click(object sender, EventArgs e)
+        {
+            if (!ApmDeviceDetected)
+            {
+                Interaction.MsgBox(BrandProdCodeName + " unit not connected, Configuration data not loaded", MsgBoxStyle.OkOnly, "Error");
+                return;
+            }
+            LoadApmConfigInfo();
+        }
+
+        /// <summary>
+        /// Reads the 608 bytes the transfers use (0..607) in 32-byte blocks with command 22; the
+        /// working image and the form take them only if every block arrived.
+        /// </summary>
+        private void LoadApmConfigInfo()
+        {
+            byte I, K_Lo, K_Hi;
+            int K;
+            byte[] SndDat = new byte[65];
+            byte[] MemTmp = new byte[608];
+            byte[] RecDat;
+            bool FailFlag = false;
+
+            for (K = 0; K < 608; K += 32)
+            {
+                K_Hi = (byte)(K / 256);
+                K_Lo = (byte)(K - K_Hi * 256);
+                SndDat[0] = 0X20;
+                SndDat[1] = K_Lo;
+                SndDat[2] = K_Hi;
+                RecDat = Functions.UsbDataIO(22, 3, SndDat);
+                // The data starts at reply offset 5, as in the calibration read.
+                if (RecDat != null && RecDat.Length > 32 && ApmDeviceDetected)
+                {
+                    for (I = 0; I <= 0X1F; I++)
+                        MemTmp[I + K] = RecDat[I + 5];
+                }
+                else
+                {
+                    FailFlag = true;
+                }
+            }
+            if (FailFlag)
+            {
+                Interaction.MsgBox("Load " + BrandProdCodeName + " Configuration Failed", MsgBoxStyle.OkOnly, "Error");
+                return;
+            }
+            Array.Copy(MemTmp, DevMemImgWorking, MemTmp.Length);
+            Functions.TransferDevMemImgWorkingToForm();
+        }
+
+        /// <summary>
+        /// Writes the form's configuration to the meter in 32-byte blocks with command 21, once
+        /// confirmed, then commits it with command 23, whose reply must echo 23.
+        /// </summary>
+        private void SaveToolStripMenuItem1_Click(object sender, EventArgs e)
+        {
+            byte I, K_Lo, K_Hi;
+            int K;
+            byte[] SndDat = new byte[65];
+            byte[] RecDat;
+
+            if (!ApmDeviceDetected)
+            {
+                Interaction.MsgBox(BrandProdCodeName + " unit not connected, Configuration data not written", MsgBoxStyle.OkOnly, "Error");
+                return;
+            }
+
+            Functions.TransferFormToDevMemImgWorking();
+
+            if (Interaction.MsgBox("Confirm Overwrite configuration data in the " + BrandProdCodeName, MsgBoxStyle.OkCancel, "Confirm") == MsgBoxResult.Cancel)
+                return;
+
+            for (K = 0; K < 608; K += 32)
+            {
+                K_Hi = (byte)(K / 256);
+                K_Lo = (byte)(K - K_Hi * 256);
+                SndDat[0] = 0X20;
+                SndDat[1] = K_Lo;
+                SndDat[2] = K_Hi;
+                for (I = 0; I <= 0X1F; I++)
+                    SndDat[I + 3] = DevMemImgWorking[I + K];
+                Functions.UsbDataIO(21, 35, SndDat);
+            }
+
+            RecDat = Functions.UsbDataIO(23, 0, SndDat);
+            if (RecDat[1] != 23)
+                Interaction.MsgBox("Send " + BrandProdCodeName + " Configuration Failed", MsgBoxStyle.OkOnly, "Error");
         }
 
         /// <summary>
@@ -292,13 +401,13 @@ namespace _022121_13_R01_04
 
                 // The serial number is hex text stored little-endian in bytes 508..511. For
                 // example "12345678" writes 78 56 34 12. Only the low 32 bits are kept.
-                UVal = (ulong)Math.Round(Conversion.Val("&H" + TB_Cal_M_SN.Text));
+                UVal = (ulong)(long)Math.Round(Conversion.Val("&H" + TB_Cal_M_SN.Text));
                 DevCalImage[508] = (byte)(UVal & (ulong)0XFFL);
-                UVal = (ulong)((long)UVal / 256L);
+                UVal = UVal / 256UL;
                 DevCalImage[509] = (byte)(UVal & (ulong)0XFFL);
-                UVal = (ulong)((long)UVal / 256L);
+                UVal = UVal / 256UL;
                 DevCalImage[510] = (byte)(UVal & (ulong)0XFFL);
-                UVal = (ulong)((long)UVal / 256L);
+                UVal = UVal / 256UL;
                 DevCalImage[511] = (byte)(UVal & (ulong)0XFFL);
 
                 // Write In Calibration Data

@@ -827,6 +827,7 @@ namespace _022121_13_R01_04
             this.Lab_Disp_BGS_BGST_1.Name = "Lab_Disp_BGS_BGST_1";
             this.Lab_Disp_BGS_BGST_1.AutoSize = true;
             this.Lab_Disp_BGS_BGST_1.Size = new System.Drawing.Size(100, 20);
+            this.Lab_Disp_BGS_BGST_1.Text = "  200";
             // 
             // Lab_Disp_BGS_BGST_2
             // 
@@ -834,6 +835,7 @@ namespace _022121_13_R01_04
             this.Lab_Disp_BGS_BGST_2.Name = "Lab_Disp_BGS_BGST_2";
             this.Lab_Disp_BGS_BGST_2.AutoSize = true;
             this.Lab_Disp_BGS_BGST_2.Size = new System.Drawing.Size(100, 20);
+            this.Lab_Disp_BGS_BGST_2.Text = " 150";
             // 
             // Lab_Disp_BGS_BGST_3
             // 
@@ -841,6 +843,7 @@ namespace _022121_13_R01_04
             this.Lab_Disp_BGS_BGST_3.Name = "Lab_Disp_BGS_BGST_3";
             this.Lab_Disp_BGS_BGST_3.AutoSize = true;
             this.Lab_Disp_BGS_BGST_3.Size = new System.Drawing.Size(100, 20);
+            this.Lab_Disp_BGS_BGST_3.Text = " 100";
             // 
             // Lab_Disp_BGS_BGST_4
             // 
@@ -848,6 +851,7 @@ namespace _022121_13_R01_04
             this.Lab_Disp_BGS_BGST_4.Name = "Lab_Disp_BGS_BGST_4";
             this.Lab_Disp_BGS_BGST_4.AutoSize = true;
             this.Lab_Disp_BGS_BGST_4.Size = new System.Drawing.Size(100, 20);
+            this.Lab_Disp_BGS_BGST_4.Text = "  50";
             // 
             // Lab_Disp_BGS_BGST_5
             // 
@@ -855,6 +859,7 @@ namespace _022121_13_R01_04
             this.Lab_Disp_BGS_BGST_5.Name = "Lab_Disp_BGS_BGST_5";
             this.Lab_Disp_BGS_BGST_5.AutoSize = true;
             this.Lab_Disp_BGS_BGST_5.Size = new System.Drawing.Size(100, 20);
+            this.Lab_Disp_BGS_BGST_5.Text = "    0";
             // 
             // CB_Disp_Rounding
             // 

@@ -1119,7 +1119,18 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
+				System.EventHandler value2 = AllTrackBars_Scroll;
+				TrackBar trackBar = _Track_Alm_1_T_V_H_Value;
+				if (trackBar != null)
+				{
+					trackBar.Scroll -= value2;
+				}
 				_Track_Alm_1_T_V_H_Value = value;
+				trackBar = _Track_Alm_1_T_V_H_Value;
+				if (trackBar != null)
+				{
+					trackBar.Scroll += value2;
+				}
 			}
 		}
 
@@ -1223,7 +1234,18 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
+				System.EventHandler value2 = ExitToolStripMenuItem_Click;
+				ToolStripMenuItem toolStripMenuItem = _ExitToolStripMenuItem;
+				if (toolStripMenuItem != null)
+				{
+					toolStripMenuItem.Click -= value2;
+				}
 				_ExitToolStripMenuItem = value;
+				toolStripMenuItem = _ExitToolStripMenuItem;
+				if (toolStripMenuItem != null)
+				{
+					toolStripMenuItem.Click += value2;
+				}
 			}
 		}
 
@@ -1249,7 +1271,18 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
+				System.EventHandler value2 = LoadToolStripMenuItem_Click;
+				ToolStripMenuItem toolStripMenuItem = _LoadToolStripMenuItem;
+				if (toolStripMenuItem != null)
+				{
+					toolStripMenuItem.Click -= value2;
+				}
 				_LoadToolStripMenuItem = value;
+				toolStripMenuItem = _LoadToolStripMenuItem;
+				if (toolStripMenuItem != null)
+				{
+					toolStripMenuItem.Click += value2;
+				}
 			}
 		}
 
@@ -1262,7 +1295,18 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
+				System.EventHandler value2 = SaveToolStripMenuItem1_Click;
+				ToolStripMenuItem toolStripMenuItem = _SaveToolStripMenuItem1;
+				if (toolStripMenuItem != null)
+				{
+					toolStripMenuItem.Click -= value2;
+				}
 				_SaveToolStripMenuItem1 = value;
+				toolStripMenuItem = _SaveToolStripMenuItem1;
+				if (toolStripMenuItem != null)
+				{
+					toolStripMenuItem.Click += value2;
+				}
 			}
 		}
 
@@ -1366,7 +1410,18 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
+				System.EventHandler value2 = AllTrackBars_Scroll;
+				TrackBar trackBar = _Track_Resp_Peak;
+				if (trackBar != null)
+				{
+					trackBar.Scroll -= value2;
+				}
 				_Track_Resp_Peak = value;
+				trackBar = _Track_Resp_Peak;
+				if (trackBar != null)
+				{
+					trackBar.Scroll += value2;
+				}
 			}
 		}
 
@@ -1444,7 +1499,18 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
+				System.EventHandler value2 = LoadFactoryDefaultsToolStripMenuItem_Click;
+				ToolStripMenuItem toolStripMenuItem = _LoadFactoryDefaultsToolStripMenuItem;
+				if (toolStripMenuItem != null)
+				{
+					toolStripMenuItem.Click -= value2;
+				}
 				_LoadFactoryDefaultsToolStripMenuItem = value;
+				toolStripMenuItem = _LoadFactoryDefaultsToolStripMenuItem;
+				if (toolStripMenuItem != null)
+				{
+					toolStripMenuItem.Click += value2;
+				}
 			}
 		}
 
@@ -2533,7 +2599,18 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
+				System.EventHandler value2 = AllTrackBars_Scroll;
+				TrackBar trackBar = _Track_Disp_LED_Intensity;
+				if (trackBar != null)
+				{
+					trackBar.Scroll -= value2;
+				}
 				_Track_Disp_LED_Intensity = value;
+				trackBar = _Track_Disp_LED_Intensity;
+				if (trackBar != null)
+				{
+					trackBar.Scroll += value2;
+				}
 			}
 		}
 
@@ -2923,7 +3000,18 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
+				System.EventHandler value2 = AllTrackBars_Scroll;
+				TrackBar trackBar = _Track_Alm_1_A_LED_Intensity;
+				if (trackBar != null)
+				{
+					trackBar.Scroll -= value2;
+				}
 				_Track_Alm_1_A_LED_Intensity = value;
+				trackBar = _Track_Alm_1_A_LED_Intensity;
+				if (trackBar != null)
+				{
+					trackBar.Scroll += value2;
+				}
 			}
 		}
 
@@ -3248,7 +3336,18 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
+				System.EventHandler value2 = AllTrackBars_Scroll;
+				TrackBar trackBar = _Track_Alm_2_T_V_H_Value;
+				if (trackBar != null)
+				{
+					trackBar.Scroll -= value2;
+				}
 				_Track_Alm_2_T_V_H_Value = value;
+				trackBar = _Track_Alm_2_T_V_H_Value;
+				if (trackBar != null)
+				{
+					trackBar.Scroll += value2;
+				}
 			}
 		}
 
@@ -3352,7 +3451,18 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
+				System.EventHandler value2 = AllTrackBars_Scroll;
+				TrackBar trackBar = _Track_Alm_2_A_LED_Intensity;
+				if (trackBar != null)
+				{
+					trackBar.Scroll -= value2;
+				}
 				_Track_Alm_2_A_LED_Intensity = value;
+				trackBar = _Track_Alm_2_A_LED_Intensity;
+				if (trackBar != null)
+				{
+					trackBar.Scroll += value2;
+				}
 			}
 		}
 

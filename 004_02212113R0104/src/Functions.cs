@@ -606,9 +606,6 @@ public static void TransferDevMemImgWorkingToForm()
 		My.MyProject.Forms.Form1.Track_Alm_2_T_V_H_Value.Value = checked((int)Math.Round(Convert_Array_To_Double(134, false) * 10));
 	}
 
-	// Runs only after the alarm 2 track bar holds its new value.
-	UpdateScrollBarValues();
-
 	My.MyProject.Forms.Form1.TB_Alm_2_T_V_D_TopUpper.Text = Conversions.ToString(Convert_Array_To_Double(138, false));
 	My.MyProject.Forms.Form1.TB_Alm_2_T_V_D_TopLower.Text = Conversions.ToString(Convert_Array_To_Double(142, false));
 	My.MyProject.Forms.Form1.TB_Alm_2_T_V_D_BottomUpper.Text = Conversions.ToString(Convert_Array_To_Double(146, false));
@@ -693,6 +690,9 @@ public static void TransferDevMemImgWorkingToForm()
 	{
 		My.MyProject.Forms.Form1.Track_Resp_Peak.Value = (int)Form1.DevMemImgWorking[47];
 	}
+
+	// Runs only after the alarm 2 and peak track bars hold their new values.
+	UpdateScrollBarValues();
 
 	switch (Form1.DevMemImgWorking[62])
 	{

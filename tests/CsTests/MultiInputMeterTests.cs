@@ -35,7 +35,7 @@ namespace CsTests
         }
 
         [Fact]
-        public void StartShowsTheTabsAndDefaultsAndIdentifiesTheMeter()
+        public void StartShowsTheTabsAndIdentifiesTheMeter()
         {
             Attach(null, Layout, "APM_METER_FIRMWARE=022173-13-R04");
             var f = Run();
@@ -44,10 +44,80 @@ namespace CsTests
                 f.TabControl1.TabPages.Cast<TabPage>().Select(p => p.Text));
             Assert.Equal("Connected", f.ToolStripStatusLabel2.Text);
             Assert.Equal("022173-13-R04", Form1.ApmDeviceProductFirmware);
-            Assert.True(f.RB_Disp_DC_LED_Green.Checked);
+            f.Close();
+        }
+
+        [Fact]
+        public void StartAndReadShowTheMeterConfiguration()
+        {
+            var config = new byte[1024];
+            config[12] = 2; // blue
+            Attach(config, Layout);
+            var f = Run();
+            Assert.True(f.RB_Disp_DC_LED_Blue.Checked);
+            f.RB_Disp_DC_LED_Green.Checked = true;
+            f.LoadToolStripMenuItem.PerformClick();
+            Assert.True(f.RB_Disp_DC_LED_Blue.Checked);
+            f.Close();
+        }
+
+        [Fact]
+        public void WriteIsKeptByTheMeterAndReadBackByANewRun()
+        {
+            var state = Attach(null, Layout);
+            var f = Run();
+            f.LoadFactoryDefaultsToolStripMenuItem.PerformClick();
+            f.TB_AI_IC_SVR.Text = "240";
+            f.RB_Disp_DC_LED_Orange.Checked = true;
+            using (var a = new Answers("OK"))
+            {
+                f.SaveToolStripMenuItem1.PerformClick();
+                Assert.True(a.Done);
+            }
+            f.Close();
+            Assert.Equal(4, System.IO.File.ReadAllBytes(state)[1 + 12]);
+
+            var g = Run();
+            Assert.Equal("240", g.TB_AI_IC_SVR.Text);
+            Assert.True(g.RB_Disp_DC_LED_Orange.Checked);
+            g.Close();
+        }
+
+        [Fact]
+        public void FactoryDefaultsReplaceTheFormAndExitCloses()
+        {
+            Attach(null, Layout);
+            var f = Run();
+            f.TB_AI_IC_SVR.Text = "999";
+            f.LoadFactoryDefaultsToolStripMenuItem.PerformClick();
             Assert.Equal("100", f.TB_AI_IC_SVR.Text);
+            Assert.True(f.RB_Disp_DC_LED_Green.Checked);
             Assert.Equal("1%", f.Lab_Alm_1_T_V_H_Value.Text);
             Assert.Equal("023861-02", f.TB_Mod_Tcp_Static_Host.Text);
+            f.ExitToolStripMenuItem.PerformClick();
+            Assert.True(f.IsDisposed);
+        }
+
+        private static void Scroll(TrackBar bar, int value)
+        {
+            bar.Value = value;
+            typeof(TrackBar).GetMethod("OnScroll", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(bar, new object[] { EventArgs.Empty });
+        }
+
+        [Fact]
+        public void SliderLabelsFollowTheirSliders()
+        {
+            var config = new byte[1024];
+            config[47] = 5; // peak
+            Attach(config, Layout);
+            var f = Run();
+            Assert.Equal("5", f.Lab_Resp_Peak.Text);
+            Scroll(f.Track_Resp_Peak, 3);
+            Assert.Equal("3", f.Lab_Resp_Peak.Text);
+            Scroll(f.Track_Disp_LED_Intensity, 40);
+            Assert.Equal("40%", f.Lab_Disp_LED_Intensity.Text);
+            Scroll(f.Track_Alm_2_T_V_H_Value, 25);
+            Assert.Equal("2.5%", f.Lab_Alm_2_T_V_H_Value.Text);
             f.Close();
         }
 
@@ -62,7 +132,7 @@ namespace CsTests
             Assert.Equal("0", f.TB_Cal_AC_Ugain.Text);
             f.TB_Cal_AC_Ugain.Text = "512";
             f.TB_Cal_LC_VC0S.Text = "1.5";
-            f.TB_Cal_M_SN.Text = "12345678";
+            f.TB_Cal_M_SN.Text = "ABCD1234";
             using (var a = new Answers("OK|wrong"))
             {
                 f.CtrlB_Cal_WriteCal.PerformClick();
@@ -74,7 +144,7 @@ namespace CsTests
 
             f.TB_Cal_AC_Ugain.Text = "512";
             f.TB_Cal_LC_VC0S.Text = "1.5";
-            f.TB_Cal_M_SN.Text = "12345678";
+            f.TB_Cal_M_SN.Text = "ABCD1234";
             using (var a = new Answers("OK|<CAL_PASSWORD>"))
             {
                 f.CtrlB_Cal_WriteCal.PerformClick();
@@ -89,7 +159,7 @@ namespace CsTests
             g.CtrlB_Cal_ReadCal.PerformClick();
             Assert.Equal("512", g.TB_Cal_AC_Ugain.Text);
             Assert.Equal("1.5", g.TB_Cal_LC_VC0S.Text);
-            Assert.Equal("12345678", g.TB_Cal_M_SN.Text);
+            Assert.Equal("ABCD1234", g.TB_Cal_M_SN.Text);
             g.Close();
         }
 
@@ -165,8 +235,7 @@ namespace CsTests
             Attach(null, Layout);
             var f = Run();
             f.TabControl1.SelectedTab = f.TabPageScale;
-            f.Track_Scale_NoDataPnts.Value = 3;
-            typeof(TrackBar).GetMethod("OnScroll", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(f.Track_Scale_NoDataPnts, new object[] { EventArgs.Empty });
+            Scroll(f.Track_Scale_NoDataPnts, 3);
             Assert.True(f.Lin_In_2.Visible);
             Assert.False(f.Lin_In_3.Visible);
             f.Lin_In_0.Text = "0";
