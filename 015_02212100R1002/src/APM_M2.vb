@@ -604,7 +604,7 @@ Module APM_M2
 
                 Value = 200
                 Form1.DevMemImgWorking(560) = Value Mod 256
-                Form1.DevMemImgWorking(561) = Value / 256
+                Form1.DevMemImgWorking(561) = Value \ 256
                 Value = 0
                 Form1.DevMemImgWorking(562) = Value Mod 256
                 Form1.DevMemImgWorking(563) = Value / 256
@@ -678,7 +678,7 @@ Module APM_M2
 
         Dim Value As Int64 = 200
         Form1.DevMemImgWorking(560) = Value Mod 256
-        Form1.DevMemImgWorking(561) = Value / 256
+        Form1.DevMemImgWorking(561) = Value \ 256
         Value = 0
         Form1.DevMemImgWorking(562) = Value Mod 256
         Form1.DevMemImgWorking(563) = Value / 256
@@ -915,9 +915,13 @@ Module APM_M2
 
     Public Sub APM_Rate_XferForm2DevMemImg()
 
-        ' Clears 591 first, so only the buttons checked now set bits. RF, KHz and uS are the
-        ' all-zero codes, so they need no branch.
+        ' Clears 591 first, so only the buttons checked now set bits. RF, KHz, uS and the falling
+        ' edge are the all-zero codes, so they need no branch.
         Form1.DevMemImgWorking(591) = 0
+
+        If Form1.RB_ED_R.Checked Then
+            Form1.DevMemImgWorking(591) = Form1.DevMemImgWorking(591) Or &H1
+        End If
 
         If Form1.APM_M2_RB_Mode_RT.Checked Then
             Form1.DevMemImgWorking(591) = Form1.DevMemImgWorking(591) Or &H2

@@ -277,7 +277,7 @@ Partial Public Class Form1
                 APM_M2_RB_Mode_FM.Visible = False
 
                 APM_M2_LB_TB.Visible = True
-                APM_M2_GB_TB_F.Visible = True
+                APM_M2_GB_TB_F.Visible = APM_M2_RB_Mode_RF.Checked
                 APM_M2_LB_RI.Visible = True
                 APM_M2_GB_RI.Visible = True
 
@@ -298,8 +298,6 @@ Partial Public Class Form1
                 ' TB_T and TB_F share the ExtCT slot and overlap.
                 APM_M2_GB_TB_T.Left = APM_M2_GB_ExtCT.Left
                 APM_M2_GB_TB_T.Top = APM_M2_GB_ExtCT.Top
-
-                APM_M2_RB_Mode_RF.Checked = True
 
                 APM_M2_GB_TB_F.Width = 200
                 APM_M2_GB_TB_T.Width = 200

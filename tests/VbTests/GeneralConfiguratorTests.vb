@@ -153,6 +153,48 @@ Public Class GeneralConfiguratorTests
     End Sub
 
     <Fact>
+    Public Sub AMeterInCycleTimeModeStartsInCycleTime()
+        Dim config = Image("AMPS")
+        config(591) = &H2
+        Attach(config)
+        Dim f = StartWithMeter()
+        f.TabControl1.SelectedTab = f.TabPage_APM_M2
+        Assert.True(f.APM_M2_RB_Mode_RT.Checked)
+        Assert.True(f.APM_M2_GB_TB_T.Visible)
+        Assert.False(f.APM_M2_GB_TB_F.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub RisingEdgeIsWrittenAndReadBackByANewRun()
+        Dim state = Attach(Image("AMPS"))
+        Dim f = StartWithMeter()
+        f.RB_ED_R.Checked = True
+        Using New Answers("OK")
+            f.SaveToolStripMenuItem1.PerformClick()
+        End Using
+        Assert.Equal(1, Meter.Config(state, 1024)(591) And 1)
+        f.Close()
+        Assert.True(StartWithMeter().RB_ED_R.Checked)
+    End Sub
+
+    ''' <summary>A copy of the program named for the micro-amp meter takes that model's defaults.</summary>
+    <Fact>
+    Public Sub AMicroAmpCopyLoadsItsOwnDefaults()
+        Attach(Image("AMPS"))
+        Dim exe = Path.Combine(Folder(), "022121-14-R01-04.exe")
+        File.Copy(GetType(Form1).Assembly.Location, exe)
+        Dim app = Assembly.LoadFile(exe).CreateInstance("_022121_00_R10_02.My.MyApplication")
+        Environment.CurrentDirectory = Folder()
+        CommandLine(Meter.DefaultPath)
+        Dim f = MainForm(app)
+        Open(f)
+        Dim Control = Function(name As String) f.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+        Control("LoadFactoryDefaultsToolStripMenuItem").PerformClick()
+        Assert.Equal("200", Control("TB_BarGraph_BGS_Disp_Max").Text)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub ExitShutsDownAndStartsTheDeviceSelector()
         Attach(Image("AMPS"))
         Dim f = StartWithMeter()
