@@ -32,7 +32,7 @@ Partial Module Functions
         DevMemImgWorking(24) = 191
         PutWord(26, 600)
         PutWord(28, 0)
-        PutText(30, " 600450300150 0  ", 16)
+        PutText(30, " 6004503001500  ", 16)
         DevMemImgWorking(55) = 1
         DevMemImgWorking(56) = 3
         DevMemImgWorking(57) = 3

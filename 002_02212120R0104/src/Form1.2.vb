@@ -363,6 +363,7 @@ Partial Public Class Form1
         Info.Visible = True
     End Sub
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        TransferFormToDevMemImgWorking()
         ' Exiting discards edits only after confirmation; an unchanged image closes straight away.
         If IsWorkingSameAsStored() Then ' do nothing
         ElseIf MsgBox("Changes have been made, Exit?", vbOKCancel, "Confirm") = vbCancel Then

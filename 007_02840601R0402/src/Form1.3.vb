@@ -353,10 +353,7 @@ Partial Public Class Form1
 
         If (VarB_Chk = MsgBoxResult.Ok) Then
 
-            ' Arrays are reference types, so from here DevMemImgWorking and DevMemImgDefault are
-            ' the same array, and any later change to the working image also changes the default
-            ' one.
-            DevMemImgWorking = DevMemImgDefault
+            DevMemImgWorking = DevMemImgDefault.Clone()
 
             ' Func_WriteAPM shows its own overwrite prompt, so a restore asks for confirmation
             ' twice.

@@ -159,6 +159,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+        TransferFormToDevMemImgWorking()
         ' Closes without asking when Working matches Stored. Otherwise it closes only if the user
         ' does not cancel.
         If IsWorkingSameAsStored() OrElse MsgBox("Changes have been made, Exit?", MsgBoxStyle.OkCancel, "Confirm") <> MsgBoxResult.Cancel Then Close()

@@ -132,6 +132,7 @@ Partial Public Class Form1
 
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+        TransferFormToDevMemImgWorking()
         ' Only asks when the working image differs from the last loaded or saved copy.
         If Not IsWorkingSameAsStored() Then
             If MsgBox("Changes have been made, Exit?", 1, "Confirm") = MsgBoxResult.Cancel Then

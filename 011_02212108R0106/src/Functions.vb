@@ -43,13 +43,13 @@ Partial Module Functions
         Form1.TextBox17.Text = GetFloat(60)
         Form1.RadioButton15.Checked = (DevMemImgWorking(0) And &H40) <> 0
         Form1.RadioButton14.Checked = Not Form1.RadioButton15.Checked
-        ' The box worked out from the others is filled first, the one entered last, so that the
-        ' boxes' own arithmetic ends on the stored values.
+        ' The box entered is filled first, then the current, whose change works the other box out
+        ' from them; that box then takes its stored value, so all three end on the stored values.
         Form1.RadioButton16.Checked = (DevMemImgWorking(9) And 1) <> 0
         Form1.RadioButton13.Checked = Not Form1.RadioButton16.Checked
-        If Form1.RadioButton16.Checked Then Form1.TextBox16.Text = GetFloat(164) Else Form1.TextBox13.Text = GetFloat(176)
-        Form1.TextBox15.Text = GetFloat(160)
         If Form1.RadioButton16.Checked Then Form1.TextBox13.Text = GetFloat(176) Else Form1.TextBox16.Text = GetFloat(164)
+        Form1.TextBox15.Text = GetFloat(160)
+        If Form1.RadioButton16.Checked Then Form1.TextBox16.Text = GetFloat(164) Else Form1.TextBox13.Text = GetFloat(176)
     End Sub
 
 End Module

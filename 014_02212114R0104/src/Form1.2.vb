@@ -408,6 +408,7 @@ Partial Public Class Form1
         Info.Visible = True                         ' Show the info form
     End Sub
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        TransferFormToDevMemImgWorking()
         ' OrElse asks the question only when the working image differs from the stored one. Any
         ' answer except Cancel exits.
         If IsWorkingSameAsStored() OrElse MsgBox("Changes have been made, Exit?", MsgBoxStyle.OkCancel, "Confirm") <> MsgBoxResult.Cancel Then Close()

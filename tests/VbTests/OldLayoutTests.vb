@@ -131,16 +131,18 @@ Public Class OldLayoutTests
         Attach(Nothing, "APM_METER_COUNT=0")
         Dim f = Start(model)
         C(f, "TextBox2").Text = "77"
-        Using a As New Answers("OK", "Cancel", "Cancel")
-            C(f, "LoadFactoryDefaultsToolStripMenuItem").PerformClick()
-            Assert.Equal("600", C(f, "TextBox2").Text)
-            C(f, "TextBox2").Text = "77"
-            C(f, "LoadFactoryDefaultsToolStripMenuItem").PerformClick()
+        Using a As New Answers("Cancel", "Cancel", "OK")
             C(f, "ExitToolStripMenuItem").PerformClick()
-            Assert.Equal({"Confirm: Changes have been made, Overwrite?", "Confirm: Changes have been made, Overwrite?", "Confirm: Changes have been made, Exit?"}, a.Shown)
+            Assert.True(f.Visible)
+            C(f, "LoadFactoryDefaultsToolStripMenuItem").PerformClick()
+            Assert.Equal("77", C(f, "TextBox2").Text)
+            C(f, "LoadFactoryDefaultsToolStripMenuItem").PerformClick()
+            Assert.Equal({"Confirm: Changes have been made, Exit?", "Confirm: Changes have been made, Overwrite?", "Confirm: Changes have been made, Overwrite?"}, a.Shown)
         End Using
-        Assert.Equal("77", C(f, "TextBox2").Text)
-        Assert.True(f.Visible)
+        Assert.Equal("600", C(f, "TextBox2").Text)
+        ' The defaults as the form shows them are the defaults: Exit has nothing to ask.
+        C(f, "ExitToolStripMenuItem").PerformClick()
+        Assert.True(f.IsDisposed)
     End Sub
 
     ''' <summary>002 hides its display text box, and shows the alarms' texts in its System Config view only.</summary>

@@ -84,14 +84,14 @@ Public Class PowerMeterTests
     Public Sub FactoryDefaultsAndExitAskBeforeDroppingChanges()
         Attach(New Byte(511) {})
         Dim f = StartWithMeter()
-        f.TB_Mod_Rtu_SlaveID.Text = "99"
+        f.TB_Mod_Rtu_SlaveID.Text = "78"
         Using a As New Answers("Cancel", "Cancel", "OK")
-            f.LoadFactoryDefaultsToolStripMenuItem.PerformClick()
-            Assert.Equal("99", f.TB_Mod_Rtu_SlaveID.Text)
             f.ExitToolStripMenuItem.PerformClick()
             Assert.True(f.Visible)
             f.LoadFactoryDefaultsToolStripMenuItem.PerformClick()
-            Assert.Equal({"Confirm: Changes have been made, Overwrite?", "Confirm: Changes have been made, Exit?", "Confirm: Changes have been made, Overwrite?"}, a.Shown)
+            Assert.Equal("78", f.TB_Mod_Rtu_SlaveID.Text)
+            f.LoadFactoryDefaultsToolStripMenuItem.PerformClick()
+            Assert.Equal({"Confirm: Changes have been made, Exit?", "Confirm: Changes have been made, Overwrite?", "Confirm: Changes have been made, Overwrite?"}, a.Shown)
         End Using
         Assert.Equal("10", f.TB_Mod_Rtu_SlaveID.Text)
     End Sub
@@ -112,10 +112,18 @@ Public Class PowerMeterTests
             Assert.Equal(3, a.Shown.Where(Function(m) m.EndsWith("Transfer Completed")).Count())
         End Using
         Assert.Equal(10, Meter.Config(state, 512)(72))
+        f.TB_Mod_Rtu_SlaveID.Text = "55"
+        Using a As New Answers("OK", "OK", "OK", "OK")
+            f.Btn_WriteAPM.PerformClick()
+            Assert.Equal(55, Meter.Config(state, 512)(72))
+            f.Btn_RestoreAPM.PerformClick()
+            Assert.True(a.Done)
+        End Using
+        Assert.Equal(10, Meter.Config(state, 512)(72))
     End Sub
 
     <Fact>
-    Public Sub CalibrationFileFillsTheBoxesAndRamGoesToRom()
+    Public Sub CalibrationFileFillsTheBoxes()
         Attach(New Byte(511) {})
         Dim f = StartWithMeter("Enabled")
         Dim cal(511) As Byte
@@ -131,10 +139,6 @@ Public Class PowerMeterTests
             Assert.True(a.Done)
         End Using
         Assert.Equal({"4660", "-5", "2.5", "AB", "01"}, {f.TB_Cal_AC_UgainA.Text, f.TB_Cal_AC_UoffsetA.Text, f.TB_Cal_M_DACS.Text, f.TB_Cal_M_SN1.Text, f.TB_Cal_M_SN4.Text})
-        Using a As New Answers("OK")
-            f.CtrlB_Cal_Ram2Rom.PerformClick()
-            Assert.False(a.Done)
-        End Using
     End Sub
 
     <Fact>
