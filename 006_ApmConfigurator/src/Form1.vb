@@ -108,7 +108,7 @@ Public Class Form1
             Loop
 
             ' Remove *.ver from APM
-            BrandDir = Dir(BrandPath & "\" & BrandProdCodeName & "\*.ver", FileAttribute.Normal)
+            BrandDir = Dir(BrandPath & "\" & BrandProdCodeName & "\*.Ver", FileAttribute.Normal)
             Do While BrandDir <> ""
                 If Mid(BrandDir, 1, 1) <> "." Then
                     Kill(BrandPath & "\" & BrandProdCodeName & "\" & BrandDir)
@@ -174,7 +174,11 @@ Public Class Form1
         If DecodedFileString <> "DeviceSelector.exe" Then
             ' Have to get Messy here 
             My.Computer.FileSystem.WriteAllBytes(BrandPath & "\" & BrandProdCodeName & "\DeviceSelector.html", FileBytes, False)
-            Process.Start(BrandPath & "\" & BrandProdCodeName & "\DeviceSelector.html", AppWinStyle.NormalFocus)
+            ' Where no program opens the page, the failure text below still tells what happened.
+            Try
+                Process.Start(BrandPath & "\" & BrandProdCodeName & "\DeviceSelector.html", AppWinStyle.NormalFocus)
+            Catch ex As Exception
+            End Try
             Focus()
             ListBox1.Items(ListBox1.Items.Count - 1) += "Failed"
             ListBox1.Items.Add("")

@@ -4,19 +4,6 @@
 ''' its .txt, and UpdateFirmware programs it.
 ''' </summary>
 Public Class BlankApm
-    Inherits Form
-
-    Friend WithEvents ListBox1 As New ListBox With {.Location = New Point(12, 12), .Size = New Size(360, 186), .Sorted = True}
-    Friend WithEvents Button1 As New Button With {.Location = New Point(12, 206), .Size = New Size(87, 30), .Text = "Program"}
-
-    Public Sub New()
-        Text = "Configure Model Type"
-        ClientSize = New Size(384, 248)
-        FormBorderStyle = FormBorderStyle.FixedDialog
-        StartPosition = FormStartPosition.CenterScreen
-        Font = New Font("Courier New", 8.25!)
-        Controls.AddRange({ListBox1, Button1})
-    End Sub
 
     Public Sub ProgramBlankApm()
         Dim Path As String = Form1.MyApplicationPath & "\Updates\"

@@ -146,6 +146,7 @@ Public Class Config
             If Dir(Form1.MyApplicationPath + "\" + UseList + ".exe") <> "" Then
                 ' Quotes keep a path with spaces as one argument.
                 Shell(Chr(34) + Form1.MyApplicationPath + "\" + UseList + ".exe" + Chr(34) + " .", AppWinStyle.NormalFocus, False, -1)
+                Form1.Enabled = True
                 Form1.Close()
             End If
 

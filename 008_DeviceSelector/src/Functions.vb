@@ -1883,7 +1883,7 @@ Module Functions
         MyProcessFound = True
         While MyProcessFound
             MyProcessFound = False
-            For Each Proc In System.Diagnostics.Process.GetProcesses
+            For Each Proc In System.Diagnostics.Process.GetProcessesByName("DeviceSelector")
                 If Proc.ProcessName = "DeviceSelector" Then
                     MyProcessFound = True
                     Try
@@ -1902,7 +1902,7 @@ Module Functions
         MyProcessFound = True
         While MyProcessFound
             MyProcessFound = False
-            For Each Proc In System.Diagnostics.Process.GetProcesses
+            For Each Proc In System.Diagnostics.Process.GetProcessesByName("DeviceSelectorNew")
                 If Proc.ProcessName = "DeviceSelectorNew" Then
                     MyProcessFound = True
                     Try

@@ -8,19 +8,6 @@ Imports System.IO
 ''' Functions.Download_Firmware and Download_Software read.
 ''' </summary>
 Public Class Offline
-    Inherits Form
-
-    Friend WithEvents ListBox1 As New ListBox With {.Location = New Point(12, 12), .Size = New Size(360, 225), .SelectionMode = SelectionMode.MultiExtended}
-    Friend WithEvents Button1 As New Button With {.Location = New Point(12, 245), .Size = New Size(87, 30), .Text = "Download"}
-
-    Public Sub New()
-        Text = "Download Firmware and Software"
-        ClientSize = New Size(384, 287)
-        FormBorderStyle = FormBorderStyle.FixedDialog
-        StartPosition = FormStartPosition.CenterScreen
-        Font = New Font("Courier New", 8.25!)
-        Controls.AddRange({ListBox1, Button1})
-    End Sub
 
     ' APM.dat: a header line, then firmware id (column 1), software id (15), description (32),
     ' download firmware (52) and download software (53) flags.

@@ -34,12 +34,14 @@ Public Class ApmConfiguratorTests
         Using run As New Child
             Directory.CreateDirectory(Path.Combine(run.Apm, "Updates"))
             File.WriteAllText(Path.Combine(run.Apm, "Updates", "022173-09-R09.enc"), "an older download")
+            File.WriteAllText(Path.Combine(run.Apm, "ProdVer_0.9.Ver"), "0.9")
             run.Start(Path.Combine(source, "ApmConfigurator.exe"), UpdateSite.Unreachable())
             Assert.True(run.Process.WaitForExit(60000))
             Assert.Equal("Dorderia", run.Setting("Brand", "Name"))
             Assert.Equal("www.apm-vendor.example/apm", run.Setting("Brand", "WebSite"))
             Assert.Equal("/usr/share\Dorderia", run.Setting("Brand", "WorkingPath"))
             Assert.True(File.Exists(Path.Combine(run.Apm, "ProdVer_" & Version & ".Ver")))
+            Assert.False(File.Exists(Path.Combine(run.Apm, "ProdVer_0.9.Ver")))
             Assert.False(File.Exists(Path.Combine(run.Apm, "Updates", "022173-09-R09.enc")))
             Assert.True(File.Exists(Path.Combine(run.Apm, "Updates", "022173-09-R11.enc")))
             Assert.True(File.Exists(Path.Combine(run.Apm, "022121-00-R10-02.exe")))
@@ -70,17 +72,18 @@ Public Class ApmConfiguratorTests
         End Using
     End Sub
 
-    ' Mono does not open a document with Process.Start (it throws), so the run stops there, the page kept.
     <Fact>
-    Public Sub ADownloadThatIsNotDeviceSelectorIsKeptAsHtml()
+    Public Sub ADownloadThatIsNotDeviceSelectorIsKeptAsHtmlAndTheFailureWaitsForOk()
         Dim encoded = Path.Combine(Site.Folder, "DeviceSelector.enc")
         Dim page = Text.Encoding.ASCII.GetBytes("<html><body>This download was blocked by your firewall.</body></html>")
         File.Move(encoded, encoded & ".kept")
         Try
             File.WriteAllBytes(encoded, page)
             Using run As New Child
-                run.Start(Alone(), Site.Address)
-                Assert.True(run.Ends(Enter))
+                run.Start(Alone(), Site.Address, "--trace=M:ObjectCollection:Add")
+                Assert.True(run.Ends(Tab, Enter))
+                Assert.Equal(0, run.Process.ExitCode)
+                Assert.Contains("The downloaded files have been corrupted, or replaced, usually", run.Output.ToString())
                 Assert.Equal(page, File.ReadAllBytes(Path.Combine(run.Apm, "DeviceSelector.html")))
                 Assert.False(File.Exists(Path.Combine(run.Apm, "DeviceSelector.exe")))
             End Using

@@ -109,16 +109,18 @@ Public Class DeviceSelectorTests
     <Fact>
     Public Sub WithNoMeterConfigStartsTheChosenConfiguratorOffline()
         Attach(Nothing, "APM_METER_COUNT=0")
-        For Each name In {"022121-09-R01-05", "022121-21-R01-00"}
+        For Each name In {"022121-09-R01-05", "022121-21-R01-00", "022121-00-R10-02", "022121-14-R01-04", "028406-01-R04-02"}
             File.Copy(Path.Combine(Programs, name & ".exe"), Path.Combine(Apm, name & ".exe"))
             File.Copy(Path.Combine(Programs, name & ".txt"), Path.Combine(Apm, name & ".txt"))
         Next
         Dim f = Start()
         f.APM_Configure.PerformClick()
         Dim models = DeviceSelector.My.MyProject.Forms.Config
-        Assert.Equal({"Dorderia Rate APM Configurator", "Dorderia Temperature Meter APM Configurator"}, models.ListBox1.Items.Cast(Of String)())
-        models.ListBox1.SelectedIndex = 1
+        Assert.Equal({"Dorderia D900-001 Configurator", "Dorderia Micro Meter (Custom with Outputs) APM Configurator", "Dorderia Micro Meter (with Outputs) APM Configurator",
+                      "Dorderia Rate APM Configurator", "Dorderia Temperature Meter APM Configurator"}, models.ListBox1.Items.Cast(Of String)())
+        models.ListBox1.SelectedIndex = 4
         models.Button2.PerformClick()
+        Assert.True(f.IsDisposed)
         Assert.Contains("022121-21-R01-00.exe .", StartedProgram())
     End Sub
 
@@ -142,9 +144,9 @@ Public Class DeviceSelectorTests
     Public Sub DownloadUpdatesNowFetchesNewerRevisionsAndTidiesAwayTheOlder()
         Attach(Nothing, "APM_METER_COUNT=0")
         File.Copy(Path.Combine(Programs, "022121-00-R10-02.exe"), Path.Combine(Apm, "022121-00-R10-01.exe"))
-        File.WriteAllText(Path.Combine(Apm, "022121-00-R10-01.txt"), "APM Micro-Amp Proces")
+        File.WriteAllText(Path.Combine(Apm, "022121-00-R10-01.txt"), "APM Micro Meter (Cus")
         File.Copy(Path.Combine(Site.Folder, "022173-09-R11.enc"), Path.Combine(Updates, "022173-09-R10.enc"))
-        File.WriteAllText(Path.Combine(Updates, "022173-09-R10.txt"), "APM Micro-Amp Proces")
+        File.WriteAllText(Path.Combine(Updates, "022173-09-R10.txt"), "APM Micro Meter (Cus")
         Dim f = Start()
         Using a As New Answers("OK")
             f.DownloadUpdatesNowToolStripMenuItem.PerformClick()
@@ -192,7 +194,7 @@ Public Class DeviceSelectorTests
         Assert.True(Listed(f, "Boot Mode APM", "XXXXXX.XX"))
         f.APM_Configure.PerformClick()
         Dim models = DeviceSelector.My.MyProject.Forms.BlankApm
-        Assert.Equal({"022173-09-R11    APM Micro-Amp Proces"}, models.ListBox1.Items.Cast(Of String)())
+        Assert.Equal({"022173-09-R11    APM Micro Meter (Cus"}, models.ListBox1.Items.Cast(Of String)())
         models.ListBox1.SelectedIndex = 0
         Using a As New Answers("OK")
             models.Button1.PerformClick()
@@ -207,7 +209,7 @@ Public Class DeviceSelectorTests
         Dim f = Start("Enabled")
         f.DownloadFirmwareAndSoftwareToolStripMenuItem.PerformClick()
         Dim entries = DeviceSelector.My.MyProject.Forms.Offline.ListBox1
-        entries.SetSelected(entries.Items.IndexOf("022173-09-R11    APM Micro-Amp Proces"), True)
+        entries.SetSelected(entries.Items.IndexOf("022173-09-R11    APM Micro Meter (Cus"), True)
         entries.SetSelected(entries.Items.IndexOf("022121-09-R01-05 APM Rate            "), True)
         DeviceSelector.My.MyProject.Forms.Offline.Button1.PerformClick()
         Assert.Equal(File.ReadAllBytes(Path.Combine(Site.Folder, "022173-09-R11.enc")), File.ReadAllBytes(Path.Combine(Updates, "022173-09-R11.enc")))

@@ -88,13 +88,22 @@ Public Class Child
     Public ReadOnly Share As String = UpdateSite.NewFolder()
     Public ReadOnly Apm As String = Path.Combine(Share, "Dorderia", "APM")
     Public Process As Process
+    ''' <summary>What the program wrote to its standard output, such as the calls Mono traces.</summary>
+    Public ReadOnly Output As New Text.StringBuilder
 
-    Public Sub Start(exe As String, proxy As String)
+    ''' <summary>Runs mono with its options (a --trace, say) on the program.</summary>
+    Public Sub Start(exe As String, proxy As String, Optional monoOptions As String = "")
         Dim mount = "mount -t overlay overlay -o lowerdir=/usr/share,upperdir=" & Share & ",workdir=" & UpdateSite.NewFolder() & " /usr/share"
-        Dim info As New ProcessStartInfo("unshare", "--user --map-root-user --mount sh -c """ & mount & " && exec mono '" & exe & "'""") With {.UseShellExecute = False}
+        Dim info As New ProcessStartInfo("unshare", "--user --map-root-user --mount sh -c """ & mount & " && exec mono " & monoOptions & " '" & exe & "'""") With {.UseShellExecute = False, .RedirectStandardOutput = True}
         info.EnvironmentVariables("HOME") = Home
         info.EnvironmentVariables("http_proxy") = proxy
         Process = Process.Start(info)
+        AddHandler Process.OutputDataReceived, Sub(sender, e)
+                                                   SyncLock Output
+                                                       Output.AppendLine(e.Data)
+                                                   End SyncLock
+                                               End Sub
+        Process.BeginOutputReadLine()
     End Sub
 
     ''' <summary>A registry value the program saved with SaveSetting("DeviceSelector", section, name).</summary>
