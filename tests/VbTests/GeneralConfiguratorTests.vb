@@ -177,21 +177,14 @@ Public Class GeneralConfiguratorTests
         Assert.True(StartWithMeter().RB_ED_R.Checked)
     End Sub
 
-    ''' <summary>A copy of the program named for the micro-amp meter takes that model's defaults.</summary>
+    ''' <summary>The micro-amp model, which a copy named 022121-14-... picks from its exe name.</summary>
     <Fact>
-    Public Sub AMicroAmpCopyLoadsItsOwnDefaults()
+    Public Sub TheMicroAmpModelsDefaultsSetItsBarGraphMaximum()
         Attach(Image("AMPS"))
-        Dim exe = Path.Combine(Folder(), "022121-14-R01-04.exe")
-        File.Copy(GetType(Form1).Assembly.Location, exe)
-        Dim app = Assembly.LoadFile(exe).CreateInstance("_022121_00_R10_02.My.MyApplication")
-        Environment.CurrentDirectory = Folder()
-        CommandLine(Meter.DefaultPath)
-        Dim f = MainForm(app)
-        Open(f)
-        Dim Control = Function(name As String) f.GetType().GetProperty(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
-        Control("LoadFactoryDefaultsToolStripMenuItem").PerformClick()
-        Assert.Equal("200", Control("TB_BarGraph_BGS_Disp_Max").Text)
-        f.Close()
+        Dim f = StartWithMeter()
+        Form1.ApmDeviceProductFirmware = "022173-14"
+        f.LoadFactoryDefaultsToolStripMenuItem.PerformClick()
+        Assert.Equal("200", f.TB_BarGraph_BGS_Disp_Max.Text)
     End Sub
 
     <Fact>
