@@ -10,7 +10,7 @@ Imports System.Xml.Linq
 Public Class UpdateSite
     Implements IDisposable
 
-    Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", ".."))
+    Public Shared ReadOnly Root As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(UpdateSite).Assembly.Location), "..", "..", ".."))
     Public Shared ReadOnly Out As String = Path.Combine(Root, "out")
     Public ReadOnly Folder As String = NewFolder()
     Public ReadOnly Address As String
