@@ -26,9 +26,9 @@ Partial Module Functions
         Form1.DevMemImgWorking(0) = 2     'device is present
         Form1.DevMemImgWorking(69) = 2
 
-        Form1.DevMemImgWorking(70) = 0
-        Form1.DevMemImgWorking(71) = &HC0
-        Form1.DevMemImgWorking(81) = 0
+        Form1.DevMemImgWorking(70) = &HE5
+        Form1.DevMemImgWorking(71) = &HBF
+        Form1.DevMemImgWorking(81) = &H82
         Form1.DevMemImgWorking(82) = &HF0
         ' Together with the addition further down, byte 29 ends up at 1 + 8 = 9.
         Form1.DevMemImgWorking(29) = Form1.DevMemImgWorking(29) + 1
@@ -121,7 +121,7 @@ Partial Module Functions
         Form1.DevMemImgWorking(36) = Form1.DevMemImgWorking(36) + 16
 
         Form1.DevMemImgWorking(470) = 255
-        Form1.DevMemImgWorking(471) = 255
+        Form1.DevMemImgWorking(471) = &HF
         Form1.DevMemImgWorking(29) = Form1.DevMemImgWorking(29) + 8
 
         ' Each call is given a start index four bytes past the previous one in the same group.

@@ -29,13 +29,10 @@ Public Class GeneralConfiguratorTests
 
     ''' <summary>
     ''' Starts the program as DeviceSelector does, with the meter's path (none when empty) and the
-    ''' calibration tab's code. The module keeps the handles an earlier run in this process
-    ''' closed; a new process has none.
+    ''' calibration tab's code.
     ''' </summary>
     Private Function StartWithMeter(Optional code As String = "Disabled", Optional meterPath As String = Meter.DefaultPath) As Form1
-        For Each name In {"hidHandle", "readHandle", "writeHandle"}
-            GetType(Functions).GetField(name, BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, Nothing)
-        Next
+        ForgetHandles(GetType(Functions))
         SaveSetting("DeviceSelector", "Program", "Code", code)
         ' Closing starts DeviceSelector.exe when the working folder holds one.
         Environment.CurrentDirectory = Folder()

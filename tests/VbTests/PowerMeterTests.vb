@@ -7,20 +7,25 @@ Public Class PowerMeterTests
 
     Private Const Exe As String = "028406-01-R04-02.exe"
     Private ReadOnly Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "apm-" & Guid.NewGuid().ToString("N"))).FullName
+    Private ReadOnly WorkingFolder As String = Environment.CurrentDirectory
     Private Program As Form1
 
     ''' <summary>Ends the run: the next test on this thread gets a new Form1.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         Program?.Dispose()
+        Environment.CurrentDirectory = WorkingFolder
         Directory.Delete(Folder, True)
     End Sub
 
     ''' <summary>Starts the program as DeviceSelector does, with the meter's path; files go to a temp folder.</summary>
     Private Function StartWithMeter(Optional code As String = "Disabled", Optional fullView As String = "True") As Form1
+        ForgetHandles(GetType(Functions))
         SaveSetting("DeviceSelector", "Program", "Code", code)
         If fullView IsNot Nothing Then SaveSetting("D304", "Configurator", "Full", fullView)
         SaveSetting("DeviceSelector", "Brand", "WorkingPath", Folder)
         SaveSetting(Exe, "DataStorage", "Path", Folder)
+        ' Closing starts DeviceSelector.exe when the working folder holds one.
+        Environment.CurrentDirectory = Folder
         CommandLine(Meter.DefaultPath)
         Program = CType(MainForm(New _028406_01_R04_02.My.MyApplication()), Form1)
         Open(Program)
@@ -85,15 +90,18 @@ Public Class PowerMeterTests
         Attach(New Byte(511) {})
         Dim f = StartWithMeter()
         f.TB_Mod_Rtu_SlaveID.Text = "78"
-        Using a As New Answers("Cancel", "Cancel", "OK")
+        Using a As New Answers("Cancel", "Cancel", "OK", "Cancel")
             f.ExitToolStripMenuItem.PerformClick()
             Assert.True(f.Visible)
             f.LoadFactoryDefaultsToolStripMenuItem.PerformClick()
             Assert.Equal("78", f.TB_Mod_Rtu_SlaveID.Text)
             f.LoadFactoryDefaultsToolStripMenuItem.PerformClick()
+            Assert.Equal("10", f.TB_Mod_Rtu_SlaveID.Text)
+            ' The defaults as the form shows them are the defaults: Exit has nothing to ask.
+            f.ExitToolStripMenuItem.PerformClick()
             Assert.Equal({"Confirm: Changes have been made, Exit?", "Confirm: Changes have been made, Overwrite?", "Confirm: Changes have been made, Overwrite?"}, a.Shown)
         End Using
-        Assert.Equal("10", f.TB_Mod_Rtu_SlaveID.Text)
+        Assert.True(f.IsDisposed)
     End Sub
 
     <Fact>
@@ -147,7 +155,7 @@ Public Class PowerMeterTests
         config(72) = 7
         config(73) = 1
         Attach(config)
-        Dim port = Path.Combine(Environment.CurrentDirectory, "COM7")
+        Dim port = Path.Combine(Folder, "COM7")
         Dim slave As New ProcessStartInfo(Path.Combine(Path.GetDirectoryName(Environment.GetEnvironmentVariable("MONO_CONFIG")), "modbusslave"), port) With {.UseShellExecute = False}
         slave.EnvironmentVariables("APM_MODBUS_ID") = "7"
         slave.EnvironmentVariables("APM_MODBUS_READINGS") = String.Join(",", Enumerable.Range(0, 45).Select(Function(i) i & ".5"))

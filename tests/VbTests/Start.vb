@@ -27,6 +27,13 @@ Public Module Start
         Return CType(GetType(WindowsFormsApplicationBase).GetProperty("MainForm", flags).GetValue(app), Form)
     End Function
 
+    ''' <summary>A new process has no device handles; the module keeps those of an earlier run in this process closed.</summary>
+    Public Sub ForgetHandles(functions As Type)
+        For Each name In {"hidHandle", "readHandle", "writeHandle"}
+            functions.GetField(name, BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, Nothing)
+        Next
+    End Sub
+
     ''' <summary>Moves the track bar as a user would: its value, then its Scroll event.</summary>
     Public Sub Scroll(bar As TrackBar, value As Integer)
         bar.Value = value
