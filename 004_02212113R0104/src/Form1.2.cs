@@ -259,11 +259,21 @@ namespace _022121_13_R01_04
                 // Assign Cal Data To Image
                 CalPasswordEntered = true;
 
+                // A 16-bit field outside -32768..65535 is rejected before the image is changed.
+                foreach (TextBox Box in new[] { TB_Cal_AC_Ugain, TB_Cal_AC_Uoffset, TB_Cal_AC_IgainL, TB_Cal_AC_IoffsetL, TB_Cal_AC_IgainN, TB_Cal_AC_IoffsetN, TB_Cal_AC_PoffsetL, TB_Cal_AC_PoffsetN, TB_Cal_AC_QoffsetL, TB_Cal_AC_QoffsetN })
+                {
+                    SgnVal = (long)Math.Round(Conversion.Val(Box.Text));
+                    if (SgnVal < -32768L || SgnVal > 65535L)
+                    {
+                        Interaction.MsgBox("Calibration gain out of range, Calibration data not written", MsgBoxStyle.OkOnly, "Error");
+                        return;
+                    }
+                }
+
                 // 00-01 Uscale = 512
                 SgnVal = (long)Math.Round(Conversion.Val(TB_Cal_AC_Ugain.Text));
                 // Negative 16-bit values are stored as two's complement: -5 becomes 65531, giving
-                // low byte 0xFB and high byte 0xFF. A value outside -32768..65535 makes the
-                // checked casts throw.
+                // low byte 0xFB and high byte 0xFF.
                 if (SgnVal < 0L)
                     SgnVal += 65536L;
                 // Little-endian layout: the low byte goes at the even offset and the high byte at

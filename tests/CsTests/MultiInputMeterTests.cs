@@ -150,6 +150,12 @@ namespace CsTests
                 f.CtrlB_Cal_WriteCal.PerformClick();
                 Assert.True(a.Done);
             }
+            f.TB_Cal_AC_IgainL.Text = "70000";
+            using (var a = new Answers("OK"))
+            {
+                f.CtrlB_Cal_WriteCal.PerformClick();
+                Assert.Equal(new[] { "Error: Calibration gain out of range, Calibration data not written" }, a.Shown);
+            }
             f.CtrlB_Cal_Ram2Rom.PerformClick();
             f.Close();
 
