@@ -157,12 +157,12 @@ public static void TransferDevMemImgWorkingToForm()
 		My.MyProject.Forms.Form1.CB_Disp_Rounding.Checked = false;
 	}
 
-	// Bytes 22 and 23 hold a 16-bit value, low byte first. Values above 32768 are treated as
+	// Bytes 22 and 23 hold a 16-bit value, low byte first. Values of 32768 and above are treated as
 	// two's-complement negatives. For example, low 0xFE and high 0xFF give 255*256+254 = 65534,
 	// and 65534-65536 = -2.
 	MinValue = checked(Form1.DevMemImgWorking[23] * 256 + Form1.DevMemImgWorking[22]);
 
-	if (MinValue > 32768)
+	if (MinValue >= 32768)
 	{
 		MinValue = MinValue - 65536;
 	}
@@ -170,7 +170,7 @@ public static void TransferDevMemImgWorkingToForm()
 	// Same low-byte-first signed decoding as the minimum, using bytes 24 and 25.
 	MaxValue = checked(Form1.DevMemImgWorking[25] * 256 + Form1.DevMemImgWorking[24]);
 
-	if (MaxValue > 32768)
+	if (MaxValue >= 32768)
 	{
 		MaxValue = MaxValue - 65536;
 	}

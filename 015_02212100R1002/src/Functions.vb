@@ -396,7 +396,7 @@ Module Functions
         'Bargraph Maximum Value
         '*******************************************************************
         wrkLng = (DevMemImgWorking(0 + 561) * 256 + DevMemImgWorking(0 + 560))
-        If wrkLng > 32768 Then
+        If wrkLng >= 32768 Then
             wrkLng = wrkLng - 65536
         End If
         Form1.TB_BarGraph_BGS_Disp_Max.Text = Format(wrkLng, "###0")
@@ -404,7 +404,7 @@ Module Functions
         'Bargraph Minimum Value
         '*******************************************************************
         wrkLng = (DevMemImgWorking(0 + 563) * 256 + DevMemImgWorking(0 + 562))
-        If wrkLng > 32768 Then
+        If wrkLng >= 32768 Then
             wrkLng = wrkLng - 65536
         End If
         Form1.TB_BarGraph_BGS_Disp_Min.Text = Format(wrkLng, "###0")
