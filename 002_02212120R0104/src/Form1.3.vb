@@ -57,9 +57,9 @@ Partial Public Class Form1
 
         Next i
 
-        ' When every output is equal the Y scale would divide by zero, so a flat line is drawn
-        ' across the middle of the panel instead.
-        If tempHIy = tempLOy Then
+        ' When every output or every input is equal the scale would divide by zero, so a flat
+        ' line is drawn across the middle of the panel instead.
+        If tempHIy = tempLOy Or tempHI = tempLO Then
             e.Graphics.DrawLine(Pens.Black, 0, Me.Panel5.Height \ 2, Me.Panel5.Width, Me.Panel5.Height \ 2)
             Exit Sub
         End If

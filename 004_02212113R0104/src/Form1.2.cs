@@ -789,10 +789,9 @@ namespace _022121_13_R01_04
                         i = (short)unchecked(i + 1);
                     }
 
-                    // When every output is the same the scale would divide by zero, so a flat line
-                    // across the middle is drawn instead. The same guard is not applied to the
-                    // inputs.
-                    if (maxOut == minOut)
+                    // When every output or every input is the same the scale would divide by zero,
+                    // so a flat line across the middle is drawn instead.
+                    if (maxOut == minOut || maxIn == minIn)
                     {
                         e.Graphics.DrawLine(Pens.Black, 0, unchecked(Panel5.Height / 2), Panel5.Width, unchecked(Panel5.Height / 2));
                     }
