@@ -73,11 +73,11 @@ Public Class EditMess
     End Sub
 
     ''' <summary>
-    ''' A typed space on a focused OK or Cancel button also clicks it, so it sets ProcessSpace and
+    ''' A typed space on a focused OK, Cancel or Default button also clicks it, so it sets ProcessSpace and
     ''' that click is swallowed. Lowercase is stored uppercased, and "*" and "+" are accepted from
     ''' the keyboard though no on-screen key offers them. Any other key leaves the text unchanged.
     ''' </summary>
-    Private Sub EditMess_KeyPress(sender As Object, e As KeyPressEventArgs) Handles MyBase.KeyPress, ButOk.KeyPress, ButCancel.KeyPress
+    Private Sub EditMess_KeyPress(sender As Object, e As KeyPressEventArgs) Handles MyBase.KeyPress, ButOk.KeyPress, ButCancel.KeyPress, ButDefault.KeyPress
         Select Case e.KeyChar
             Case "A" To "Z", "0" To "9", "%", "*", "-", "|", "/", "a" To "z", " ", "+"
                 Select Case CharPos
@@ -224,6 +224,10 @@ Public Class EditMess
     End Sub
 
     Private Sub ButDefault_Click(sender As Object, e As EventArgs) Handles ButDefault.Click
+            If ProcessSpace Then
+                ProcessSpace = False
+                Exit Sub
+            End If
             ' DefaultText is not padded, so Mid past its end gives "". A default of "ABC" leaves
             ' cells 4 to 7 empty and OK then writes "ABC".
             MessageText = DefaultText
