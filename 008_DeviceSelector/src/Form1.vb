@@ -86,6 +86,7 @@ Public Class Form1
             Try
                 FileCopy(MyApplicationPath & "\DeviceSelectorNew.exe", MyApplicationPath & "\DeviceSelector.exe")
             Catch ex As Exception
+                DisplayException(Me.Name, ex)
             End Try
 
             Shell(MyApplicationPath & "\DeviceSelector.exe", 1, False)
@@ -186,7 +187,7 @@ Public Class Form1
             End If
             MyCmd = APM_Config_Name.Items(MyDir) + "*.exe"
             MySmallestFileName = Dir(MyApplicationPath & "\" & MyCmd)
-            MyFileName = Dir(MyApplicationPath)
+            MyFileName = Dir()
             Do While MyFileName <> ""
                 If MyFileName > MySmallestFileName Then
                     MySmallestFileName = MyFileName
@@ -250,6 +251,7 @@ Public Class Form1
                 ToolStripStatusLabel5.Text = ""
             Else
                 Functions.FlashTheApm(APM_Devices.Items(MyDir))
+                ApmInformationToolStripMenuItem.Enabled = False
                 ReprogramAPMButton.Enabled = True
                 ReprogramAPMButton.Text = "Enter Boot Mode"
                 ToolStripStatusLabel1.Text = "Firmware"

@@ -85,6 +85,8 @@ Public Class DeviceSelectorTests
 
     <Fact>
     Public Sub ConfigureStartsTheMetersConfiguratorWithItsPath()
+        ' Of two versions, the newer is started.
+        File.Copy(Path.Combine(Programs, "022121-00-R10-02.exe"), Path.Combine(Apm, "022121-00-R10-01.exe"))
         File.Copy(Path.Combine(Programs, "022121-00-R10-02.exe"), Path.Combine(Apm, "022121-00-R10-02.exe"))
         Dim f = Start()
         Assert.True(Listed(f, "APM"))
