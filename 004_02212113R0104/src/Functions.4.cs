@@ -86,6 +86,9 @@ namespace _022121_13_R01_04
         private static extern bool ReadFile(SafeFileHandle hFile, IntPtr lpBuffer, int nNumberOfBytesToRead, ref int lpNumberOfBytesRead, IntPtr lpOverlapped);
 
         [DllImport("kernel32.dll")]
+        private static extern bool CloseHandle(IntPtr hObject);
+
+        [DllImport("kernel32.dll")]
         private static extern int WaitForSingleObject(IntPtr hHandle, int dwMilliseconds);
 
         [DllImport("kernel32.dll", CharSet = CharSet.Auto)]
@@ -230,6 +233,7 @@ namespace _022121_13_R01_04
                         // No reply within 3 seconds, or an error: the read ends and the meter
                         // counts as gone.
                         CancelIo(readHandle);
+                        GetOverlappedResult(readHandle, unmanagedOverlapped, ref numberOfBytesRead, true);
                         hidHandle.Close();
                         readHandle.Close();
                         writeHandle.Close();
@@ -241,6 +245,7 @@ namespace _022121_13_R01_04
                     Marshal.Copy(unmanagedInputBuffer, inputReportBuffer, 0, numberOfBytesRead);
                 Marshal.FreeHGlobal(unmanagedOverlapped);
                 Marshal.FreeHGlobal(unmanagedInputBuffer);
+                CloseHandle(eventObject);
             }
             return inputReportBuffer;
         }

@@ -303,6 +303,8 @@ Module Functions
 
                             '   Read timeout.
 
+                            CancelIo(readHandle)
+                            GetOverlappedResult(readHandle, pOverlapped, bytesRead, True)
                             CancelTransfer(hidHandle, readHandle, writeHandle, eventObject)
                             success = False
                             myDeviceDetected = False
@@ -311,6 +313,8 @@ Module Functions
 
                             '   Cancel the transfer. 
 
+                            CancelIo(readHandle)
+                            GetOverlappedResult(readHandle, pOverlapped, bytesRead, True)
                             CancelTransfer(hidHandle, readHandle, writeHandle, eventObject)
                             success = False
                             myDeviceDetected = False
@@ -407,12 +411,14 @@ Module Functions
                                 '   Read timeout.
 
                                 CancelIo(readHandle)
+                                GetOverlappedResult(readHandle, overlappedComplete, BytesIn, True)
                                 result = False
                             Case Else
 
                                 '   Cancel the transfer. 
 
                                 CancelIo(readHandle)
+                                GetOverlappedResult(readHandle, overlappedComplete, BytesIn, True)
                                 result = False
                         End Select
                     End If
@@ -426,6 +432,7 @@ Module Functions
                     If overlappedComplete <> IntPtr.Zero Then Marshal.FreeHGlobal(overlappedComplete)
 
                     If BufferIn <> IntPtr.Zero Then Marshal.FreeHGlobal(BufferIn)
+                    If objein <> IntPtr.Zero Then CloseHandle(objein)
                 End If
             End If
         End If
@@ -761,6 +768,7 @@ Module Functions
 
                                             Dim IsDevice2Detected As Boolean
 
+                                            If deviceNotificationHandle <> IntPtr.Zero Then StopReceivingDeviceNotifications(deviceNotificationHandle)
                                             IsDevice2Detected =
                                                RegisterForDeviceNotifications(DevName, CType(FrmMy.Handle, IntPtr), hidGuid, deviceNotificationHandle)
 
@@ -841,6 +849,7 @@ Module Functions
 
                                             Dim IsDevice2Detected As Boolean
 
+                                            If deviceNotificationHandle <> IntPtr.Zero Then StopReceivingDeviceNotifications(deviceNotificationHandle)
                                             IsDevice2Detected =
                                                   RegisterForDeviceNotifications(DevName, CType(FrmMy.Handle, IntPtr), hidGuid, deviceNotificationHandle)
 
@@ -1150,6 +1159,9 @@ Module Functions
 
 
                     devicePathName(memberIndex) = Marshal.PtrToStringAuto(pdevicePathName)
+
+                    Marshal.FreeHGlobal(detailDataBuffer)
+                    detailDataBuffer = IntPtr.Zero
 
                     deviceFound = True
 
@@ -1483,6 +1495,12 @@ Module Functions
     End Function
 
     <DllImport("kernel32.dll", SetLastError:=True)>
+    Private Function CloseHandle( _
+    ByVal hObject As IntPtr) As Boolean
+
+    End Function
+
+    <DllImport("kernel32.dll", SetLastError:=True)>
     Public Function ReadFile( _
         ByVal hFile As SafeFileHandle, _
         ByVal lpBuffer As IntPtr, _
@@ -1755,6 +1773,7 @@ Module Functions
                     Try
                         Kill(Dest_Path + DirItem)
                     Catch ex As Exception
+                        Exit While
                     End Try
                     DirItem = Dir(Dest_Path + "*.*")
                 Else
@@ -1838,6 +1857,7 @@ Module Functions
                     Try
                         Kill(Form1.MyApplicationPath + "\" + DirItem)
                     Catch ex As Exception
+                        Exit While
                     End Try
                     DirItem = Dir(Form1.MyApplicationPath + "\*.*")
                 Else
@@ -1853,7 +1873,8 @@ Module Functions
     Public Sub UpdateDeviceSelector()
 
         Using sr As System.IO.StreamReader = New System.IO.StreamReader(Form1.MyApplicationPath + "\Updates\DevSel.dat")
-            If sr.ReadLine() > Application.ProductVersion.ToString Then
+            Dim AvailableVersion As System.Version = Nothing
+            If System.Version.TryParse(sr.ReadLine(), AvailableVersion) AndAlso AvailableVersion > New System.Version(Application.ProductVersion) Then
                 If MsgBox("Newer version of Configurator is available" + Chr(10) + "Update now?", MsgBoxStyle.YesNo, "Information") = MsgBoxResult.Yes Then
                     KillDeviceSelectorNew()
                     Dim WebClient As Net.WebClient = New Net.WebClient
@@ -1889,6 +1910,7 @@ Module Functions
                     Try
                         Proc.Kill()
                     Catch e As Exception
+                        Exit Sub
                     End Try
                 End If
             Next

@@ -91,6 +91,8 @@ Partial Module Functions
     End Function
     <DllImport("kernel32.dll", SetLastError:=True)> Public Function ReadFile(ByVal hFile As SafeFileHandle, ByVal lpBuffer As IntPtr, ByVal nNumberOfBytesToRead As Integer, ByRef lpNumberOfBytesRead As Integer, ByVal lpOverlapped As IntPtr) As Boolean
     End Function
+    <DllImport("kernel32.dll", SetLastError:=True)> Private Function CloseHandle(ByVal hObject As IntPtr) As Boolean
+    End Function
     <DllImport("kernel32.dll", SetLastError:=True)> Public Function WaitForSingleObject( _
      ByVal hHandle As IntPtr, _
      ByVal dwMilliseconds As Integer) As Integer
@@ -255,6 +257,7 @@ Partial Module Functions
                                     GetOverlappedResult(readHandle, pNO, NumberOfBytesRead, False)
                                 Case WAIT_TIMEOUT 'Request Timed Out do error handling here Probably means the device was unplugged
                                     CancelIo(readHandle)
+                                    GetOverlappedResult(readHandle, pNO, NumberOfBytesRead, True)
                                     If (Not hidHandle.IsInvalid) Then hidHandle.Close()
                                     If (Not readHandle.IsInvalid) Then readHandle.Close()
                                     If (Not writeHandle.IsInvalid) Then writeHandle.Close()
@@ -263,6 +266,7 @@ Partial Module Functions
                                     Form1.ToolStripStatusLabel2.Text = "Disconnected"
                                 Case Else
                                     CancelIo(readHandle)
+                                    GetOverlappedResult(readHandle, pNO, NumberOfBytesRead, True)
                                     If (Not hidHandle.IsInvalid) Then hidHandle.Close()
                                     If (Not readHandle.IsInvalid) Then readHandle.Close()
                                     If (Not writeHandle.IsInvalid) Then writeHandle.Close()
@@ -283,6 +287,7 @@ Partial Module Functions
                         If pNativeOverlappedBuffer <> IntPtr.Zero Then
                             Marshal.FreeHGlobal(pNativeOverlappedBuffer)
                         End If
+                        If eventHandle <> IntPtr.Zero Then CloseHandle(eventHandle)
                     End If
                 End If
             End If

@@ -87,6 +87,8 @@ Partial Module Functions
      ByRef lpNumberOfBytesRead As Integer, _
      ByVal lpOverlapped As IntPtr) As Boolean
 
+    Private Declare Function CloseHandle Lib "kernel32.dll" (ByVal hObject As IntPtr) As Boolean
+
     Public Declare Function WaitForSingleObject Lib "kernel32.dll" (ByVal hHandle As IntPtr, _
      ByVal dwMilliseconds As Integer) _
      As Integer
@@ -545,6 +547,7 @@ Partial Module Functions
                                     ' End the Read operation:
 
                                     CancelIo(readHandle)
+                                    GetOverlappedResult(readHandle, unmanagedOverlapped, numberOfBytesRead, True)
 
                                     If Not (hidHandle.IsInvalid) Then
 
@@ -575,6 +578,7 @@ Partial Module Functions
                                     ' End the Read operation:
 
                                     CancelIo(readHandle)
+                                    GetOverlappedResult(readHandle, unmanagedOverlapped, numberOfBytesRead, True)
 
                                     If Not (hidHandle.IsInvalid) Then
 
@@ -624,6 +628,8 @@ Partial Module Functions
                             Marshal.FreeHGlobal(unmanagedInputBuffer)
 
                         End If
+
+                        If eventObject <> IntPtr.Zero Then CloseHandle(eventObject)
 
 
                     End If 'Capabilities.OutputReportByteLength > 0) And (Capabilities.InputReportByteLength > 0

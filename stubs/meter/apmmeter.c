@@ -428,6 +428,8 @@ int GetOverlappedResult(intptr_t handle, intptr_t overlapped, int32_t *count, in
 
 int CancelIo(intptr_t handle) { return 1; }
 
+int CloseHandle(intptr_t handle) { return 1; }
+
 /* user32.dll */
 
 intptr_t RegisterDeviceNotification(intptr_t recipient, intptr_t filter, int32_t flags)
