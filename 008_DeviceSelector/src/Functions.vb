@@ -1873,8 +1873,7 @@ Module Functions
     Public Sub UpdateDeviceSelector()
 
         Using sr As System.IO.StreamReader = New System.IO.StreamReader(Form1.MyApplicationPath + "\Updates\DevSel.dat")
-            Dim AvailableVersion As System.Version = Nothing
-            If System.Version.TryParse(sr.ReadLine(), AvailableVersion) AndAlso AvailableVersion > New System.Version(Application.ProductVersion) Then
+            If IsNewerVersion(sr.ReadLine(), Application.ProductVersion) Then
                 If MsgBox("Newer version of Configurator is available" + Chr(10) + "Update now?", MsgBoxStyle.YesNo, "Information") = MsgBoxResult.Yes Then
                     KillDeviceSelectorNew()
                     Dim WebClient As Net.WebClient = New Net.WebClient

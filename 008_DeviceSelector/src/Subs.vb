@@ -66,7 +66,7 @@ Module Subs
             Using myStream As New System.IO.StreamReader(Form1.MyApplicationPath & "\Updates\DevSel.dat")
 
                 LocationFW = myStream.ReadLine()
-                If LocationFW > System.Windows.Forms.Application.ProductVersion.ToString Then
+                If IsNewerVersion(LocationFW, System.Windows.Forms.Application.ProductVersion.ToString) Then
                     AutoUpdate.ListBox2.Items.Add(Form1.BrandProdFamilyName & " Configurator")
                 End If
 
@@ -113,6 +113,15 @@ Module Subs
         Apm_Dnld_Sware = Mid$(Source, 53, 1)
         Apm_Demo = Mid$(Source, 54, 1)
     End Sub
+
+    Friend Function IsNewerVersion(ByVal Latest As String, ByVal Current As String) As Boolean
+        Dim LatestVer As Version = Nothing
+        Dim CurrentVer As Version = Nothing
+        If Version.TryParse(Trim(Latest), LatestVer) AndAlso Version.TryParse(Trim(Current), CurrentVer) Then
+            Return LatestVer > CurrentVer
+        End If
+        Return Latest > Current
+    End Function
 
     Private Function CheckForExistingRevs(ByVal Apm_Firmware, ByVal Apm_Software, ByRef Apm_Dnld_Fware, ByRef Apm_Dnld_Sware) As String
 
