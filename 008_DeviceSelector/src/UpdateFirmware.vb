@@ -219,6 +219,7 @@ Public Class UpdateFirmware
             If DatabufferWait Is Nothing Then
                 ListError()
                 LatchCount -= 1
+                If LatchCount > 0 Then ProgressBar1.Value -= 2
                 Call HidD_FlushQueue(hidHandle)
                 writeHandle.Close()
                 readHandle.Close()
@@ -391,7 +392,7 @@ CreateImage:
                                     If Address >= CfgiSPAddress AndAlso Address < (CfgiSPAddress + CfgiSPLength) Then
                                         TempStr = Mid(DataStr, LineCount * 2 + 1, 2)
                                         CfgiSPMemImage(Address - CfgiSPAddress) = Val("&H" & TempStr)
-                                        MemImageValid = True
+                                        CfgImageValid = True
                                     End If
                                     If CfgiSPConfigCount = 4 Then
                                         If Address >= BaseAddressType4 AndAlso Address < (BaseAddressType4 + CfgiSPCfgLength) Then
@@ -508,7 +509,11 @@ CreateImage:
                     End If
                 End If
             End While
-            ListDone()
+            If HidOK Then
+                ListDone()
+            Else
+                ListError()
+            End If
 
             ' The configuration erase runs only when the extended configuration image holds data.
             If HidOK And CfgiSPCfgImageValid Then
@@ -593,6 +598,10 @@ CreateImage:
 
                     If HWWr Then
                         DatabufferWait = UsbDataIO(5, k + 5, Databuffer)
+                        If DatabufferWait Is Nothing Then
+                            HidOK = False
+                            Exit For
+                        End If
                         EmptySent = False
                     Else
                         ' EmptySent makes a run of blank chunks send command 6 only once. The next
@@ -612,7 +621,7 @@ CreateImage:
                 ProgressBar2.Visible = False
             End If
 
-            If CfgImageValid Then
+            If CfgImageValid And HidOK Then
                 ProgressBar2.Visible = True
                 ProgressBar2.Minimum = 0
                 ProgressBar2.Value = 0
@@ -641,6 +650,10 @@ CreateImage:
 
                     If HWWr Then
                         DatabufferWait = UsbDataIO(5, k + 5, Databuffer)
+                        If DatabufferWait Is Nothing Then
+                            HidOK = False
+                            Exit For
+                        End If
                         EmptySent = False
                     Else
                         If EmptySent = False Then
@@ -707,7 +720,6 @@ CreateImage:
                             EmptySent = True
                         End If
                         PageAddress = idx
-                        ' Only this region stops on the first transfer that returns Nothing.
                         If HidOK = False Then Exit For
                     Next
                     If HidOK Then
