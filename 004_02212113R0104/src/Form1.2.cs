@@ -153,7 +153,7 @@ namespace _022121_13_R01_04
             }
 
             RecDat = Functions.UsbDataIO(23, 0, SndDat);
-            if (RecDat[1] != 23)
+            if (RecDat == null || RecDat[1] != 23)
                 Interaction.MsgBox("Send " + BrandProdCodeName + " Configuration Failed", MsgBoxStyle.OkOnly, "Error");
         }
 

@@ -640,7 +640,7 @@ Partial Public Class Form1
                 VarB_Buff = UsbDataIO(23, 0, VarB_Buff)
 
                 ' Success depends only on the second byte of the reply equalling 23.
-                If VarB_Buff(1) <> 23 Then
+                If VarB_Buff Is Nothing OrElse VarB_Buff(1) <> 23 Then
 
                     MsgBox("Send " & BrandProdCodeName & " Configuration Failed", , "Error")
 

@@ -277,7 +277,7 @@ Partial Public Class Form1
         RtnBitsBuffer = UsbDataIO(reldat.ActivateConfig, 0, Buffer)
         ' Stored is updated only when byte 1 of the activate reply equals 23. Any other reply
         ' leaves Working and Stored different, so the exit prompt still warns about changes.
-        If RtnBitsBuffer(1) <> 23 Then
+        If RtnBitsBuffer Is Nothing OrElse RtnBitsBuffer(1) <> 23 Then
             MsgBox("Send " + BrandProdCodeName + " Configuration Failed", MsgBoxStyle.OkOnly, "Error")
             Return
         End If
