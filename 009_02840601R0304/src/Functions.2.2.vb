@@ -12,6 +12,10 @@ Partial Module Functions
 
     Private Delegate Sub ReadInputReportDelegate(hidHandle As SafeFileHandle, readHandle As SafeFileHandle, writeHandle As SafeFileHandle, ByRef myDeviceDetected As Boolean, ByRef readBuffer As Byte(), ByRef success As Boolean)
 
+    <DllImport("kernel32.dll", EntryPoint:="CloseHandle", SetLastError:=True)> _
+    Private Function CloseEventHandle(hObject As IntPtr) As Boolean
+    End Function
+
 #Region "Structures"
 
     ''' <summary>
@@ -357,12 +361,16 @@ Partial Module Functions
                         ' device is marked disconnected.
                         Case &H102
                             'This means we read timed out hence the hid is not connected
+                            CancelIo(readHandle)
+                            GetOverlappedResult(readHandle, unmanagedOverlapped, bytesRead, 1)
                             CancelTransfer(hidHandle, readHandle, writeHandle, eventObject)
                             success = False
                             myDeviceDetected = False
                             Form1.ToolStripStatusLabel2.Text = "Disconnected"
                         ' Any other wait result is handled the same way as a timeout.
                         Case Else
+                            CancelIo(readHandle)
+                            GetOverlappedResult(readHandle, unmanagedOverlapped, bytesRead, 1)
                             CancelTransfer(hidHandle, readHandle, writeHandle, eventObject)
                             success = False
                             myDeviceDetected = False
@@ -396,6 +404,10 @@ Partial Module Functions
 
                 If (unmanagedInputBuffer <> IntPtr.Zero) Then
                     Marshal.FreeHGlobal(unmanagedInputBuffer)
+                End If
+
+                If (eventObject <> IntPtr.Zero) Then
+                    CloseEventHandle(eventObject)
                 End If
 
             End Try
