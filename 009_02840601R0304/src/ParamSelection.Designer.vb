@@ -45,6 +45,7 @@ Partial Class ParamSelection
         Me.RB_Alm_4_S_VLN = New System.Windows.Forms.RadioButton()
         Me.RB_Alm_4_S_VLL = New System.Windows.Forms.RadioButton()
         Me.RB_Alm_4_S_F = New System.Windows.Forms.RadioButton()
+        Me.Panel_PS = New System.Windows.Forms.Panel()
         Me.SuspendLayout()
         '
         'ButCancel
@@ -301,6 +302,23 @@ Partial Class ParamSelection
         Me.RB_Alm_4_S_F.Text = "Frequency"
         Me.RB_Alm_4_S_F.UseVisualStyleBackColor = True
         '
+        'Panel_PS
+        '
+        Me.Panel_PS.Location = New System.Drawing.Point(0, 0)
+        Me.Panel_PS.Name = "Panel_PS"
+        Me.Panel_PS.Size = New System.Drawing.Size(240, 290)
+        Me.Panel_PS.Controls.Add(Me.RB_PS_ML)
+        Me.Panel_PS.Controls.Add(Me.RB_PS_ATHD)
+        Me.Panel_PS.Controls.Add(Me.RB_PS_VTHD)
+        Me.Panel_PS.Controls.Add(Me.RB_PS_PF)
+        Me.Panel_PS.Controls.Add(Me.RB_PS_VAR)
+        Me.Panel_PS.Controls.Add(Me.RB_PS_VA)
+        Me.Panel_PS.Controls.Add(Me.RB_PS_W)
+        Me.Panel_PS.Controls.Add(Me.RB_PS_A)
+        Me.Panel_PS.Controls.Add(Me.RB_PS_VLN)
+        Me.Panel_PS.Controls.Add(Me.RB_PS_VLL)
+        Me.Panel_PS.Controls.Add(Me.RB_PS_F)
+        '
         'ParamSelection
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -318,17 +336,7 @@ Partial Class ParamSelection
         Me.Controls.Add(Me.RB_Alm_4_S_VLN)
         Me.Controls.Add(Me.RB_Alm_4_S_VLL)
         Me.Controls.Add(Me.RB_Alm_4_S_F)
-        Me.Controls.Add(Me.RB_PS_ML)
-        Me.Controls.Add(Me.RB_PS_ATHD)
-        Me.Controls.Add(Me.RB_PS_VTHD)
-        Me.Controls.Add(Me.RB_PS_PF)
-        Me.Controls.Add(Me.RB_PS_VAR)
-        Me.Controls.Add(Me.RB_PS_VA)
-        Me.Controls.Add(Me.RB_PS_W)
-        Me.Controls.Add(Me.RB_PS_A)
-        Me.Controls.Add(Me.RB_PS_VLN)
-        Me.Controls.Add(Me.RB_PS_VLL)
-        Me.Controls.Add(Me.RB_PS_F)
+        Me.Controls.Add(Me.Panel_PS)
         Me.Controls.Add(Me.ButCancel)
         Me.Controls.Add(Me.ButOk)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -365,4 +373,5 @@ Partial Class ParamSelection
     Friend WithEvents RB_Alm_4_S_VLN As RadioButton
     Friend WithEvents RB_Alm_4_S_VLL As RadioButton
     Friend WithEvents RB_Alm_4_S_F As RadioButton
+    Friend WithEvents Panel_PS As Panel
 End Class
