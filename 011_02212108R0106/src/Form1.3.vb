@@ -241,7 +241,7 @@ Partial Public Class Form1
         Dim ack As Byte() = UsbDataIO(23, 0, buf)
         ' The second byte of the reply must equal &H17, which is 23, the same as the command
         ' number.
-        If ack(1) <> &H17 Then
+        If ack Is Nothing OrElse ack(1) <> &H17 Then
             MsgBox("Send " & BrandProdCodeName & " Configuration Failed", , "Error")
             Exit Sub
         End If
@@ -466,12 +466,16 @@ Partial Public Class Form1
             End Try
         Else
             Dim textformat As String
-            If TextBox15.Text = "" Then
-                textformat = Format((TextBox13.Text * 1), "")
-            Else
-                textformat = Format((TextBox13.Text * TextBox15.Text), "")
-            End If
-            TextBox16.Text = textformat
+            Try
+                If TextBox15.Text = "" Then
+                    textformat = Format((TextBox13.Text * 1), "")
+                Else
+                    textformat = Format((TextBox13.Text * TextBox15.Text), "")
+                End If
+                TextBox16.Text = textformat
+            Catch ex As Exception
+                TextBox16.Text = 0
+            End Try
         End If
 
     End Sub
@@ -483,7 +487,12 @@ Partial Public Class Form1
     Private Sub TextBox16_TextChanged(sender As Object, e As EventArgs) Handles TextBox16.TextChanged
         If TextBox16.Enabled Then
             Try
-                Dim textformat As String = Format((TextBox16.Text / TextBox15.Text), "")
+                Dim textformat As String
+                If TextBox15.Text = "" Then
+                    textformat = Format((TextBox16.Text / 1), "")
+                Else
+                    textformat = Format((TextBox16.Text / TextBox15.Text), "")
+                End If
                 TextBox13.Text = textformat
             Catch ex As Exception
                 TextBox13.Text = 0
@@ -493,8 +502,17 @@ Partial Public Class Form1
 
     Private Sub TextBox13_TextChanged(sender As Object, e As EventArgs) Handles TextBox13.TextChanged
         If TextBox13.Enabled Then
-            Dim textformat As String = Format((TextBox13.Text * TextBox15.Text), "")
-            TextBox16.Text = textformat
+            Try
+                Dim textformat As String
+                If TextBox15.Text = "" Then
+                    textformat = Format((TextBox13.Text * 1), "")
+                Else
+                    textformat = Format((TextBox13.Text * TextBox15.Text), "")
+                End If
+                TextBox16.Text = textformat
+            Catch ex As Exception
+                TextBox16.Text = 0
+            End Try
         End If
     End Sub
 End Class

@@ -265,6 +265,9 @@ Public Class OldLayoutTests
         f.RadioButton16.Checked = True
         f.TextBox13.Text = "0.05"
         Assert.Equal("10", f.TextBox16.Text)
+        f.TextBox15.Text = ""
+        f.TextBox13.Text = "0.06"
+        Assert.Equal("0.06", f.TextBox16.Text)
     End Sub
 
 End Class
