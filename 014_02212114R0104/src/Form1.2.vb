@@ -516,7 +516,7 @@ Partial Public Class Form1
             Rx_Ary = UsbDataIO(23, 0, Tx_Ary)                                             'Stop_And_Save 
             ' The device must echo command 23 in the second reply byte for the write to count as
             ' done.
-            If Rx_Ary(1) <> 23 Then
+            If Rx_Ary Is Nothing OrElse Rx_Ary(1) <> 23 Then
                 MsgBox("Send " & BrandProdCodeName & " Configuration Failed", MsgBoxStyle.OkOnly, "Error")
             Else
                 ' Stored is updated only after the device confirms the save. If the save is not
