@@ -50,9 +50,9 @@ Partial Public Class Form1
             Next x
 
             'To prevent divide by zero error
-            If OutMax = OutMin Then
-                ' A flat output range would divide by zero, so a single line is drawn at mid
-                ' height instead.
+            If OutMax = OutMin Or InMax = InMin Then
+                ' A flat output or input range would divide by zero, so a single line is drawn at
+                ' mid height instead.
                 e.Graphics.DrawLine(Pens.Black, 0, Panel_Scale_Lin_Graph.Height \ 2, Panel_Scale_Lin_Graph.Width, Panel_Scale_Lin_Graph.Height \ 2)
                 Exit Sub
             End If
@@ -324,6 +324,7 @@ Partial Public Class Form1
                 APM_M2.APM_M2_GoLoadAmDefaults()
                 TransferDevMemImgWorkingToForm()
             End If
+            APM_M2_RB_Mode_AM.Tag = ""
         ElseIf APM_M2_RB_Mode_FM.Checked And DevMemImgWorking(592) <> 2 Then
             DevMemImgWorking(592) = 2
             If APM_M2_RB_Mode_FM.Tag = "True" Or MsgBox("Mode has changed" & Chr(10) & "Restore Defaults for this mode", MsgBoxStyle.YesNo, "Restore Mode Defaults") = MsgBoxResult.Yes Then

@@ -412,6 +412,14 @@ Public Class GeneralConfiguratorTests
         Assert.Equal("uS  ", f.TB_Disp_Message.Text)
         f.APM_MS_RB_TB_Sec.Checked = True
         Assert.Equal("SEC ", f.TB_Disp_Message.Text)
+
+        ' A Yes to current mode's defaults holds for that change only.
+        Using a As New Answers("Yes", "No", "No")
+            f.APM_M2_RB_Mode_AM.Checked = True
+            f.APM_M2_RB_Mode_VM.Checked = True
+            f.APM_M2_RB_Mode_AM.Checked = True
+            Assert.Equal(3, a.Shown.Count)
+        End Using
     End Sub
 
     <Fact>
