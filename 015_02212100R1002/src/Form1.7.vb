@@ -545,7 +545,7 @@ Partial Public Class Form1
         InPut = UsbDataIO(23, 0, OutPut)
         ' The closing reply must echo 23 in byte 1. Only then does the stored copy take the
         ' written image.
-        If InPut(1) <> 23 Then
+        If InPut Is Nothing OrElse InPut(1) <> 23 Then
             MsgBox("Send " & BrandProdCodeName & " Configuration Failed", vbOKOnly, "Error")
         Else
             CopyWorkingToStored()
