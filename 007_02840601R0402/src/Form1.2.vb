@@ -166,7 +166,8 @@ Partial Public Class Form1
 
 
         ' Success is judged only by byte 1 of the reply echoing the command code &H83.
-        If Not (UsbDataIO(&H83S, 0, Buffer)(1) = &H83S) Then
+        Dim Reply() As Byte = UsbDataIO(&H83S, 0, Buffer)
+        If Reply Is Nothing OrElse Reply(1) <> &H83S Then
             MsgBox(BrandProdCodeName & " Ram 2 Rom Failed", MsgBoxStyle.OkOnly, "Error")
         End If
     End Sub

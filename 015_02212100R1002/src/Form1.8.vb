@@ -207,7 +207,8 @@ Partial Public Class Form1
 
         'Issue ROM 2 RAM Command
         'This command has a status response
-        If UsbDataIO(130, 0, RequestBuffer)(1) <> 130 Then 'If not success then error
+        Dim ResponseBuffer() As Byte = UsbDataIO(130, 0, RequestBuffer)
+        If ResponseBuffer Is Nothing OrElse ResponseBuffer(1) <> 130 Then 'If not success then error
             MsgBox(BrandProdCodeName + " Rom 2 Ram Failed", 0, "Error")
             Exit Sub
         End If
