@@ -1,10 +1,10 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "000 Linearizations"
+#Region "Linearizations"
 
 
-    '005 Pressure Linearization
+    'Pressure Linearization
 
     Private Sub Panel5_Paint(sender As Object, e As PaintEventArgs) Handles Panel5.Paint
 
@@ -85,15 +85,15 @@ Partial Public Class Form1
 
 #End Region
 
-#Region "005 Pressure Linearizations"
+#Region "Pressure Linearizations"
     ''' <summary>
     ''' Fills in a two-point curve with input 0 to 10 in the voltage mode, and output 0 up to the
     ''' value in TextBox2. The point count is set, and UpdateSTrack_ScaleValues called, before the
     ''' text boxes are filled.
     ''' </summary>
-    Private Sub Preset1_Click(sender As Object, e As EventArgs)       ' Fixed the issue with index value for Event Handlers.    978 005 Pressure Linearization Graph Issues
+    Private Sub Preset1_Click(sender As Object, e As EventArgs)
         RadioButton14.Checked = True
-        TabControl1.SelectTab(4)                                      '005 Pressure Linearization Page is 4.
+        TabControl1.SelectTab(4)                                      'Pressure Linearization Page is 4.
         Me.TrackBar10.Value = 2
         UpdateSTrack_ScaleValues()
         Me.Lin_In_0.Text = 0
@@ -108,9 +108,9 @@ Partial Public Class Form1
     ''' Fills in a two-point curve with input -10 to 10 in the voltage mode, and output 0 up to the
     ''' value in TextBox2.
     ''' </summary>
-    Private Sub Preset2_Click(sender As Object, e As EventArgs)       ' Fixed the issue with index value for Event Handlers.    978 005 Pressure Linearization Graph Issues
+    Private Sub Preset2_Click(sender As Object, e As EventArgs)
         RadioButton14.Checked = True
-        TabControl1.SelectTab(4)                                      '005 Pressure Linearization Page is 4.
+        TabControl1.SelectTab(4)                                      'Pressure Linearization Page is 4.
         Me.TrackBar10.Value = 2
         UpdateSTrack_ScaleValues()
         Me.Lin_In_0.Text = -10
@@ -123,7 +123,7 @@ Partial Public Class Form1
     ''' Fills in a two-point curve with input 4 to 20 in the current mode (RadioButton13), and
     ''' output 0 up to the value in TextBox2.
     ''' </summary>
-    Private Sub Preset3_Click(sender As Object, e As EventArgs)       ' Fixed the issue with index value for Event Handlers.    978 005 Pressure Linearization Graph Issues
+    Private Sub Preset3_Click(sender As Object, e As EventArgs)
         RadioButton13.Checked = True
         TabControl1.SelectTab(4)
         Me.TrackBar10.Value = 2
@@ -138,7 +138,7 @@ Partial Public Class Form1
     ''' Fills in a two-point curve with input 10 to 50 in the current mode, and output 0 up to the
     ''' value in TextBox2.
     ''' </summary>
-    Private Sub Preset4_Click(sender As Object, e As EventArgs)       ' Fixed the issue with index value for Event Handlers.    978 005 Pressure Linearization Graph Issues
+    Private Sub Preset4_Click(sender As Object, e As EventArgs)
         RadioButton13.Checked = True
         TabControl1.SelectTab(4)
         Me.TrackBar10.Value = 2
@@ -191,7 +191,7 @@ Partial Public Class Form1
 
 #End Region
 
-#Region "001 Identify"
+#Region "Identify"
     ''' <summary>
     ''' Toggles between the two modes. Entering admin mode needs the password. Leaving it does not.
     ''' </summary>

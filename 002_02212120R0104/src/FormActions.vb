@@ -53,7 +53,7 @@ Module FormActions
         End Select
     End Function
 
-    '005 Pressure Linearization
+    'Pressure Linearization
 
     Public Function Get_Lin_In_Ref(ByVal Index As Byte)
         ' Index is a Byte, so a negative value passed in throws on conversion rather than reaching
