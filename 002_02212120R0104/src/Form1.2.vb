@@ -382,16 +382,15 @@ Partial Public Class Form1
         Dim Outpacket(64) As Byte
         Dim Inpacket() As Byte
         Dim DataBuffer(512) As Byte
-        Dim ReadOk As Boolean
+        Dim ReadFailed As Boolean
         Dim Index As Integer
         Dim RamAddrMsbValue As Byte
         Dim RamAddrLsbValue As Byte
         ' Capture the form into the working image first, so a failed read leaves the image
         ' matching what is on screen.
         TransferFormToDevMemImgWorking()
-        ReadOk = False
-        ' ReadOk is inverted: it stays False only while every page arrives, and any missing or
-        ' short reply sets it True and marks the whole read as failed.
+        ReadFailed = False
+        ' Any missing or short reply marks the whole read as failed.
         Index = 0 ' load 16 pages of 32 bytes 
         Do
             ' Split the byte offset into address bytes, e.g. Index &H120 gives MSB 1 and LSB &H20;
@@ -414,19 +413,19 @@ Partial Public Class Form1
                             DataBuffer(ByteCntr + Index) = Inpacket(ByteCntr + 2)
                         Next
                     Else
-                        ReadOk = True
+                        ReadFailed = True
                     End If
                 Else
-                    ReadOk = True
+                    ReadFailed = True
                 End If
             Else
-                ReadOk = True
+                ReadFailed = True
             End If
             Index = Index + &H20
         Loop While Index <= &H1FF
         ' The working image is replaced only when all 16 pages arrived, so a partial read never
         ' overwrites it or the form.
-        If ReadOk = False Then
+        If ReadFailed = False Then
             For Index = 0 To &H1FF
                 DevMemImgWorking(Index) = DataBuffer(Index)
             Next

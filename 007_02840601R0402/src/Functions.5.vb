@@ -289,30 +289,30 @@ Partial Module Functions
     ''' Unlike the 3-byte reader, this result is not rounded.
     ''' </summary>
     Function Convert_Array_To_Double(ByRef Array() As Byte, ByVal Location As Int32) As Double
-        Dim ExpoPlus1023 As Byte
-        Dim MostMant52To48 As Byte
+        Dim ExpoPlus127 As Byte
+        Dim MostMant22To16 As Byte
         Dim LeastMant15To8 As Byte
         Dim Mant7To0 As Byte
         Dim Significand As Double
         Dim FirstFactor As Double
         Dim SecondFactor As Double
         Dim Sign As Double
-        ExpoPlus1023 = Array(Location + 3)
-        MostMant52To48 = Array(Location + 2)
+        ExpoPlus127 = Array(Location + 3)
+        MostMant22To16 = Array(Location + 2)
         LeastMant15To8 = Array(Location + 1)
         Mant7To0 = Array(Location + 0)
-        If ExpoPlus1023 = &H0 And MostMant52To48 = &H0 And LeastMant15To8 = &H0 And Mant7To0 = &H0 Then
+        If ExpoPlus127 = &H0 And MostMant22To16 = &H0 And LeastMant15To8 = &H0 And Mant7To0 = &H0 Then
             Return 0.0#
         End If
-        If (ExpoPlus1023 And &H80) Then
+        If (ExpoPlus127 And &H80) Then
             Sign = -1
         Else
             Sign = 1
         End If
-        FirstFactor = (ExpoPlus1023 And &H7F) * 2
-        If (MostMant52To48 And &H80) Then FirstFactor = FirstFactor + 1
+        FirstFactor = (ExpoPlus127 And &H7F) * 2
+        If (MostMant22To16 And &H80) Then FirstFactor = FirstFactor + 1
         FirstFactor = 2 ^ (FirstFactor - 127)
-        SecondFactor = (MostMant52To48 And &H7F) * &H10000 + LeastMant15To8 * &H100 + Mant7To0
+        SecondFactor = (MostMant22To16 And &H7F) * &H10000 + LeastMant15To8 * &H100 + Mant7To0
         SecondFactor = SecondFactor / 8388608.0#
         SecondFactor = SecondFactor + 1
         Significand = Sign * FirstFactor * SecondFactor

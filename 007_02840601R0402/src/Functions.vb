@@ -55,7 +55,7 @@ Partial Module Functions
             hDevInfo = SetupDiGetClassDevs(myGuid, IntPtr.Zero, IntPtr.Zero, DIGCF_PRESENT Or DIGCF_DEVICEINTERFACE)
 
             Dim deviceFound As Boolean = False
-            Dim more_data As Boolean = False
+            Dim no_more_data As Boolean = False
             ' memberIndex indexes devicePathName directly. The caller must size that array with a
             ' slot for every present interface, or an IndexOutOfRangeException is raised and
             ' rethrown after the Finally block frees memory.
@@ -85,7 +85,7 @@ Partial Module Functions
                 If (Not SetupDiEnumDeviceInterfaces(hDevInfo, IntPtr.Zero, myGuid, memberIndex, deviceInterfaceData)) Then
                     ' Any False from SetupDiEnumDeviceInterfaces ends the loop, whether the list
                     ' is exhausted or the call failed.
-                    more_data = True
+                    no_more_data = True
                 Else
                     ' Get the device path name for deviceInterfaceData.
 
@@ -135,7 +135,7 @@ Partial Module Functions
 
                 memberIndex += 1
 
-            Loop Until (more_data = True)
+            Loop Until (no_more_data = True)
 
             ' Returns False when no interface of this class is present, and devicePathName is then
             ' left untouched.

@@ -177,7 +177,7 @@ Public Class Form1
     Private Sub APM_Configure_Click(sender As Object, e As EventArgs) Handles APM_Configure.Click
         Dim MyCmd As String
         Dim MyFileName As String
-        Dim MySmallestFileName As String
+        Dim MyNewestFileName As String
         Dim MyDir As Integer = APM_Function.SelectedIndex
 
         If APM_Configure.Text = "Configure " & BrandProdFamilyName Then
@@ -186,16 +186,16 @@ Public Class Form1
                 Exit Sub
             End If
             MyCmd = APM_Config_Name.Items(MyDir) + "*.exe"
-            MySmallestFileName = Dir(MyApplicationPath & "\" & MyCmd)
+            MyNewestFileName = Dir(MyApplicationPath & "\" & MyCmd)
             MyFileName = Dir()
             Do While MyFileName <> ""
-                If MyFileName > MySmallestFileName Then
-                    MySmallestFileName = MyFileName
+                If MyFileName > MyNewestFileName Then
+                    MyNewestFileName = MyFileName
                 End If
                 MyFileName = Dir()
             Loop
-            My.Computer.FileSystem.WriteAllText(MyApplicationPath & "\" & Mid(MySmallestFileName, 1, 16) & ".Dem", "", False)
-            MyCmd = MyApplicationPath + "\" + MySmallestFileName + " " + APM_Devices.Items(MyDir)
+            My.Computer.FileSystem.WriteAllText(MyApplicationPath & "\" & Mid(MyNewestFileName, 1, 16) & ".Dem", "", False)
+            MyCmd = MyApplicationPath + "\" + MyNewestFileName + " " + APM_Devices.Items(MyDir)
             Dim ComCount As Int16 = 5
             Do While ComCount <> 0
                 ComCount = ComCount - 1

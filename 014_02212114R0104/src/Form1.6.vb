@@ -11,8 +11,8 @@ Partial Public Class Form1
             Dim x As Short
             Dim p_x As Short                                        'pixel coordinates actual points
             Dim p_y As Short
-            Dim p_old_x As Short                                    'pixel coordinates actual points
-            Dim p_old_y As Short
+            Dim p_next_x As Short                                    'pixel coordinates next points
+            Dim p_next_y As Short
             Dim max_x, max_y As Double                      'calculate plot extensions
             Dim min_x, min_y As Double
 
@@ -63,13 +63,12 @@ Partial Public Class Form1
                 ' the nearest pixel.
                 p_x = (CDbl_Chk(FormActions.Get_Lin_In_Ref(x).text) - min_x) / (max_x - min_x) * (Panel5.Width - 1)                 'calculate pixel positions 
                 p_y = (CDbl_Chk(FormActions.Get_Lin_Out_Ref(x).text) - min_y) / (max_y - min_y) * (Panel5.Height - 1)              'calculate pixel positions               
-                ' Despite the names, p_old_x and p_old_y hold the following point x + 1.
-                p_old_x = (CDbl_Chk(FormActions.Get_Lin_In_Ref(x + 1).text) - min_x) / (max_x - min_x) * (Panel5.Width - 1)             'calculate pixel positions 
-                p_old_y = (CDbl_Chk(FormActions.Get_Lin_Out_Ref(x + 1).text) - min_y) / (max_y - min_y) * (Panel5.Height - 1)          'calculate pixel positions
+                p_next_x = (CDbl_Chk(FormActions.Get_Lin_In_Ref(x + 1).text) - min_x) / (max_x - min_x) * (Panel5.Width - 1)             'calculate pixel positions 
+                p_next_y = (CDbl_Chk(FormActions.Get_Lin_Out_Ref(x + 1).text) - min_y) / (max_y - min_y) * (Panel5.Height - 1)          'calculate pixel positions
 
                 ' Screen y grows downward, so the y value is flipped to draw larger outputs
                 ' higher. Segments join the points in entry order, not sorted by input.
-                e.Graphics.DrawLine(Pens.Black, p_x - 1, Panel5.Height - 2 - p_y, p_old_x - 1, Panel5.Height - 2 - p_old_y)         'draw line
+                e.Graphics.DrawLine(Pens.Black, p_x - 1, Panel5.Height - 2 - p_y, p_next_x - 1, Panel5.Height - 2 - p_next_y)         'draw line
 
             Next
 

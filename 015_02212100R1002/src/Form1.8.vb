@@ -222,16 +222,16 @@ Partial Public Class Form1
         Dim RequestBuffer(64) As Byte 'Data BIT[0] = Defines Target Product
         Dim LoopCnt As Integer
         Dim LoopCnt2 As Byte
-        Dim Success As Boolean
+        Dim Failed As Boolean
         'If a USB device is NOT Detected
         If ApmDeviceDetected = False Then
             MsgBox(BrandProdCodeName + " unit not connected, Calibration data not loaded", 0, "Error")
             Exit Sub
         End If
 
-        ' Success is set True by any page that fails. It stays False only when all eight pages
-        ' were copied, and only then is the image used.
-        Success = False
+        ' Any page that fails marks the read as failed. Only when all eight pages were copied is
+        ' the image used.
+        Failed = False
         'Read back 256 byte Cal Data in 8 x 32 byte Bulk Transfers of Function "CAL_DATA_LOAD = 2"
         LoopCnt = 0
         While LoopCnt <= 255
@@ -257,17 +257,17 @@ Partial Public Class Form1
                             LoopCnt2 += 1
                         End While
                     Else
-                        Success = True
+                        Failed = True
                     End If
                 Else
-                    Success = True
+                    Failed = True
                 End If
             Else
-                Success = True
+                Failed = True
             End If
             LoopCnt += 32
         End While
-        If Success = False Then
+        If Failed = False Then
 
             ' Padding with nine spaces keeps Mid at nine characters for short firmware strings, so
             ' "0221" gives "0221" plus five spaces. Concatenation also turns Nothing into an empty
