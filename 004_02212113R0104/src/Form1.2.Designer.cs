@@ -225,17 +225,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.Windows.Forms.PaintEventHandler value2 = Panel5_Paint;
+				global::System.Windows.Forms.PaintEventHandler handler = Panel5_Paint;
 				global::System.Windows.Forms.Panel panel = _Panel5;
 				if (panel != null)
 				{
-					panel.Paint -= value2;
+					panel.Paint -= handler;
 				}
 				_Panel5 = value;
 				panel = _Panel5;
 				if (panel != null)
 				{
-					panel.Paint += value2;
+					panel.Paint += handler;
 				}
 			}
 		}
@@ -314,17 +314,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_Out_11;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_Out_11 = value;
 				textBox = _Lin_Out_11;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -351,17 +351,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_Out_3;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_Out_3 = value;
 				textBox = _Lin_Out_3;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -388,17 +388,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_Out_18;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_Out_18 = value;
 				textBox = _Lin_Out_18;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -464,17 +464,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_In_18;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_In_18 = value;
 				textBox = _Lin_In_18;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -488,17 +488,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_In_11;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_In_11 = value;
 				textBox = _Lin_In_11;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -512,17 +512,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_In_3;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_In_3 = value;
 				textBox = _Lin_In_3;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -562,17 +562,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_In_12;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_In_12 = value;
 				textBox = _Lin_In_12;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -586,17 +586,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_Out_17;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_Out_17 = value;
 				textBox = _Lin_Out_17;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -623,17 +623,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_Out_2;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_Out_2 = value;
 				textBox = _Lin_Out_2;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -647,17 +647,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_In_17;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_In_17 = value;
 				textBox = _Lin_In_17;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -684,17 +684,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_Out_12;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_Out_12 = value;
 				textBox = _Lin_Out_12;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -721,17 +721,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_Out_10;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_Out_10 = value;
 				textBox = _Lin_Out_10;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -745,17 +745,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_In_2;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_In_2 = value;
 				textBox = _Lin_In_2;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -769,17 +769,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_Out_19;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_Out_19 = value;
 				textBox = _Lin_Out_19;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -793,17 +793,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_In_4;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_In_4 = value;
 				textBox = _Lin_In_4;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -830,17 +830,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_Out_16;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_Out_16 = value;
 				textBox = _Lin_Out_16;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -854,17 +854,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_In_10;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_In_10 = value;
 				textBox = _Lin_In_10;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -878,17 +878,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_Out_1;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_Out_1 = value;
 				textBox = _Lin_Out_1;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -902,17 +902,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_In_19;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_In_19 = value;
 				textBox = _Lin_In_19;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -926,17 +926,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_Out_4;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_Out_4 = value;
 				textBox = _Lin_Out_4;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -950,17 +950,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_In_13;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_In_13 = value;
 				textBox = _Lin_In_13;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -1000,17 +1000,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_Out_7;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_Out_7 = value;
 				textBox = _Lin_Out_7;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -1024,17 +1024,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_In_1;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_In_1 = value;
 				textBox = _Lin_In_1;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -1074,17 +1074,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_In_7;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_In_7 = value;
 				textBox = _Lin_In_7;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -1098,17 +1098,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_Out_13;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_Out_13 = value;
 				textBox = _Lin_Out_13;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -1122,17 +1122,17 @@ namespace _022121_13_R01_04
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized)]
 			set
 			{
-				global::System.EventHandler value2 = Lin_InOut_TextChanged;
+				global::System.EventHandler handler = Lin_InOut_TextChanged;
 				global::System.Windows.Forms.TextBox textBox = _Lin_In_16;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_In_16 = value;
 				textBox = _Lin_In_16;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}

@@ -1119,17 +1119,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = AllTrackBars_Scroll;
+				System.EventHandler handler = AllTrackBars_Scroll;
 				TrackBar trackBar = _Track_Alm_1_T_V_H_Value;
 				if (trackBar != null)
 				{
-					trackBar.Scroll -= value2;
+					trackBar.Scroll -= handler;
 				}
 				_Track_Alm_1_T_V_H_Value = value;
 				trackBar = _Track_Alm_1_T_V_H_Value;
 				if (trackBar != null)
 				{
-					trackBar.Scroll += value2;
+					trackBar.Scroll += handler;
 				}
 			}
 		}
@@ -1234,17 +1234,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = ExitToolStripMenuItem_Click;
+				System.EventHandler handler = ExitToolStripMenuItem_Click;
 				ToolStripMenuItem toolStripMenuItem = _ExitToolStripMenuItem;
 				if (toolStripMenuItem != null)
 				{
-					toolStripMenuItem.Click -= value2;
+					toolStripMenuItem.Click -= handler;
 				}
 				_ExitToolStripMenuItem = value;
 				toolStripMenuItem = _ExitToolStripMenuItem;
 				if (toolStripMenuItem != null)
 				{
-					toolStripMenuItem.Click += value2;
+					toolStripMenuItem.Click += handler;
 				}
 			}
 		}
@@ -1271,17 +1271,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = LoadToolStripMenuItem_Click;
+				System.EventHandler handler = LoadToolStripMenuItem_Click;
 				ToolStripMenuItem toolStripMenuItem = _LoadToolStripMenuItem;
 				if (toolStripMenuItem != null)
 				{
-					toolStripMenuItem.Click -= value2;
+					toolStripMenuItem.Click -= handler;
 				}
 				_LoadToolStripMenuItem = value;
 				toolStripMenuItem = _LoadToolStripMenuItem;
 				if (toolStripMenuItem != null)
 				{
-					toolStripMenuItem.Click += value2;
+					toolStripMenuItem.Click += handler;
 				}
 			}
 		}
@@ -1295,17 +1295,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = SaveToolStripMenuItem1_Click;
+				System.EventHandler handler = SaveToolStripMenuItem1_Click;
 				ToolStripMenuItem toolStripMenuItem = _SaveToolStripMenuItem1;
 				if (toolStripMenuItem != null)
 				{
-					toolStripMenuItem.Click -= value2;
+					toolStripMenuItem.Click -= handler;
 				}
 				_SaveToolStripMenuItem1 = value;
 				toolStripMenuItem = _SaveToolStripMenuItem1;
 				if (toolStripMenuItem != null)
 				{
-					toolStripMenuItem.Click += value2;
+					toolStripMenuItem.Click += handler;
 				}
 			}
 		}
@@ -1410,17 +1410,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = AllTrackBars_Scroll;
+				System.EventHandler handler = AllTrackBars_Scroll;
 				TrackBar trackBar = _Track_Resp_Peak;
 				if (trackBar != null)
 				{
-					trackBar.Scroll -= value2;
+					trackBar.Scroll -= handler;
 				}
 				_Track_Resp_Peak = value;
 				trackBar = _Track_Resp_Peak;
 				if (trackBar != null)
 				{
-					trackBar.Scroll += value2;
+					trackBar.Scroll += handler;
 				}
 			}
 		}
@@ -1499,17 +1499,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = LoadFactoryDefaultsToolStripMenuItem_Click;
+				System.EventHandler handler = LoadFactoryDefaultsToolStripMenuItem_Click;
 				ToolStripMenuItem toolStripMenuItem = _LoadFactoryDefaultsToolStripMenuItem;
 				if (toolStripMenuItem != null)
 				{
-					toolStripMenuItem.Click -= value2;
+					toolStripMenuItem.Click -= handler;
 				}
 				_LoadFactoryDefaultsToolStripMenuItem = value;
 				toolStripMenuItem = _LoadFactoryDefaultsToolStripMenuItem;
 				if (toolStripMenuItem != null)
 				{
-					toolStripMenuItem.Click += value2;
+					toolStripMenuItem.Click += handler;
 				}
 			}
 		}
@@ -1588,20 +1588,20 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = TabPageModbusTcp_Enter;
-				System.EventHandler value3 = TabPageModbusTcp_Leave;
+				System.EventHandler enterHandler = TabPageModbusTcp_Enter;
+				System.EventHandler leaveHandler = TabPageModbusTcp_Leave;
 				TabPage tabPage = _TabPageModbusTcp;
 				if (tabPage != null)
 				{
-					tabPage.Enter -= value2;
-					tabPage.Leave -= value3;
+					tabPage.Enter -= enterHandler;
+					tabPage.Leave -= leaveHandler;
 				}
 				_TabPageModbusTcp = value;
 				tabPage = _TabPageModbusTcp;
 				if (tabPage != null)
 				{
-					tabPage.Enter += value2;
-					tabPage.Leave += value3;
+					tabPage.Enter += enterHandler;
+					tabPage.Leave += leaveHandler;
 				}
 			}
 		}
@@ -2382,17 +2382,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = RB_Mod_En_Enable_CheckedChanged;
+				System.EventHandler handler = RB_Mod_En_Enable_CheckedChanged;
 				RadioButton radioButton = _RB_Mod_En_Enable;
 				if (radioButton != null)
 				{
-					radioButton.CheckedChanged -= value2;
+					radioButton.CheckedChanged -= handler;
 				}
 				_RB_Mod_En_Enable = value;
 				radioButton = _RB_Mod_En_Enable;
 				if (radioButton != null)
 				{
-					radioButton.CheckedChanged += value2;
+					radioButton.CheckedChanged += handler;
 				}
 			}
 		}
@@ -2406,17 +2406,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = RB_Mod_En_Disable_CheckedChanged;
+				System.EventHandler handler = RB_Mod_En_Disable_CheckedChanged;
 				RadioButton radioButton = _RB_Mod_En_Disable;
 				if (radioButton != null)
 				{
-					radioButton.CheckedChanged -= value2;
+					radioButton.CheckedChanged -= handler;
 				}
 				_RB_Mod_En_Disable = value;
 				radioButton = _RB_Mod_En_Disable;
 				if (radioButton != null)
 				{
-					radioButton.CheckedChanged += value2;
+					radioButton.CheckedChanged += handler;
 				}
 			}
 		}
@@ -2599,17 +2599,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = AllTrackBars_Scroll;
+				System.EventHandler handler = AllTrackBars_Scroll;
 				TrackBar trackBar = _Track_Disp_LED_Intensity;
 				if (trackBar != null)
 				{
-					trackBar.Scroll -= value2;
+					trackBar.Scroll -= handler;
 				}
 				_Track_Disp_LED_Intensity = value;
 				trackBar = _Track_Disp_LED_Intensity;
 				if (trackBar != null)
 				{
-					trackBar.Scroll += value2;
+					trackBar.Scroll += handler;
 				}
 			}
 		}
@@ -3000,17 +3000,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = AllTrackBars_Scroll;
+				System.EventHandler handler = AllTrackBars_Scroll;
 				TrackBar trackBar = _Track_Alm_1_A_LED_Intensity;
 				if (trackBar != null)
 				{
-					trackBar.Scroll -= value2;
+					trackBar.Scroll -= handler;
 				}
 				_Track_Alm_1_A_LED_Intensity = value;
 				trackBar = _Track_Alm_1_A_LED_Intensity;
 				if (trackBar != null)
 				{
-					trackBar.Scroll += value2;
+					trackBar.Scroll += handler;
 				}
 			}
 		}
@@ -3336,17 +3336,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = AllTrackBars_Scroll;
+				System.EventHandler handler = AllTrackBars_Scroll;
 				TrackBar trackBar = _Track_Alm_2_T_V_H_Value;
 				if (trackBar != null)
 				{
-					trackBar.Scroll -= value2;
+					trackBar.Scroll -= handler;
 				}
 				_Track_Alm_2_T_V_H_Value = value;
 				trackBar = _Track_Alm_2_T_V_H_Value;
 				if (trackBar != null)
 				{
-					trackBar.Scroll += value2;
+					trackBar.Scroll += handler;
 				}
 			}
 		}
@@ -3451,17 +3451,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = AllTrackBars_Scroll;
+				System.EventHandler handler = AllTrackBars_Scroll;
 				TrackBar trackBar = _Track_Alm_2_A_LED_Intensity;
 				if (trackBar != null)
 				{
-					trackBar.Scroll -= value2;
+					trackBar.Scroll -= handler;
 				}
 				_Track_Alm_2_A_LED_Intensity = value;
 				trackBar = _Track_Alm_2_A_LED_Intensity;
 				if (trackBar != null)
 				{
-					trackBar.Scroll += value2;
+					trackBar.Scroll += handler;
 				}
 			}
 		}
@@ -3852,17 +3852,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = Lin_InOut_TextChanged;
+				System.EventHandler handler = Lin_InOut_TextChanged;
 				TextBox textBox = _Lin_In_5;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_In_5 = value;
 				textBox = _Lin_In_5;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -3889,17 +3889,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = Lin_InOut_TextChanged;
+				System.EventHandler handler = Lin_InOut_TextChanged;
 				TextBox textBox = _Lin_In_14;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_In_14 = value;
 				textBox = _Lin_In_14;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -3926,17 +3926,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = Lin_InOut_TextChanged;
+				System.EventHandler handler = Lin_InOut_TextChanged;
 				TextBox textBox = _Lin_Out_9;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_Out_9 = value;
 				textBox = _Lin_Out_9;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -3950,17 +3950,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = Lin_InOut_TextChanged;
+				System.EventHandler handler = Lin_InOut_TextChanged;
 				TextBox textBox = _Lin_Out_0;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_Out_0 = value;
 				textBox = _Lin_Out_0;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -3974,17 +3974,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = Lin_InOut_TextChanged;
+				System.EventHandler handler = Lin_InOut_TextChanged;
 				TextBox textBox = _Lin_Out_6;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_Out_6 = value;
 				textBox = _Lin_Out_6;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -3998,17 +3998,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = Lin_InOut_TextChanged;
+				System.EventHandler handler = Lin_InOut_TextChanged;
 				TextBox textBox = _Lin_Out_5;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_Out_5 = value;
 				textBox = _Lin_Out_5;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -4035,17 +4035,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = Lin_InOut_TextChanged;
+				System.EventHandler handler = Lin_InOut_TextChanged;
 				TextBox textBox = _Lin_Out_14;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_Out_14 = value;
 				textBox = _Lin_Out_14;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -4059,17 +4059,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = Lin_InOut_TextChanged;
+				System.EventHandler handler = Lin_InOut_TextChanged;
 				TextBox textBox = _Lin_In_8;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_In_8 = value;
 				textBox = _Lin_In_8;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -4083,17 +4083,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = Lin_InOut_TextChanged;
+				System.EventHandler handler = Lin_InOut_TextChanged;
 				TextBox textBox = _Lin_In_9;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_In_9 = value;
 				textBox = _Lin_In_9;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -4120,17 +4120,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = Lin_InOut_TextChanged;
+				System.EventHandler handler = Lin_InOut_TextChanged;
 				TextBox textBox = _Lin_In_0;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_In_0 = value;
 				textBox = _Lin_In_0;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -4144,17 +4144,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = Lin_InOut_TextChanged;
+				System.EventHandler handler = Lin_InOut_TextChanged;
 				TextBox textBox = _Lin_In_6;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_In_6 = value;
 				textBox = _Lin_In_6;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -4181,17 +4181,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = Lin_InOut_TextChanged;
+				System.EventHandler handler = Lin_InOut_TextChanged;
 				TextBox textBox = _Lin_Out_15;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_Out_15 = value;
 				textBox = _Lin_Out_15;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -4205,17 +4205,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = Lin_InOut_TextChanged;
+				System.EventHandler handler = Lin_InOut_TextChanged;
 				TextBox textBox = _Lin_In_15;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_In_15 = value;
 				textBox = _Lin_In_15;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -4229,17 +4229,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = Lin_InOut_TextChanged;
+				System.EventHandler handler = Lin_InOut_TextChanged;
 				TextBox textBox = _Lin_Out_8;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_Lin_Out_8 = value;
 				textBox = _Lin_Out_8;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -4253,17 +4253,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = Track_Scale_NoDataPnts_Scroll;
+				System.EventHandler handler = Track_Scale_NoDataPnts_Scroll;
 				TrackBar trackBar = _Track_Scale_NoDataPnts;
 				if (trackBar != null)
 				{
-					trackBar.Scroll -= value2;
+					trackBar.Scroll -= handler;
 				}
 				_Track_Scale_NoDataPnts = value;
 				trackBar = _Track_Scale_NoDataPnts;
 				if (trackBar != null)
 				{
-					trackBar.Scroll += value2;
+					trackBar.Scroll += handler;
 				}
 			}
 		}
@@ -4758,17 +4758,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = Timer1_Tick;
+				System.EventHandler handler = Timer1_Tick;
 				System.Windows.Forms.Timer timer = _Timer1;
 				if (timer != null)
 				{
-					timer.Tick -= value2;
+					timer.Tick -= handler;
 				}
 				_Timer1 = value;
 				timer = _Timer1;
 				if (timer != null)
 				{
-					timer.Tick += value2;
+					timer.Tick += handler;
 				}
 			}
 		}
@@ -4847,17 +4847,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = TB_AI_IC_SR_TextChanged;
+				System.EventHandler handler = TB_AI_IC_SR_TextChanged;
 				TextBox textBox = _TB_AI_IC_SVR;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_TB_AI_IC_SVR = value;
 				textBox = _TB_AI_IC_SVR;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -4871,17 +4871,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = TB_AI_IC_SR_TextChanged;
+				System.EventHandler handler = TB_AI_IC_SR_TextChanged;
 				TextBox textBox = _TB_AI_IC_SCR;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_TB_AI_IC_SCR = value;
 				textBox = _TB_AI_IC_SCR;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -5116,17 +5116,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = CtrlB_Cal_WriteCal_Click;
+				System.EventHandler handler = CtrlB_Cal_WriteCal_Click;
 				Button button = _CtrlB_Cal_WriteCal;
 				if (button != null)
 				{
-					button.Click -= value2;
+					button.Click -= handler;
 				}
 				_CtrlB_Cal_WriteCal = value;
 				button = _CtrlB_Cal_WriteCal;
 				if (button != null)
 				{
-					button.Click += value2;
+					button.Click += handler;
 				}
 			}
 		}
@@ -5140,17 +5140,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = CtrlB_Cal_ReadCal_Click;
+				System.EventHandler handler = CtrlB_Cal_ReadCal_Click;
 				Button button = _CtrlB_Cal_ReadCal;
 				if (button != null)
 				{
-					button.Click -= value2;
+					button.Click -= handler;
 				}
 				_CtrlB_Cal_ReadCal = value;
 				button = _CtrlB_Cal_ReadCal;
 				if (button != null)
 				{
-					button.Click += value2;
+					button.Click += handler;
 				}
 			}
 		}
@@ -5177,17 +5177,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = CtrlB_Cal_Ram2Rom_Click;
+				System.EventHandler handler = CtrlB_Cal_Ram2Rom_Click;
 				Button button = _CtrlB_Cal_Ram2Rom;
 				if (button != null)
 				{
-					button.Click -= value2;
+					button.Click -= handler;
 				}
 				_CtrlB_Cal_Ram2Rom = value;
 				button = _CtrlB_Cal_Ram2Rom;
 				if (button != null)
 				{
-					button.Click += value2;
+					button.Click += handler;
 				}
 			}
 		}
@@ -5201,17 +5201,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = CtrlB_Cal_Rom2Ram_Click;
+				System.EventHandler handler = CtrlB_Cal_Rom2Ram_Click;
 				Button button = _CtrlB_Cal_Rom2Ram;
 				if (button != null)
 				{
-					button.Click -= value2;
+					button.Click -= handler;
 				}
 				_CtrlB_Cal_Rom2Ram = value;
 				button = _CtrlB_Cal_Rom2Ram;
 				if (button != null)
 				{
-					button.Click += value2;
+					button.Click += handler;
 				}
 			}
 		}
@@ -5511,17 +5511,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = TB_Mod_Tcp_Static_GW_1_TextChanged;
+				System.EventHandler handler = TB_Mod_Tcp_Static_GW_1_TextChanged;
 				TextBox textBox = _TB_Mod_Tcp_Static_GW_1;
 				if (textBox != null)
 				{
-					textBox.TextChanged -= value2;
+					textBox.TextChanged -= handler;
 				}
 				_TB_Mod_Tcp_Static_GW_1 = value;
 				textBox = _TB_Mod_Tcp_Static_GW_1;
 				if (textBox != null)
 				{
-					textBox.TextChanged += value2;
+					textBox.TextChanged += handler;
 				}
 			}
 		}
@@ -5860,20 +5860,20 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = TabPageFW_Enter;
-				System.EventHandler value3 = TabPageFW_Leave;
+				System.EventHandler enterHandler = TabPageFW_Enter;
+				System.EventHandler leaveHandler = TabPageFW_Leave;
 				TabPage tabPage = _TabPageFW;
 				if (tabPage != null)
 				{
-					tabPage.Enter -= value2;
-					tabPage.Leave -= value3;
+					tabPage.Enter -= enterHandler;
+					tabPage.Leave -= leaveHandler;
 				}
 				_TabPageFW = value;
 				tabPage = _TabPageFW;
 				if (tabPage != null)
 				{
-					tabPage.Enter += value2;
-					tabPage.Leave += value3;
+					tabPage.Enter += enterHandler;
+					tabPage.Leave += leaveHandler;
 				}
 			}
 		}
@@ -5887,17 +5887,17 @@ namespace _022121_13_R01_04
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				System.EventHandler value2 = Timer2_Tick;
+				System.EventHandler handler = Timer2_Tick;
 				System.Windows.Forms.Timer timer = _Timer2;
 				if (timer != null)
 				{
-					timer.Tick -= value2;
+					timer.Tick -= handler;
 				}
 				_Timer2 = value;
 				timer = _Timer2;
 				if (timer != null)
 				{
-					timer.Tick += value2;
+					timer.Tick += handler;
 				}
 			}
 		}

@@ -355,7 +355,7 @@ Module Functions
         Dim Bytes_From_Apm() As Byte = Nothing
         Dim myOverlappedComplete As NativeOverlapped
         myOverlappedComplete = Nothing
-        Dim objein As IntPtr
+        Dim readEvent As IntPtr
         Dim BufferIn As IntPtr
         Dim overlappedComplete As IntPtr
         Dim BytesIn As Integer
@@ -382,7 +382,7 @@ Module Functions
                     outputReport.Write(Bytes_To_Apm, writeHandle)
 
 
-                    Functions.PrepareForOverlappedTransfer(myOverlappedComplete, objein)
+                    Functions.PrepareForOverlappedTransfer(myOverlappedComplete, readEvent)
 
                     'Test overlapped results
 
@@ -396,7 +396,7 @@ Module Functions
                     If (Not result) Then
                         '   The read operation failed. Find out why.    
 
-                        Select Case WaitForSingleObject(objein, 3000)
+                        Select Case WaitForSingleObject(readEvent, 3000)
                             Case WAIT_OBJECT_0
 
                                 '   ReadFile completed.
@@ -432,7 +432,7 @@ Module Functions
                     If overlappedComplete <> IntPtr.Zero Then Marshal.FreeHGlobal(overlappedComplete)
 
                     If BufferIn <> IntPtr.Zero Then Marshal.FreeHGlobal(BufferIn)
-                    If objein <> IntPtr.Zero Then CloseHandle(objein)
+                    If readEvent <> IntPtr.Zero Then CloseHandle(readEvent)
                 End If
             End If
         End If

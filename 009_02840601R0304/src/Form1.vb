@@ -399,12 +399,12 @@ Partial Public Class Form1
     End Sub
     Public Sub MyMarshalToForm(action As String, textToDisplay As String)
         Dim args(1) As Object
-        Dim at As New MarshalToForm(AddressOf AccessForm)
+        Dim marshalDelegate As New MarshalToForm(AddressOf AccessForm)
         args(0) = action
         args(1) = textToDisplay
         ' Invoke runs AccessForm on the thread that owns the form's handle and waits for it to
         ' finish. The argument order must match AccessForm's parameters.
-        Invoke(at, args)
+        Invoke(marshalDelegate, args)
     End Sub
 
     Public Sub UpdateWorkingUnits()

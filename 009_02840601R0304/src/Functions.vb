@@ -240,12 +240,12 @@ Partial Module Functions
                         ' The overlapped structure is copied to unmanaged memory so that ReadFile
                         ' and GetOverlappedResult both get the same fixed address. That block is
                         ' freed only after the wait ends.
-                        Dim pNO As IntPtr = Marshal.AllocHGlobal(Marshal.SizeOf(pNativeOverlapped))
-                        Marshal.StructureToPtr(pNativeOverlapped, pNO, False)
+                        Dim unmanagedOverlapped As IntPtr = Marshal.AllocHGlobal(Marshal.SizeOf(pNativeOverlapped))
+                        Marshal.StructureToPtr(pNativeOverlapped, unmanagedOverlapped, False)
                         ' ReadFile on the overlapped read handle can return False while the read
                         ' is still pending. The code then waits on the event for up to 3000 ms
                         ' rather than blocking with no limit.
-                        Dim result As Boolean = ReadFile(readHandle, pNativeOverlappedBuffer, UsbInputBytes.Length, NumberOfBytesRead, pNO)
+                        Dim result As Boolean = ReadFile(readHandle, pNativeOverlappedBuffer, UsbInputBytes.Length, NumberOfBytesRead, unmanagedOverlapped)
                         If Not result Then
                             ' Any result other than WAIT_OBJECT_0 cancels the read, closes all
                             ' three handles and marks the device as disconnected. Later calls then
@@ -254,10 +254,10 @@ Partial Module Functions
                             Select Case WaitForSingleObject(eventHandle, 3000)
                                 Case WAIT_OBJECT_0 'Got Data
                                     result = True
-                                    GetOverlappedResult(readHandle, pNO, NumberOfBytesRead, False)
+                                    GetOverlappedResult(readHandle, unmanagedOverlapped, NumberOfBytesRead, False)
                                 Case WAIT_TIMEOUT 'Request Timed Out do error handling here Probably means the device was unplugged
                                     CancelIo(readHandle)
-                                    GetOverlappedResult(readHandle, pNO, NumberOfBytesRead, True)
+                                    GetOverlappedResult(readHandle, unmanagedOverlapped, NumberOfBytesRead, True)
                                     If (Not hidHandle.IsInvalid) Then hidHandle.Close()
                                     If (Not readHandle.IsInvalid) Then readHandle.Close()
                                     If (Not writeHandle.IsInvalid) Then writeHandle.Close()
@@ -266,7 +266,7 @@ Partial Module Functions
                                     Form1.ToolStripStatusLabel2.Text = "Disconnected"
                                 Case Else
                                     CancelIo(readHandle)
-                                    GetOverlappedResult(readHandle, pNO, NumberOfBytesRead, True)
+                                    GetOverlappedResult(readHandle, unmanagedOverlapped, NumberOfBytesRead, True)
                                     If (Not hidHandle.IsInvalid) Then hidHandle.Close()
                                     If (Not readHandle.IsInvalid) Then readHandle.Close()
                                     If (Not writeHandle.IsInvalid) Then writeHandle.Close()
@@ -281,8 +281,8 @@ Partial Module Functions
                             ' input report length, not Nothing.
                             Marshal.Copy(pNativeOverlappedBuffer, UsbInputBytes, 0, NumberOfBytesRead)
                         End If
-                        If pNO <> IntPtr.Zero Then
-                            Marshal.FreeHGlobal(pNO)
+                        If unmanagedOverlapped <> IntPtr.Zero Then
+                            Marshal.FreeHGlobal(unmanagedOverlapped)
                         End If
                         If pNativeOverlappedBuffer <> IntPtr.Zero Then
                             Marshal.FreeHGlobal(pNativeOverlappedBuffer)

@@ -429,8 +429,8 @@ Partial Public Class Form1
         Dim args(1) As Object
         args(0) = action
         args(1) = textToDisplay
-        Dim ja As New MarshalToForm(AddressOf AccessForm)
-        Me.Invoke(ja, args)
+        Dim marshalDelegate As New MarshalToForm(AddressOf AccessForm)
+        Me.Invoke(marshalDelegate, args)
     End Sub
 
     ''' <summary>
