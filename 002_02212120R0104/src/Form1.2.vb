@@ -59,7 +59,7 @@ Partial Public Class Form1
         End If
         ' The setting is keyed by the executable's file name, so renaming the program loses the
         ' saved storage path.
-        DataStoragePath = GetSetting(Path.GetFileName([System].Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase), "DataStorage", "Path", Application.StartupPath.ToString)
+        DataStoragePath = GetSetting(Path.GetFileName([System].Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase), "DataStorage", "Path", Application.StartupPath)
         OpenFileDialog1.FileName() = ""
 
         ' Set before the defaults are pushed to the form, so handlers gated on
@@ -443,7 +443,6 @@ Partial Public Class Form1
         Dim Index As Integer
         Dim RamAddrMsbValue As Byte
         Dim RamAddrLsbValue As Byte
-        Dim DataBuffer(512) As Byte
         If Not ApmDeviceDetected Then
             MsgBox(BrandProdCodeName + " unit not connected, Configuration data not loaded", vbOKOnly, "Error")
             Exit Sub

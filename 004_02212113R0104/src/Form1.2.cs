@@ -523,7 +523,7 @@ namespace _022121_13_R01_04
                 // Download Cal Data To Local Cal Variables
 
                 // 00-01 Uscale = 512
-                SgnVal = (long)(DevCalImage[1] * 256 + DevCalImage[0]);
+                SgnVal = DevCalImage[1] * 256 + DevCalImage[0];
                 TB_Cal_AC_Ugain.Text = Strings.Format(SgnVal, "###0");
 
                 // 06-07 Uoffset = 0
@@ -535,7 +535,7 @@ namespace _022121_13_R01_04
                 TB_Cal_AC_Uoffset.Text = Strings.Format(SgnVal, "###0");
 
                 // 02-03 IscaleL = 1024
-                SgnVal = (long)(DevCalImage[3] * 256 + DevCalImage[2]);
+                SgnVal = DevCalImage[3] * 256 + DevCalImage[2];
                 TB_Cal_AC_IgainL.Text = Strings.Format(SgnVal, "###0");
 
                 // 08-09 IoffsetL = 0
@@ -545,7 +545,7 @@ namespace _022121_13_R01_04
                 TB_Cal_AC_IoffsetL.Text = Strings.Format(SgnVal, "###0");
 
                 // 04-05 IscaleN = 1024
-                SgnVal = (long)(DevCalImage[5] * 256 + DevCalImage[4]);
+                SgnVal = DevCalImage[5] * 256 + DevCalImage[4];
                 TB_Cal_AC_IgainN.Text = Strings.Format(SgnVal, "###0");
 
                 // 10-11 IoffsetN = 0
@@ -594,7 +594,7 @@ namespace _022121_13_R01_04
                 TB_Cal_AC_SscaleN.Text = Conversions.ToString(Functions.Convert_Array_To_Double(104, true));
 
                 // Measurement Mode
-                SgnVal = (long)(DevCalImage[21] * 256 + DevCalImage[20]);
+                SgnVal = DevCalImage[21] * 256 + DevCalImage[20];
                 // The mode is shown as 4 hex digits with leading zeros, for example 26 gives
                 // "001A".
                 TB_Cal_AC_MMode.Text = Strings.Right("0000" + Conversion.Hex(SgnVal), 4);

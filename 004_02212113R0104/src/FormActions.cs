@@ -16,102 +16,102 @@ namespace _022121_13_R01_04
         {
             switch (Index)
             {
-                case (byte)0:
+                case 0:
                     {
                         return My.MyProject.Forms.Form1.Lin_Lab_0;
                     }
 
-                case (byte)1:
+                case 1:
                     {
                         return My.MyProject.Forms.Form1.Lin_Lab_1;
                     }
 
-                case (byte)2:
+                case 2:
                     {
                         return My.MyProject.Forms.Form1.Lin_Lab_2;
                     }
 
-                case (byte)3:
+                case 3:
                     {
                         return My.MyProject.Forms.Form1.Lin_Lab_3;
                     }
 
-                case (byte)4:
+                case 4:
                     {
                         return My.MyProject.Forms.Form1.Lin_Lab_4;
                     }
 
-                case (byte)5:
+                case 5:
                     {
                         return My.MyProject.Forms.Form1.Lin_Lab_5;
                     }
 
-                case (byte)6:
+                case 6:
                     {
                         return My.MyProject.Forms.Form1.Lin_Lab_6;
                     }
 
-                case (byte)7:
+                case 7:
                     {
                         return My.MyProject.Forms.Form1.Lin_Lab_7;
                     }
 
-                case (byte)8:
+                case 8:
                     {
                         return My.MyProject.Forms.Form1.Lin_Lab_8;
                     }
 
-                case (byte)9:
+                case 9:
                     {
                         return My.MyProject.Forms.Form1.Lin_Lab_9;
                     }
 
-                case (byte)10:
+                case 10:
                     {
                         return My.MyProject.Forms.Form1.Lin_Lab_10;
                     }
 
-                case (byte)11:
+                case 11:
                     {
                         return My.MyProject.Forms.Form1.Lin_Lab_11;
                     }
 
-                case (byte)12:
+                case 12:
                     {
                         return My.MyProject.Forms.Form1.Lin_Lab_12;
                     }
 
-                case (byte)13:
+                case 13:
                     {
                         return My.MyProject.Forms.Form1.Lin_Lab_13;
                     }
 
-                case (byte)14:
+                case 14:
                     {
                         return My.MyProject.Forms.Form1.Lin_Lab_14;
                     }
 
-                case (byte)15:
+                case 15:
                     {
                         return My.MyProject.Forms.Form1.Lin_Lab_15;
                     }
 
-                case (byte)16:
+                case 16:
                     {
                         return My.MyProject.Forms.Form1.Lin_Lab_16;
                     }
 
-                case (byte)17:
+                case 17:
                     {
                         return My.MyProject.Forms.Form1.Lin_Lab_17;
                     }
 
-                case (byte)18:
+                case 18:
                     {
                         return My.MyProject.Forms.Form1.Lin_Lab_18;
                     }
 
-                case (byte)19:
+                case 19:
                     {
                         return My.MyProject.Forms.Form1.Lin_Lab_19;
                     }
@@ -131,102 +131,102 @@ namespace _022121_13_R01_04
         {
             switch (Index)
             {
-                case (byte)0:
+                case 0:
                     {
                         return My.MyProject.Forms.Form1.Lin_In_0;
                     }
 
-                case (byte)1:
+                case 1:
                     {
                         return My.MyProject.Forms.Form1.Lin_In_1;
                     }
 
-                case (byte)2:
+                case 2:
                     {
                         return My.MyProject.Forms.Form1.Lin_In_2;
                     }
 
-                case (byte)3:
+                case 3:
                     {
                         return My.MyProject.Forms.Form1.Lin_In_3;
                     }
 
-                case (byte)4:
+                case 4:
                     {
                         return My.MyProject.Forms.Form1.Lin_In_4;
                     }
 
-                case (byte)5:
+                case 5:
                     {
                         return My.MyProject.Forms.Form1.Lin_In_5;
                     }
 
-                case (byte)6:
+                case 6:
                     {
                         return My.MyProject.Forms.Form1.Lin_In_6;
                     }
 
-                case (byte)7:
+                case 7:
                     {
                         return My.MyProject.Forms.Form1.Lin_In_7;
                     }
 
-                case (byte)8:
+                case 8:
                     {
                         return My.MyProject.Forms.Form1.Lin_In_8;
                     }
 
-                case (byte)9:
+                case 9:
                     {
                         return My.MyProject.Forms.Form1.Lin_In_9;
                     }
 
-                case (byte)10:
+                case 10:
                     {
                         return My.MyProject.Forms.Form1.Lin_In_10;
                     }
 
-                case (byte)11:
+                case 11:
                     {
                         return My.MyProject.Forms.Form1.Lin_In_11;
                     }
 
-                case (byte)12:
+                case 12:
                     {
                         return My.MyProject.Forms.Form1.Lin_In_12;
                     }
 
-                case (byte)13:
+                case 13:
                     {
                         return My.MyProject.Forms.Form1.Lin_In_13;
                     }
 
-                case (byte)14:
+                case 14:
                     {
                         return My.MyProject.Forms.Form1.Lin_In_14;
                     }
 
-                case (byte)15:
+                case 15:
                     {
                         return My.MyProject.Forms.Form1.Lin_In_15;
                     }
 
-                case (byte)16:
+                case 16:
                     {
                         return My.MyProject.Forms.Form1.Lin_In_16;
                     }
 
-                case (byte)17:
+                case 17:
                     {
                         return My.MyProject.Forms.Form1.Lin_In_17;
                     }
 
-                case (byte)18:
+                case 18:
                     {
                         return My.MyProject.Forms.Form1.Lin_In_18;
                     }
 
-                case (byte)19:
+                case 19:
                     {
                         return My.MyProject.Forms.Form1.Lin_In_19;
                     }
@@ -245,102 +245,102 @@ namespace _022121_13_R01_04
         {
             switch (Index)
             {
-                case (byte)0:
+                case 0:
                     {
                         return My.MyProject.Forms.Form1.Lin_Out_0;
                     }
 
-                case (byte)1:
+                case 1:
                     {
                         return My.MyProject.Forms.Form1.Lin_Out_1;
                     }
 
-                case (byte)2:
+                case 2:
                     {
                         return My.MyProject.Forms.Form1.Lin_Out_2;
                     }
 
-                case (byte)3:
+                case 3:
                     {
                         return My.MyProject.Forms.Form1.Lin_Out_3;
                     }
 
-                case (byte)4:
+                case 4:
                     {
                         return My.MyProject.Forms.Form1.Lin_Out_4;
                     }
 
-                case (byte)5:
+                case 5:
                     {
                         return My.MyProject.Forms.Form1.Lin_Out_5;
                     }
 
-                case (byte)6:
+                case 6:
                     {
                         return My.MyProject.Forms.Form1.Lin_Out_6;
                     }
 
-                case (byte)7:
+                case 7:
                     {
                         return My.MyProject.Forms.Form1.Lin_Out_7;
                     }
 
-                case (byte)8:
+                case 8:
                     {
                         return My.MyProject.Forms.Form1.Lin_Out_8;
                     }
 
-                case (byte)9:
+                case 9:
                     {
                         return My.MyProject.Forms.Form1.Lin_Out_9;
                     }
 
-                case (byte)10:
+                case 10:
                     {
                         return My.MyProject.Forms.Form1.Lin_Out_10;
                     }
 
-                case (byte)11:
+                case 11:
                     {
                         return My.MyProject.Forms.Form1.Lin_Out_11;
                     }
 
-                case (byte)12:
+                case 12:
                     {
                         return My.MyProject.Forms.Form1.Lin_Out_12;
                     }
 
-                case (byte)13:
+                case 13:
                     {
                         return My.MyProject.Forms.Form1.Lin_Out_13;
                     }
 
-                case (byte)14:
+                case 14:
                     {
                         return My.MyProject.Forms.Form1.Lin_Out_14;
                     }
 
-                case (byte)15:
+                case 15:
                     {
                         return My.MyProject.Forms.Form1.Lin_Out_15;
                     }
 
-                case (byte)16:
+                case 16:
                     {
                         return My.MyProject.Forms.Form1.Lin_Out_16;
                     }
 
-                case (byte)17:
+                case 17:
                     {
                         return My.MyProject.Forms.Form1.Lin_Out_17;
                     }
 
-                case (byte)18:
+                case 18:
                     {
                         return My.MyProject.Forms.Form1.Lin_Out_18;
                     }
 
-                case (byte)19:
+                case 19:
                     {
                         return My.MyProject.Forms.Form1.Lin_Out_19;
                     }

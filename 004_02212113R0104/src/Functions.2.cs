@@ -777,19 +777,19 @@ namespace _022121_13_R01_04
 				{
 					// The 20 linearisation input points go to offsets 164..240, four bytes apart.
 					// All 20 are always written, whatever the data-point count stored in byte 60.
-					Functions.Convert_Double_To_Array(Functions.CDbl_Chk(Conversions.ToString(NewLateBinding.LateGet(FormActions.Get_Lin_In_Ref((byte)index), null, "Text", new object[0], null, null, null))), 164 + 4 * (int)index, false);
-					index = (short)unchecked((int)index + 1);
+					Functions.Convert_Double_To_Array(Functions.CDbl_Chk(Conversions.ToString(NewLateBinding.LateGet(FormActions.Get_Lin_In_Ref((byte)index), null, "Text", new object[0], null, null, null))), 164 + 4 * index, false);
+					index = (short)unchecked(index + 1);
 				}
-				while ((int)index <= 19);
+				while (index <= 19);
 				index = 0;
 				do
 				{
 					// The 20 output points go to offsets 244..320, paired by index with the input
 					// points above.
-					Functions.Convert_Double_To_Array(Functions.CDbl_Chk(Conversions.ToString(NewLateBinding.LateGet(FormActions.Get_Lin_Out_Ref((byte)index), null, "Text", new object[0], null, null, null))), 244 + 4 * (int)index, false);
-					index = (short)unchecked((int)index + 1);
+					Functions.Convert_Double_To_Array(Functions.CDbl_Chk(Conversions.ToString(NewLateBinding.LateGet(FormActions.Get_Lin_Out_Ref((byte)index), null, "Text", new object[0], null, null, null))), 244 + 4 * index, false);
+					index = (short)unchecked(index + 1);
 				}
-				while ((int)index <= 19);
+				while (index <= 19);
 				// Segment 0 has no previous point, so its slope is fixed at 1 and its intercept at
 				// 0, which passes the value through unchanged.
 				Functions.Convert_Double_To_Array(1.0, 324, false);
@@ -800,25 +800,25 @@ namespace _022121_13_R01_04
 					// Segment i runs from point i-1 to point i. Its slope is stored at 324 + 4i
 					// and its intercept at 404 + 4i. For example, inputs 0 and 10 with outputs 0
 					// and 50 give slope 5 and intercept 0.
-					double coefficient = Functions.CDbl_Chk(Conversions.ToString(NewLateBinding.LateGet(FormActions.Get_Lin_In_Ref((byte)index), null, "Text", new object[0], null, null, null))) - Functions.CDbl_Chk(Conversions.ToString(NewLateBinding.LateGet(FormActions.Get_Lin_In_Ref((byte)((int)index - 1)), null, "Text", new object[0], null, null, null)));
+					double coefficient = Functions.CDbl_Chk(Conversions.ToString(NewLateBinding.LateGet(FormActions.Get_Lin_In_Ref((byte)index), null, "Text", new object[0], null, null, null))) - Functions.CDbl_Chk(Conversions.ToString(NewLateBinding.LateGet(FormActions.Get_Lin_In_Ref((byte)(index - 1)), null, "Text", new object[0], null, null, null)));
 					// Two equal adjacent inputs would divide by zero. Instead the slope becomes 0,
 					// so the segment gives a constant output equal to the previous output point.
 					if (coefficient != 0.0)
 					{
-						coefficient = (Functions.CDbl_Chk(Conversions.ToString(NewLateBinding.LateGet(FormActions.Get_Lin_Out_Ref((byte)index), null, "Text", new object[0], null, null, null))) - Functions.CDbl_Chk(Conversions.ToString(NewLateBinding.LateGet(FormActions.Get_Lin_Out_Ref((byte)((int)index - 1)), null, "Text", new object[0], null, null, null)))) / (Functions.CDbl_Chk(Conversions.ToString(NewLateBinding.LateGet(FormActions.Get_Lin_In_Ref((byte)index), null, "Text", new object[0], null, null, null))) - Functions.CDbl_Chk(Conversions.ToString(NewLateBinding.LateGet(FormActions.Get_Lin_In_Ref((byte)((int)index - 1)), null, "Text", new object[0], null, null, null))));
+						coefficient = (Functions.CDbl_Chk(Conversions.ToString(NewLateBinding.LateGet(FormActions.Get_Lin_Out_Ref((byte)index), null, "Text", new object[0], null, null, null))) - Functions.CDbl_Chk(Conversions.ToString(NewLateBinding.LateGet(FormActions.Get_Lin_Out_Ref((byte)(index - 1)), null, "Text", new object[0], null, null, null)))) / (Functions.CDbl_Chk(Conversions.ToString(NewLateBinding.LateGet(FormActions.Get_Lin_In_Ref((byte)index), null, "Text", new object[0], null, null, null))) - Functions.CDbl_Chk(Conversions.ToString(NewLateBinding.LateGet(FormActions.Get_Lin_In_Ref((byte)(index - 1)), null, "Text", new object[0], null, null, null))));
 					}
 					else
 					{
 						coefficient = 0.0;
 					}
-					Functions.Convert_Double_To_Array(coefficient, 324 + 4 * (int)index, false);
+					Functions.Convert_Double_To_Array(coefficient, 324 + 4 * index, false);
 					// The intercept is taken at the segment's start point: out(i-1) - slope ×
 					// in(i-1). On a zero-width segment this is just out(i-1).
-					coefficient = Functions.CDbl_Chk(Conversions.ToString(NewLateBinding.LateGet(FormActions.Get_Lin_Out_Ref((byte)((int)index - 1)), null, "Text", new object[0], null, null, null))) - coefficient * Functions.CDbl_Chk(Conversions.ToString(NewLateBinding.LateGet(FormActions.Get_Lin_In_Ref((byte)((int)index - 1)), null, "Text", new object[0], null, null, null)));
-					Functions.Convert_Double_To_Array(coefficient, 404 + 4 * (int)index, false);
-					index = (short)unchecked((int)index + 1);
+					coefficient = Functions.CDbl_Chk(Conversions.ToString(NewLateBinding.LateGet(FormActions.Get_Lin_Out_Ref((byte)(index - 1)), null, "Text", new object[0], null, null, null))) - coefficient * Functions.CDbl_Chk(Conversions.ToString(NewLateBinding.LateGet(FormActions.Get_Lin_In_Ref((byte)(index - 1)), null, "Text", new object[0], null, null, null)));
+					Functions.Convert_Double_To_Array(coefficient, 404 + 4 * index, false);
+					index = (short)unchecked(index + 1);
 				}
-				while ((int)index <= 19);
+				while (index <= 19);
 				// The device stores the data-point count minus one. A track bar value of 0 would
 				// make this negative, and the checked cast would throw.
 				Form1.DevMemImgWorking[60] = checked((byte)(MyProject.Forms.Form1.Track_Scale_NoDataPnts.Value - 1));
@@ -860,30 +860,30 @@ namespace _022121_13_R01_04
 				index = 0;
 				do
 				{
-					Form1.DevMemImgWorking[576 + (int)index] = (byte)Strings.Asc(Strings.Mid(paddedText, (int)index + 1, 1));
-					index = (short)unchecked((int)index + 1);
+					Form1.DevMemImgWorking[576 + index] = (byte)Strings.Asc(Strings.Mid(paddedText, index + 1, 1));
+					index = (short)unchecked(index + 1);
 				}
-				while ((int)index <= 15);
+				while (index <= 15);
 				// Same fixed 16-character padding as the host name. It fills bytes 592..607.
 				paddedText = Strings.Mid(MyProject.Forms.Form1.TB_Mod_Tcp_Static_IF.Text + Strings.Space(16), 1, 16);
 				index = 0;
 				do
 				{
-					Form1.DevMemImgWorking[592 + (int)index] = (byte)Strings.Asc(Strings.Mid(paddedText, (int)index + 1, 1));
-					index = (short)unchecked((int)index + 1);
+					Form1.DevMemImgWorking[592 + index] = (byte)Strings.Asc(Strings.Mid(paddedText, index + 1, 1));
+					index = (short)unchecked(index + 1);
 				}
-				while ((int)index <= 15);
+				while (index <= 15);
 				// Val parses the number and Hex turns it into a rounded hexadecimal string. The
 				// last four digits are then split into bytes, low at 500 and high at 501. For
 				// example, 247 gives "00F7", so byte 500 is 0xF7 and byte 501 is 0. Values above
 				// 65535 lose their higher digits.
-				paddedText = Strings.Right("0000" + Conversion.Hex((object)Conversion.Val(MyProject.Forms.Form1.TB_Mod_Tcp_Static_MB_Adr.Text)), 4);
+				paddedText = Strings.Right("0000" + Conversion.Hex(Conversion.Val(MyProject.Forms.Form1.TB_Mod_Tcp_Static_MB_Adr.Text)), 4);
 				// The "&H" prefix makes Val read the two digits as hexadecimal.
 				Form1.DevMemImgWorking[500] = checked((byte)Math.Round(Conversion.Val("&H" + Strings.Mid(paddedText, 3, 2))));
 				Form1.DevMemImgWorking[501] = checked((byte)Math.Round(Conversion.Val("&H" + Strings.Mid(paddedText, 1, 2))));
 				// The timeout uses the same 16-bit little-endian split, low byte at 502 and high
 				// byte at 503.
-				paddedText = Strings.Right("0000" + Conversion.Hex((object)Conversion.Val(MyProject.Forms.Form1.TB_Mod_Tcp_Static_MB_Timeout.Text)), 4);
+				paddedText = Strings.Right("0000" + Conversion.Hex(Conversion.Val(MyProject.Forms.Form1.TB_Mod_Tcp_Static_MB_Timeout.Text)), 4);
 				Form1.DevMemImgWorking[502] = checked((byte)Math.Round(Conversion.Val("&H" + Strings.Mid(paddedText, 3, 2))));
 				Form1.DevMemImgWorking[503] = checked((byte)Math.Round(Conversion.Val("&H" + Strings.Mid(paddedText, 1, 2))));
 				// The slave ID has the same 0..255 limit as the address octets above.

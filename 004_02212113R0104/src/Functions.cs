@@ -58,7 +58,7 @@ public static void TransferDevMemImgWorkingToForm()
 		Form1.DevMemImgWorking[13] = 100;
 	}
 
-	My.MyProject.Forms.Form1.Track_Disp_LED_Intensity.Value = (int)Form1.DevMemImgWorking[13];
+	My.MyProject.Forms.Form1.Track_Disp_LED_Intensity.Value = Form1.DevMemImgWorking[13];
 	My.MyProject.Forms.Form1.Lab_Disp_LED_Intensity.Text = Strings.Format(Form1.DevMemImgWorking[13], "") + "%";
 	// Each of the four bytes becomes one character via Chr, so the message is always exactly four
 	// characters, padding included.
@@ -431,7 +431,7 @@ public static void TransferDevMemImgWorkingToForm()
 		Form1.DevMemImgWorking[69] = 100;
 	}
 
-	My.MyProject.Forms.Form1.Track_Alm_1_A_LED_Intensity.Value = (int)Form1.DevMemImgWorking[69];
+	My.MyProject.Forms.Form1.Track_Alm_1_A_LED_Intensity.Value = Form1.DevMemImgWorking[69];
 	My.MyProject.Forms.Form1.Lab_Alm_1_A_LED_Intensity.Text = Strings.Format(Form1.DevMemImgWorking[69], "") + "%";
 	My.MyProject.Forms.Form1.TB_Alm_1_T_V_H_Above.Text = Conversions.ToString(Convert_Array_To_Double(78, false));
 	My.MyProject.Forms.Form1.TB_Alm_1_T_V_H_Below.Text = Conversions.ToString(Convert_Array_To_Double(82, false));
@@ -587,7 +587,7 @@ public static void TransferDevMemImgWorkingToForm()
 		Form1.DevMemImgWorking[117] = 100;
 	}
 
-	My.MyProject.Forms.Form1.Track_Alm_2_A_LED_Intensity.Value = (int)Form1.DevMemImgWorking[117];
+	My.MyProject.Forms.Form1.Track_Alm_2_A_LED_Intensity.Value = Form1.DevMemImgWorking[117];
 	My.MyProject.Forms.Form1.Lab_Alm_2_A_LED_Intensity.Text = Strings.Format(Form1.DevMemImgWorking[117], "") + "%";
 	My.MyProject.Forms.Form1.TB_Alm_2_T_V_H_Above.Text = Conversions.ToString(Convert_Array_To_Double(126, false));
 	My.MyProject.Forms.Form1.TB_Alm_2_T_V_H_Below.Text = Conversions.ToString(Convert_Array_To_Double(130, false));
@@ -688,7 +688,7 @@ public static void TransferDevMemImgWorkingToForm()
 	}
 	else
 	{
-		My.MyProject.Forms.Form1.Track_Resp_Peak.Value = (int)Form1.DevMemImgWorking[47];
+		My.MyProject.Forms.Form1.Track_Resp_Peak.Value = Form1.DevMemImgWorking[47];
 	}
 
 	// Runs only after the alarm 2 and peak track bars hold their new values.

@@ -182,7 +182,7 @@ Partial Public Class Form1
         TransferFormToDevMemImgWorkingAlarm(AlarmNumber)
 
         'Change alarm number
-        AlarmNumber = CInt(Val(TC_Alm.SelectedIndex))
+        AlarmNumber = TC_Alm.SelectedIndex
 
         'Transfer Device Memory Image Working Array to Form for Alarm selected
         TransferDevMemImgWorkingToFormAlarm(AlarmNumber)

@@ -122,8 +122,6 @@ Partial Public Class Form1
 
                 ToolStripStatusLabel3.Text = "LogFile:" & CB_ModbusReg_Log.Tag
 
-                Dim Dir As String = CB_ModbusReg_Log.Tag
-
                 ' This writer does not append, so it starts the file with the header row only.
                 Using sw As StreamWriter = New StreamWriter(CB_ModbusReg_Log.Tag.ToString)
                     ' Write into the file.
@@ -608,7 +606,7 @@ Partial Public Class Form1
 
             VarUS_Chk = MsgBox("Confirm Overwrite configuration data in the " & BrandProdCodeName, MsgBoxStyle.OkCancel, "Confirm")
             ' Cancel returns False before anything is sent to the unit.
-            If VarUS_Chk = CType(MsgBoxResult.Cancel, UInt16) Then
+            If VarUS_Chk = MsgBoxResult.Cancel Then
                 Func_WriteAPM = False
             Else
 

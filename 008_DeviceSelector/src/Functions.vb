@@ -770,7 +770,7 @@ Module Functions
 
                                             If deviceNotificationHandle <> IntPtr.Zero Then StopReceivingDeviceNotifications(deviceNotificationHandle)
                                             IsDevice2Detected =
-                                               RegisterForDeviceNotifications(DevName, CType(FrmMy.Handle, IntPtr), hidGuid, deviceNotificationHandle)
+                                               RegisterForDeviceNotifications(DevName, FrmMy.Handle, hidGuid, deviceNotificationHandle)
 
 
                                             Capabilities = GetDeviceCapabilities(hidHandle)
@@ -851,7 +851,7 @@ Module Functions
 
                                             If deviceNotificationHandle <> IntPtr.Zero Then StopReceivingDeviceNotifications(deviceNotificationHandle)
                                             IsDevice2Detected =
-                                                  RegisterForDeviceNotifications(DevName, CType(FrmMy.Handle, IntPtr), hidGuid, deviceNotificationHandle)
+                                                  RegisterForDeviceNotifications(DevName, FrmMy.Handle, hidGuid, deviceNotificationHandle)
 
                                             Capabilities = GetDeviceCapabilities(hidHandle)
 

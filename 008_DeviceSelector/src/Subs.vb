@@ -66,7 +66,7 @@ Module Subs
             Using myStream As New System.IO.StreamReader(Form1.MyApplicationPath & "\Updates\DevSel.dat")
 
                 LocationFW = myStream.ReadLine()
-                If IsNewerVersion(LocationFW, System.Windows.Forms.Application.ProductVersion.ToString) Then
+                If IsNewerVersion(LocationFW, System.Windows.Forms.Application.ProductVersion) Then
                     AutoUpdate.ListBox2.Items.Add(Form1.BrandProdFamilyName & " Configurator")
                 End If
 

@@ -51,7 +51,7 @@ Partial Public Class Form1
             L_Mod_Rtu_RC.Visible = False
             GB_Mod_Rtu_RC.Visible = False
         End If
-        DataStoragePath = GetSetting(Path.GetFileName(Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase), "DataStorage", "Path", Application.StartupPath.ToString)
+        DataStoragePath = GetSetting(Path.GetFileName(Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase), "DataStorage", "Path", Application.StartupPath)
         OpenFileDialog1.FileName = ""
         FormConstructionFinished = True
         ' Working is filled and copied to Stored before the form is populated, so the screen

@@ -39,7 +39,7 @@ Partial Module Functions
         Finally
             ' This runs even if a write throws, so the file is released. Disposing after Close has
             ' no further effect.
-            If Not StrmFileSave Is Nothing Then DirectCast(StrmFileSave, IDisposable).Dispose()
+            If Not StrmFileSave Is Nothing Then StrmFileSave.Dispose()
         End Try
     End Sub
     Public Sub GoLoadConfigurationData(FilePath, FileName)

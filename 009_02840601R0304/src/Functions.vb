@@ -186,7 +186,6 @@ Partial Module Functions
         Dim pNativeOverlappedBuffer As IntPtr
         Dim NumberOfBytesRead As Integer
         Dim FlshDatFrStrt As Byte
-        Dim FlshDatFrStop As Byte
         Dim UsbOutputBytes() As Byte
         Dim UsbInputBytes() As Byte
         UsbInputBytes = Nothing

@@ -45,7 +45,7 @@ Partial Public Class Form1
             ApmDevicePathName = Command()
         End If
 
-        DataStoragePath = GetSetting(System.IO.Path.GetFileName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase), "DataStorage", "Path", System.Windows.Forms.Application.StartupPath.ToString)
+        DataStoragePath = GetSetting(System.IO.Path.GetFileName(System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase), "DataStorage", "Path", System.Windows.Forms.Application.StartupPath)
         OpenFileDialog1.FileName = ""
 
         ' Defaults are loaded and shown before any device read, so the form holds values even when

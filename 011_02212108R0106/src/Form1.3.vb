@@ -208,7 +208,7 @@ Partial Public Class Form1
 
     Private Sub SaveToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem1.Click
         Dim x, pg, pgLoc As UInteger
-        Dim buf(64), buf2(512) As Byte
+        Dim buf(64) As Byte
 
         'Am I connected?
         If Not ApmDeviceDetected Then

@@ -71,7 +71,7 @@ Partial Public Class Form1
             ' The whole command line is taken as the device path.
             ApmDevicePathName = Command()
         End If
-        DataStoragePath = GetSetting(Path.GetFileName(Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase), "DataStorage", "Path", Application.StartupPath.ToString)
+        DataStoragePath = GetSetting(Path.GetFileName(Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase), "DataStorage", "Path", Application.StartupPath)
         OpenFileDialog1.FileName = ""                                       ' pre-set all need be non zero length
         ' This must be set before GoLoadDefaults. Handlers that test this flag (such as
         ' RadioButton15) then run while the defaults are pushed onto the form.
@@ -488,7 +488,6 @@ Partial Public Class Form1
         Dim g As Integer        'in a device data linked list element (normal)    
         Dim Rx_Ary() As Byte
         Dim Tx_Ary(64) As Byte
-        Dim DevMemImg(512) As Byte
         If Not ApmDeviceDetected Then
             MsgBox(BrandProdCodeName & " unit not connected, Configuration data not loaded", MsgBoxStyle.OkOnly, "Error")
             Exit Sub

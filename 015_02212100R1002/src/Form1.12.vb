@@ -7,7 +7,7 @@ Partial Public Class Form1
         Dim DataPnts As Short
         Dim x As Short
 
-        DataPnts = CInt(Track_Scale_NoDataPnts.Value)
+        DataPnts = Track_Scale_NoDataPnts.Value
 
         ' Rows 0 and 1 are never hidden, so a curve always has at least two points. Row x shows
         ' only when x < DataPnts; for example, 5 points shows rows 0 to 4 of the 20.
@@ -28,7 +28,7 @@ Partial Public Class Form1
     Sub ValidateAndShowLinear()
         Dim DataPnts As Short
 
-        DataPnts = CInt(Track_Scale_NoDataPnts.Value)
+        DataPnts = Track_Scale_NoDataPnts.Value
 
         ' validate data
         ' check points increase

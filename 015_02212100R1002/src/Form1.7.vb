@@ -85,7 +85,7 @@ Partial Public Class Form1
         '******************************************************************
         '* Find Where last Data Set was stored                            *
         '******************************************************************
-        DataStoragePath = GetSetting(System.IO.Path.GetFileName(System.Reflection.Assembly.GetExecutingAssembly().GetName.CodeBase), "DataStorage", "Path", Application.StartupPath.ToString)
+        DataStoragePath = GetSetting(System.IO.Path.GetFileName(System.Reflection.Assembly.GetExecutingAssembly().GetName.CodeBase), "DataStorage", "Path", Application.StartupPath)
         OpenFileDialog1.FileName = ""
         '******************************************************************
         '*    set Flags for Ready to Close                                *

@@ -1017,11 +1017,11 @@ Partial Module Functions
                 ' Get a handle to a device information set which contains requested device information elements for your device.
                 ' GUID sets which devices to include.
 
-                deviceInfoSet = SetupDiGetClassDevs(hidGuid, CType(0, IntPtr), CType(0, IntPtr), CType(DIGCF_PRESENT Or DIGCF_DEVICEINTERFACE, Integer))
+                deviceInfoSet = SetupDiGetClassDevs(hidGuid, IntPtr.Zero, IntPtr.Zero, DIGCF_PRESENT Or DIGCF_DEVICEINTERFACE)
 
                 Dim memberIndex As Integer = 0
                 Dim deviceInterfaceData As New SP_DEVICE_INTERFACE_DATA
-                deviceInterfaceData.cbSize = CType(Marshal.SizeOf(deviceInterfaceData), Integer)
+                deviceInterfaceData.cbSize = Marshal.SizeOf(deviceInterfaceData)
 
                 Do
                     Dim result As Boolean = SetupDiEnumDeviceInterfaces(deviceInfoSet, IntPtr.Zero, hidGuid, memberIndex, deviceInterfaceData)
@@ -1120,7 +1120,7 @@ Partial Module Functions
             ' SP_DEVICE_INTERFACE_DATA structures for all the devices in the device information set.
 
             Dim deviceInterfaceData As New SP_DEVICE_INTERFACE_DATA
-            deviceInterfaceData.cbSize = CType(Marshal.SizeOf(deviceInterfaceData), Integer)
+            deviceInterfaceData.cbSize = Marshal.SizeOf(deviceInterfaceData)
 
             Do
 

@@ -1923,11 +1923,11 @@ Module Functions
 
         wrkValue = Value
         B1 = CByte(wrkValue And CType(255, UInt32))
-        wrkValue = CUInt(wrkValue \ CType(256, UInt32))
+        wrkValue = wrkValue \ 256UI
         B2 = CByte(wrkValue And CType(255, UInt32))
-        wrkValue = CUInt(wrkValue \ CType(256, UInt32))
+        wrkValue = wrkValue \ 256UI
         B3 = CByte(wrkValue And CType(255, UInt32))
-        wrkValue = CUInt(wrkValue \ CType(256, UInt32))
+        wrkValue = wrkValue \ 256UI
         B4 = CByte(wrkValue And CType(255, UInt32))
 
         Array(Location + 3) = B4
