@@ -631,14 +631,14 @@ Partial Public Class Form1
 
                     ' The reply to each block is not read; only the final exchange decides
                     ' success.
-                    UsbDataIO(21, 35, VarB_Buff)
+                    UsbDataIO(relrpt.SetCnfg, pkttyp.SetData, VarB_Buff)
 
                 Next
 
-                VarB_Buff = UsbDataIO(23, 0, VarB_Buff)
+                VarB_Buff = UsbDataIO(reldat.ActivateConfig, 0, VarB_Buff)
 
                 ' Success depends only on the second byte of the reply equalling 23.
-                If VarB_Buff Is Nothing OrElse VarB_Buff(1) <> 23 Then
+                If VarB_Buff Is Nothing OrElse VarB_Buff(1) <> reldat.ActivateConfig Then
 
                     MsgBox("Send " & BrandProdCodeName & " Configuration Failed", , "Error")
 

@@ -545,17 +545,17 @@ Partial Module Functions
                     'WAIT_OBJECT_O, WAIT_ABANDONED, WAIT_TIMEOUT, or WAIT_FAILED.
 
                     Select Case result
-                        ' 0 is WAIT_OBJECT_0, meaning the event is already signalled, so
-                        ' GetOverlappedResult is called without waiting.
-                        Case 0
+                        ' The event is already signalled, so GetOverlappedResult is called
+                        ' without waiting.
+                        Case WAIT_OBJECT_0
                             'An input report was received.
                             success = True
                             'Read new data into inputReportBuffer
                             GetOverlappedResult(readHandle, unmanagedHidOverlapped, numberOfBytesRead, False)
 
-                        ' 258 is WAIT_TIMEOUT. All three handles are closed, so they must be
-                        ' reopened before the next transfer.
-                        Case 258
+                        ' All three handles are closed, so they must be reopened before the next
+                        ' transfer.
+                        Case WAIT_TIMEOUT
                             'A timeout occurred.
                             CancelTransfer(hidHandle, readHandle, writeHandle, eventObject)
                             success = False

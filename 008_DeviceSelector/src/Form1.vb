@@ -89,7 +89,7 @@ Public Class Form1
                 DisplayException(Me.Name, ex)
             End Try
 
-            Shell(MyApplicationPath & "\DeviceSelector.exe", 1, False)
+            Shell(MyApplicationPath & "\DeviceSelector.exe", AppWinStyle.NormalFocus, False)
             End
         Else
             KillDeviceSelectorNew()
@@ -199,7 +199,7 @@ Public Class Form1
             Dim ComCount As Int16 = 5
             Do While ComCount <> 0
                 ComCount = ComCount - 1
-                hidHandle = CreateFile(APM_Devices.Items(MyDir), 0, 3, IntPtr.Zero, OPEN_EXISTING, 0, 0)
+                hidHandle = CreateFile(APM_Devices.Items(MyDir), 0, FILE_SHARE_READ Or FILE_SHARE_WRITE, IntPtr.Zero, OPEN_EXISTING, 0, 0)
                 If hidHandle.IsInvalid = False Then
                     ComCount = 0
                 Else
@@ -207,7 +207,7 @@ Public Class Form1
                 End If
                 hidHandle.Close()
             Loop
-            Shell(MyCmd, 1, False)
+            Shell(MyCmd, AppWinStyle.NormalFocus, False)
             Me.Close()
         ElseIf APM_Configure.Text = "Configure Model Type" Then
             BootmodeApmHid = APM_Devices.Items(MyDir)

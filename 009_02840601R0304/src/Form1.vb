@@ -385,8 +385,7 @@ Partial Public Class Form1
         Try
             ' WM_DEVICECHANGE: USB arrival and removal notifications are passed on to
             ' OnDeviceChange.
-            Const WmDevicechange As Integer = &H219 ' 537
-            If (m.Msg = WmDevicechange) Then
+            If (m.Msg = WM_DEVICECHANGE) Then
                 OnDeviceChange(m)
             End If
 

@@ -51,14 +51,14 @@ Partial Module Functions
         Try
             StrmFileLoad = My.Computer.FileSystem.OpenTextFileReader(FilePath & "\" & FileName)
         Catch ex As Exception
-            MsgBox("Error opening file", 48, "Error")
+            MsgBox("Error opening file", MsgBoxStyle.Exclamation, "Error")
             Exit Sub
         End Try
         Try
             ' The first line, the name written by the save routine, is read and not checked.
             InStrnBuffer = StrmFileLoad.ReadLine
         Catch ex As Exception
-            MsgBox("Error opening file", 48, "Error")
+            MsgBox("Error opening file", MsgBoxStyle.Exclamation, "Error")
             Try
                 StrmFileLoad.Close()
             Catch ex2 As Exception
@@ -74,7 +74,7 @@ Partial Module Functions
                 DevImgFile(b2) = CDbl_Chk(InStrnBuffer)
             Next b2
         Catch ex As Exception
-            MsgBox("Error opening file", 48, "Error")
+            MsgBox("Error opening file", MsgBoxStyle.Exclamation, "Error")
             Try
                 StrmFileLoad.Close()
             Catch ex2 As Exception

@@ -316,7 +316,7 @@ Partial Module Functions
         BytIn = UsbDataIO(17, 0, ApmComdOut)        'Command code 17 packet. Option byte is Acknowledge request and Sync. response request. Both Not used.
         ' Nothing here means UsbDataIO could not open the device or found zero report lengths.
         If BytIn Is Nothing Then 'No ACK
-            MsgBox(Form1.BrandProdCodeName & " Communications Error", 48, "Error")
+            MsgBox(Form1.BrandProdCodeName & " Communications Error", MsgBoxStyle.Exclamation, "Error")
             Form1.ApmDeviceDetected = False
             Exit Sub
         End If

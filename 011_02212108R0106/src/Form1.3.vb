@@ -135,7 +135,7 @@ Partial Public Class Form1
         TransferFormToDevMemImgWorking()
         ' Only asks when the working image differs from the last loaded or saved copy.
         If Not IsWorkingSameAsStored() Then
-            If MsgBox("Changes have been made, Exit?", 1, "Confirm") = MsgBoxResult.Cancel Then
+            If MsgBox("Changes have been made, Exit?", MsgBoxStyle.OkCancel, "Confirm") = MsgBoxResult.Cancel Then
                 Exit Sub
             End If
         End If
@@ -218,9 +218,8 @@ Partial Public Class Form1
 
         TransferFormToDevMemImgWorking()
 
-        Dim x1 As Byte = MsgBox("Confirm Overwrite configuration data in the " & BrandProdCodeName, 1, "Confirm")
-        ' A result of 2 is MsgBoxResult.Cancel.
-        If x1 = 2 Then Exit Sub
+        Dim x1 As Byte = MsgBox("Confirm Overwrite configuration data in the " & BrandProdCodeName, MsgBoxStyle.OkCancel, "Confirm")
+        If x1 = MsgBoxResult.Cancel Then Exit Sub
 
         ' Writes the same 16 blocks of 32 bytes. Each packet is the three header bytes plus 32
         ' data bytes, 35 in all.
@@ -260,7 +259,7 @@ Partial Public Class Form1
         TransferFormToDevMemImgWorking()
 
         If Not IsWorkingSameAsStored() Then
-            If MsgBox("Changes have been made, Overwrite?", 1, "Confirm") = MsgBoxResult.Cancel Then
+            If MsgBox("Changes have been made, Overwrite?", MsgBoxStyle.OkCancel, "Confirm") = MsgBoxResult.Cancel Then
                 Exit Sub
             End If
         End If
@@ -400,8 +399,6 @@ Partial Public Class Form1
     ''' afterwards.
     ''' </summary>
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
-        Const WM_DEVICECHANGE As Integer = &H219 'int = 537
-
         Try
 
 

@@ -645,7 +645,7 @@ Partial Public Class Form1
             Select Case m.Msg
                 ' WM_DEVICECHANGE arrives for USB connect and removal. It is handled before the
                 ' base call so the device state is current.
-                Case &H219                                                                                    ' WM_DEVICECHANGE
+                Case WM_DEVICECHANGE
                     OnDeviceChange(m)                                                                         'When a device is connected, disconnected 
             End Select
             ' Every message, including device changes, still goes to the base class so normal

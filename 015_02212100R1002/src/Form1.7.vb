@@ -519,8 +519,7 @@ Partial Public Class Form1
 
         ret = CByte(MsgBox("Confirm Overwrite configuration data in the " + BrandProdCodeName, vbOKCancel, "Confirm"))
 
-        ' 2 is the Cancel result of the OK/Cancel box.
-        If ret = 2 Then Exit Sub
+        If ret = vbCancel Then Exit Sub
 
         ProgressBar1.Value = 0 : ProgressBar1.Visible = True
 

@@ -201,7 +201,7 @@ Partial Public Class Form1
         Dim RequestBuffer(64) As Byte 'Data BIT[0] = Defines Target Product
         'If a USB device is NOT Detected
         If ApmDeviceDetected = False Then
-            MsgBox(BrandProdCodeName + " unit not connected, Rom 2 Ram not actioned", 0, "Error")
+            MsgBox(BrandProdCodeName + " unit not connected, Rom 2 Ram not actioned", vbOKOnly, "Error")
             Exit Sub
         End If
 
@@ -209,7 +209,7 @@ Partial Public Class Form1
         'This command has a status response
         Dim ResponseBuffer() As Byte = UsbDataIO(130, 0, RequestBuffer)
         If ResponseBuffer Is Nothing OrElse ResponseBuffer(1) <> 130 Then 'If not success then error
-            MsgBox(BrandProdCodeName + " Rom 2 Ram Failed", 0, "Error")
+            MsgBox(BrandProdCodeName + " Rom 2 Ram Failed", vbOKOnly, "Error")
             Exit Sub
         End If
         ' Reading calibration is allowed only after a successful copy to working memory.
@@ -225,7 +225,7 @@ Partial Public Class Form1
         Dim Failed As Boolean
         'If a USB device is NOT Detected
         If ApmDeviceDetected = False Then
-            MsgBox(BrandProdCodeName + " unit not connected, Calibration data not loaded", 0, "Error")
+            MsgBox(BrandProdCodeName + " unit not connected, Calibration data not loaded", vbOKOnly, "Error")
             Exit Sub
         End If
 
@@ -299,7 +299,7 @@ Partial Public Class Form1
             ' Writing is enabled only after a complete read.
             CtrlB_Cal_WriteCal.Enabled = True
         Else
-            MsgBox("Load " + BrandProdCodeName + " Calibration Data Failed", 0, "Error")
+            MsgBox("Load " + BrandProdCodeName + " Calibration Data Failed", vbOKOnly, "Error")
         End If
     End Sub
 
