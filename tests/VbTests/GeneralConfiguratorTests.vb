@@ -404,6 +404,14 @@ Public Class GeneralConfiguratorTests
         Assert.Equal({1, "I  %", "-200", "200", "100"}, {CInt(Form1.DevMemImgWorking(592)), f.TB_Disp_Message.Text, f.Lin_In_0.Text, f.Lin_In_1.Text, f.Lin_Out_1.Text})
         Click(f.APM_Proc_CtrlB_QS_Uni_V)
         Assert.Equal({0, "V  %", "0", "10"}, {CInt(Form1.DevMemImgWorking(592)), f.TB_Disp_Message.Text, f.Lin_In_0.Text, f.Lin_In_1.Text})
+        ' A Yes to current mode's defaults holds for that change only.
+        Using a As New Answers("Yes", "No", "No", "No")
+            f.APM_M2_RB_Mode_AM.Checked = True
+            f.APM_M2_RB_Mode_VM.Checked = True
+            f.APM_M2_RB_Mode_AM.Checked = True
+            f.APM_M2_RB_Mode_VM.Checked = True
+            Assert.Equal(4, a.Shown.Count)
+        End Using
 
         f.TB_Disp_Message.Text = "HZ  "
         f.APM_M2_RB_Mode_RT.Checked = True
@@ -412,14 +420,6 @@ Public Class GeneralConfiguratorTests
         Assert.Equal("uS  ", f.TB_Disp_Message.Text)
         f.APM_MS_RB_TB_Sec.Checked = True
         Assert.Equal("SEC ", f.TB_Disp_Message.Text)
-
-        ' A Yes to current mode's defaults holds for that change only.
-        Using a As New Answers("Yes", "No", "No")
-            f.APM_M2_RB_Mode_AM.Checked = True
-            f.APM_M2_RB_Mode_VM.Checked = True
-            f.APM_M2_RB_Mode_AM.Checked = True
-            Assert.Equal(3, a.Shown.Count)
-        End Using
     End Sub
 
     <Fact>
