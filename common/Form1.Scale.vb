@@ -1,7 +1,7 @@
 ''' <summary>
 ''' The old-layout forms (002, 003, 014) hold the Scale tab's point-count slider, graph and warning
 ''' label under other names than 015; 015's UpdateSTrack_ScaleValues and ValidateAndShowLinear
-''' (015 Form1.12.vb) reach them through these.
+''' (015 Form1.Linearisation.vb) reach them through these.
 ''' </summary>
 Partial Public Class Form1
 
