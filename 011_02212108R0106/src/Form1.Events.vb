@@ -216,13 +216,13 @@ Partial Public Class Form1
             End If
         Else
             If CheckBox10.Checked = True Then
-                ' Blank boxes become "0" so that CDbl does not fail on an empty string. Other
-                ' non-numeric text still makes CDbl throw.
+                ' Blank boxes become "0". Other non-numeric text, such as a lone "-" or ".", reads
+                ' as 0 through CDbl_Chk.
                 If TextBox1.Text = "" Then TextBox1.Text = "0"
                 If TextBox2.Text = "" Then TextBox2.Text = "0"
                 ' The symmetric range passes the negated maximum as the minimum, so the value in
                 ' TextBox1 is ignored and the box is disabled below.
-                TextBar = FindBestBarText(CDbl(TextBox2.Text), -CDbl(TextBox2.Text))
+                TextBar = FindBestBarText(CDbl_Chk(TextBox2.Text), -CDbl_Chk(TextBox2.Text))
                 ' FindBestBarText must return at least 17 characters: a flag in position 1, a
                 ' 4-character top label in 2-5, then four 3-character labels in 6-8, 9-11, 12-14
                 ' and 15-17.
@@ -241,7 +241,7 @@ Partial Public Class Form1
             Else
                 If TextBox1.Text = "" Then TextBox1.Text = "0"
                 If TextBox2.Text = "" Then TextBox2.Text = "0"
-                TextBar = FindBestBarText(CDbl(TextBox2.Text), CDbl(TextBox1.Text))
+                TextBar = FindBestBarText(CDbl_Chk(TextBox2.Text), CDbl_Chk(TextBox1.Text))
                 MinMax1.Text = Mid(TextBar, 2, 4)
                 MinMax2.Text = Mid(TextBar, 6, 3)
                 MinMax3.Text = Mid(TextBar, 9, 3)

@@ -173,6 +173,9 @@ Public Class OldLayoutTests
         C(f, "TextBox1").Text = "0"
         C(f, "TextBox2").Text = "2000"
         Assert.Equal({" 200", "150", "100", " 50", "0  "}, {C(f, "MinMax1").Text, C(f, "MinMax2").Text, C(f, "MinMax3").Text, C(f, "MinMax4").Text, C(f, "MinMax5").Text})
+        ' A lone sign, as typing a negative minimum begins, reads as 0.
+        C(f, "TextBox1").Text = "-"
+        Assert.Equal(" 200", C(f, "MinMax1").Text)
         C(f, "CheckBox10").Checked = True
         Assert.False(C(f, "TextBox1").Enabled)
 
