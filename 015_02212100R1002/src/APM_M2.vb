@@ -857,8 +857,8 @@ Module APM_M2
             Form1.DevMemImgWorking(592) = 0
         End If
 
-        ' Bits are only ORed into 591 here. A bit already set stays set even if its button is now
-        ' unchecked.
+        ' Bits are only ORed into 591 here. The caller, TransferFormToDevMemImgWorking, clears the
+        ' whole image first, so an unchecked button leaves its bit clear.
         If Form1.APM_M2_RB_ExtCT_CT.Checked Then
             Form1.DevMemImgWorking(591) = Form1.DevMemImgWorking(591) Or &H1
         End If
@@ -1105,6 +1105,8 @@ Module APM_M2
         If (LocalImg(2) And &H60) = &H20 Then Form1.DevMemImgWorking(22) = Form1.DevMemImgWorking(22) Or &H2
         If (LocalImg(4) And &H60) = &H20 Then Form1.DevMemImgWorking(50) = Form1.DevMemImgWorking(50) Or &H2
 
+        ' Old bit 2 is each channel's own "Switch SP1/SP2 Output", so channel 1 sets OP1 (&H20)
+        ' and channel 2 sets OP2 (&H40).
         If (LocalImg(2) And &H4) = &H4 Then Form1.DevMemImgWorking(22) = Form1.DevMemImgWorking(22) Or &H20
         If (LocalImg(4) And &H4) = &H4 Then Form1.DevMemImgWorking(50) = Form1.DevMemImgWorking(50) Or &H40
 
